@@ -1,0 +1,6 @@
+Partial Class AttachmentSTDS
+    Partial Class Attachment_MasterDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,7 @@
+Imports System.Runtime.Serialization
+<DataContract()> _
+<CLSCompliant(True)> _
+Public Class ContactView
+    Inherits ContactAGView
+
+End Class

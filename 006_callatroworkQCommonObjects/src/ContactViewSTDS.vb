@@ -1,0 +1,2 @@
+Partial Class ContactViewSTDS
+End Class

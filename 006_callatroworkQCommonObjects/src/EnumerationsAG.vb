@@ -1,0 +1,3 @@
+#Region "Public Enumerations"
+
+#End Region

@@ -1,0 +1,2 @@
+Partial Public Class RoleSTDS
+End Class

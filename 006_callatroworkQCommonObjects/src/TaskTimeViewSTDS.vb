@@ -1,0 +1,2 @@
+Partial Class TaskTimeViewSTDS
+End Class

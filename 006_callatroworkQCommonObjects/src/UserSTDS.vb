@@ -1,0 +1,7 @@
+Partial Public Class UserSTDS
+
+    Partial Class User_LocationDataTable
+
+    End Class
+
+End Class

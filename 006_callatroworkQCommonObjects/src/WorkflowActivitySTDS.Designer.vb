@@ -1,0 +1,484 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("WorkflowActivitySTDS"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
+Partial Public Class WorkflowActivitySTDS
+    Inherits Global.System.Data.DataSet
+    
+    Private tableClient_Master As Client_MasterDataTable
+    
+    Private tableContact_Master As Contact_MasterDataTable
+    
+    Private tableBusiness_Master As Business_MasterDataTable
+    
+    Private tableActivity_Master As Activity_MasterDataTable
+    
+    Private tableUser_Master As User_MasterDataTable
+    
+    Private tableTask_Master As Task_MasterDataTable
+    
+    Private tableTask_Detail As Task_DetailDataTable
+    
+    Private tablePriority As PriorityDataTable
+    
+    Private tableOutcome_Master As Outcome_MasterDataTable
+    
+    Private tableWorkflow_Master As Workflow_MasterDataTable
+    
+    Private tableAvailableFilterColumns As AvailableFilterColumnsDataTable
+    
+    Private relationFK_Client_Master_User_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Contact_Master_Business_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Contact_Master_Client_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Contact_Master_User_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Contact_Master_User_Master1 As Global.System.Data.DataRelation
+    
+    Private relationFK_Contact_Master_User_Master2 As Global.System.Data.DataRelation
+    
+    Private relationFK_Business_Master_User_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Master_Activity_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Master_Business_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Master_Client_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Master_Contact_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Master_Priority As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Master_User_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Master_User_Master1 As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Detail_Outcome_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Detail_Task_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Detail_User_Master As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Detail_User_Master1 As Global.System.Data.DataRelation
+    
+    Private relationFK_Task_Detail_User_Master2 As Global.System.Data.DataRelation
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("Client_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Client_MasterDataTable(ds.Tables("Client_Master")))
+            End If
+            If (Not (ds.Tables("Contact_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Contact_MasterDataTable(ds.Tables("Contact_Master")))
+            End If
+            If (Not (ds.Tables("Business_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Business_MasterDataTable(ds.Tables("Business_Master")))
+            End If
+            If (Not (ds.Tables("Activity_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Activity_MasterDataTable(ds.Tables("Activity_Master")))
+            End If
+            If (Not (ds.Tables("User_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New User_MasterDataTable(ds.Tables("User_Master")))
+            End If
+            If (Not (ds.Tables("Task_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Task_MasterDataTable(ds.Tables("Task_Master")))
+            End If
+            If (Not (ds.Tables("Task_Detail")) Is Nothing) Then
+                MyBase.Tables.Add(New Task_DetailDataTable(ds.Tables("Task_Detail")))
+            End If
+            If (Not (ds.Tables("Priority")) Is Nothing) Then
+                MyBase.Tables.Add(New PriorityDataTable(ds.Tables("Priority")))
+            End If
+            If (Not (ds.Tables("Outcome_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Outcome_MasterDataTable(ds.Tables("Outcome_Master")))
+            End If
+            If (Not (ds.Tables("Workflow_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Workflow_MasterDataTable(ds.Tables("Workflow_Master")))
+            End If
+            If (Not (ds.Tables("AvailableFilterColumns")) Is Nothing) Then
+                MyBase.Tables.Add(New AvailableFilterColumnsDataTable(ds.Tables("AvailableFilterColumns")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Client_Master() As Client_MasterDataTable
+        Get
+            Return Me.tableClient_Master
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Contact_Master() As Contact_MasterDataTable
+        Get
+            Return Me.tableContact_Master
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Business_Master() As Business_MasterDataTable
+        Get
+            Return Me.tableBusiness_Master
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Activity_Master() As Activity_MasterDataTable
+        Get
+            Return Me.tableActivity_Master
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property User_Master() As User_MasterDataTable
+        Get
+            Return Me.tableUser_Master
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Task_Master() As Task_MasterDataTable
+        Get
+            Return Me.tableTask_Master
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Task_Detail() As Task_DetailDataTable
+        Get
+            Return Me.tableTask_Detail
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Priority() As PriorityDataTable
+        Get
+            Return Me.tablePriority
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Outcome_Master() As Outcome_MasterDataTable
+        Get
+            Return Me.tableOutcome_Master
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Workflow_Master() As Workflow_MasterDataTable
+        Get
+            Return Me.tableWorkflow_Master
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AvailableFilterColumns() As AvailableFilterColumnsDataTable
+        Get
+            Return Me.tableAvailableFilterColumns
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As WorkflowActivitySTDS = CType(MyBase.Clone,WorkflowActivitySTDS)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("Client_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Client_MasterDataTable(ds.Tables("Client_Master")))
+            End If
+            If (Not (ds.Tables("Contact_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Contact_MasterDataTable(ds.Tables("Contact_Master")))
+            End If
+            If (Not (ds.Tables("Business_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Business_MasterDataTable(ds.Tables("Business_Master")))
+            End If
+            If (Not (ds.Tables("Activity_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Activity_MasterDataTable(ds.Tables("Activity_Master")))
+            End If
+            If (Not (ds.Tables("User_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New User_MasterDataTable(ds.Tables("User_Master")))
+            End If
+            If (Not (ds.Tables("Task_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Task_MasterDataTable(ds.Tables("Task_Master")))
+            End If
+            If (Not (ds.Tables("Task_Detail")) Is Nothing) Then
+                MyBase.Tables.Add(New Task_DetailDataTable(ds.Tables("Task_Detail")))
+            End If
+            If (Not (ds.Tables("Priority")) Is Nothing) Then
+                MyBase.Tables.Add(New PriorityDataTable(ds.Tables("Priority")))
+            End If
+            If (Not (ds.Tables("Outcome_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Outcome_MasterDataTable(ds.Tables("Outcome_Master")))
+            End If
+            If (Not (ds.Tables("Workflow_Master")) Is Nothing) Then
+                MyBase.Tables.Add(New Workflow_MasterDataTable(ds.Tables("Workflow_Master")))
+            End If
+            If (Not (ds.Tables("AvailableFilterColumns")) Is Nothing) Then
+                MyBase.Tables.Add(New AvailableFilterColumnsDataTable(ds.Tables("AvailableFilterColumns")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableClient_Master = CType(MyBase.Tables("Client_Master"),Client_MasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableClient_Master) Is Nothing) Then
+                Me.tableClient_Master.InitVars
+            End If
+        End If
+        Me.tableContact_Master = CType(MyBase.Tables("Contact_Master"),Contact_MasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableContact_Master) Is Nothing) Then
+                Me.tableContact_Master.InitVars
+            End If
+        End If
+        Me.tableBusiness_Master = CType(MyBase.Tables("Business_Master"),Business_MasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableBusiness_Master) Is Nothing) Then
+                Me.tableBusiness_Master.InitVars
+            End If
+        End If
+        Me.tableActivity_Master = CType(MyBase.Tables("Activity_Master"),Activity_MasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableActivity_Master) Is Nothing) Then
+                Me.tableActivity_Master.InitVars
+            End If
+        End If
+        Me.tableUser_Master = CType(MyBase.Tables("User_Master"),User_MasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableUser_Master) Is Nothing) Then
+                Me.tableUser_Master.InitVars
+            End If
+        End If
+        Me.tableTask_Master = CType(MyBase.Tables("Task_Master"),Task_MasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTask_Master) Is Nothing) Then
+                Me.tableTask_Master.InitVars
+            End If
+        End If
+        Me.tableTask_Detail = CType(MyBase.Tables("Task_Detail"),Task_DetailDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTask_Detail) Is Nothing) Then
+                Me.tableTask_Detail.InitVars
+            End If
+        End If
+        Me.tablePriority = CType(MyBase.Tables("Priority"),PriorityDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePriority) Is Nothing) Then
+                Me.tablePriority.InitVars
+            End If
+        End If
+        Me.tableOutcome_Master = CType(MyBase.Tables("Outcome_Master"),Outcome_MasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableOutcome_Master) Is Nothing) Then
+                Me.tableOutcome_Master.InitVars
+            End If
+        End If
+        Me.tableWorkflow_Master = CType(MyBase.Tables("Workflow_Master"),Workflow_MasterDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableWorkflow_Master) Is Nothing) Then
+                Me.tableWorkflow_Master.InitVars
+            End If
+        End If
+        Me.tableAvailableFilterColumns = CType(MyBase.Tables("AvailableFilterColumns"),AvailableFilterColumnsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAvailableFilterColumns) Is Nothing) Then
+                Me.tableAvailableFilterColumns.InitVars
+            End If
+        End If
+        Me.relationFK_Client_Master_User_Master = Me.Relations("FK_Client_Master_User_Master")
+        Me.relationFK_Contact_Master_Business_Master = Me.Relations("FK_Contact_Master_Business_Master")
+        Me.relationFK_Contact_Master_Client_Master = Me.Relations("FK_Contact_Master_Client_Master")
+        Me.relationFK_Contact_Master_User_Master = Me.Relations("FK_Contact_Master_User_Master")
+        Me.relationFK_Contact_Master_User_Master1 = Me.Relations("FK_Contact_Master_User_Master1")
+        Me.relationFK_Contact_Master_User_Master2 = Me.Relations("FK_Contact_Master_User_Master2")
+        Me.relationFK_Business_Master_User_Master = Me.Relations("FK_Business_Master_User_Master")
+        Me.relationFK_Task_Master_Activity_Master = Me.Relations("FK_Task_Master_Activity_Master")
+        Me.relationFK_Task_Master_Business_Master = Me.Relations("FK_Task_Master_Business_Master")
+        Me.relationFK_Task_Master_Client_Master = Me.Relations("FK_Task_Master_Client_Master")
+        Me.relationFK_Task_Master_Contact_Master = Me.Relations("FK_Task_Master_Contact_Master")
+        Me.relationFK_Task_Master_Priority = Me.Relations("FK_Task_Master_Priority")
+        Me.relationFK_Task_Master_User_Master = Me.Relations("FK_Task_Master_User_Master")
+        Me.relationFK_Task_Master_User_Master1 = Me.Relations("FK_Task_Master_User_Master1")
+        Me.relationFK_Task_Detail_Outcome_Master = Me.Relations("FK_Task_Detail_Outcome_Master")
+        Me.relationFK_Task_Detail_Task_Master = Me.Relations("FK_Task_Detail_Task_Master")
+        Me.relationFK_Task_Detail_User_Master = Me.Relations("FK_Task_Detail_User_Master")
+        Me.relationFK_Task_Detail_User_Master1 = Me.Relations("FK_Task_Detail_User_Master1")
+        Me.relationFK_Task_Detail_User_Master2 = Me.Relations("FK_Task_Detail_User_Master2")
+    End Sub
+    
+End Class
