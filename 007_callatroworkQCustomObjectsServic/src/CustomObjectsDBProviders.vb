@@ -11,6 +11,7 @@ Imports System.ServiceModel
 ''' Updates are published and then start workflows.
 ''' </summary>
 Public Class CustomObjectsDBProviders
+    Implements ICustomObjects
 
     ''' <summary>
     ''' Holds the rows left over from the last over-limit search in GetCustomObjectView. It is
@@ -71,7 +72,7 @@ Public Class CustomObjectsDBProviders
         End Try
     End Function
 
-    Public Shared Function ExecProcGetUserApplications(ByVal workQEnvironment As workQEnvironment) As Dictionary(Of String, String)
+    Public Function ExecProcGetUserApplications(ByVal workQEnvironment As workQEnvironment) As Dictionary(Of String, String) Implements ICustomObjects.GetUserApplications
         Dim qSql As SqlClient.SqlConnection = New SqlClient.SqlConnection(GetConnectionString(workQEnvironment))
         Try
             Dim dicApps As New Dictionary(Of String, String)
@@ -103,7 +104,7 @@ Public Class CustomObjectsDBProviders
         End Try
     End Function
 
-    Public Shared Function ExecProcGetDerivationByObjectName(ByVal strObjectName As String, ByVal workQEnvironment As workQEnvironment)
+    Public Function ExecProcGetDerivationByObjectName(ByVal strObjectName As String, ByVal workQEnvironment As workQEnvironment) As String Implements ICustomObjects.GetObjectDerivation
         Dim strDerivationFromObjectName As String = ""
         Dim qSql As SqlClient.SqlConnection = New SqlClient.SqlConnection(GetConnectionString(workQEnvironment))
         Try
@@ -127,15 +128,15 @@ Public Class CustomObjectsDBProviders
         End Try
     End Function
 
-    Public Function SearchBusinesssByFilter(ByVal filter As Filter, ByVal workQEnvironment As workQEnvironment) As List(Of Integer)
+    Public Function SearchBusinesssByFilter(ByVal filter As Filter, ByVal workQEnvironment As workQEnvironment) As List(Of Integer) Implements ICustomObjects.SearchCustomObjects
         Return GenericFilterSearch.ExecuteGenericFilterSearch(filter, workQEnvironment)
     End Function
 
-    Public Function DeleteCustomObject(ByVal strObjectName As String, ByVal intID As Integer, ByVal workQEnvironment As workQEnvironment) As Boolean
+    Public Function DeleteCustomObject(ByVal strObjectName As String, ByVal intID As Integer, ByVal workQEnvironment As workQEnvironment) As Boolean Implements ICustomObjects.DeleteCustomObject
         Dim blnDeleteResult As Boolean = False
         Dim fltDelete As New Filter
         fltDelete.ObjectName = strObjectName
-        fltDelete.Params.Add("ID", KeyOpValuePair.Operators.Equals, CStr(intID), KeyOpValuePair.AvailableDataTypes.IDNumeric)
+        fltDelete.Params.Add("ID", KeyOpValuePair.Operators.Equals, CStr(intID), KeyOpValuePair.AvailableDataTypes.Number)
         Dim dstCustomObject As CustomObject = GetCustomObjects(fltDelete, workQEnvironment)
         ' Deletes only when the ID matches exactly one row. Zero or several matches return
         ' False and change nothing.
@@ -147,7 +148,7 @@ Public Class CustomObjectsDBProviders
         Return blnDeleteResult
     End Function
 
-    Public Overridable Function GetCustomObjects(ByVal filter As Filter, ByVal workQEnvironment As workQEnvironment) As CustomObject
+    Public Overridable Function GetCustomObjects(ByVal filter As Filter, ByVal workQEnvironment As workQEnvironment) As CustomObject Implements ICustomObjects.GetCustomObjects
         ' At least one of ObjectName and MasterTableName must be set before any lookup runs.
         If String.IsNullOrEmpty(filter.ObjectName) And String.IsNullOrEmpty(filter.MasterTableName) Then Throw New InvalidOperationException("Either the ObjectName property or the MasterTableName property has to be set on the filter")
         Dim dstCustomObjectView As New CustomObject(workQEnvironment)
@@ -179,7 +180,7 @@ Public Class CustomObjectsDBProviders
         Return dstCustomObjectView
     End Function
 
-    Public Overridable Function GetCustomObjectView(ByVal filter As Filter, ByVal workQEnvironment As workQEnvironment) As CustomObjectView
+    Public Overridable Function GetCustomObjectView(ByVal filter As Filter, ByVal workQEnvironment As workQEnvironment) As CustomObjectView Implements ICustomObjects.GetCustomObjectsView
         If String.IsNullOrEmpty(filter.ObjectName) And String.IsNullOrEmpty(filter.MasterTableName) Then Throw New InvalidOperationException("Either the ObjectName property or the MasterTableName property has to be set on the filter")
         Dim dstCustomObjectView As New CustomObjectView
         dstCustomObjectView.ObjectName = filter.ObjectName
@@ -244,7 +245,7 @@ Public Class CustomObjectsDBProviders
         Return dstCustomObjectView
     End Function
 
-    Public Overridable Function UpdateCustomObject(ByVal CustomObject As CustomObject, ByVal workQEnvironment As workQEnvironment) As CustomObject
+    Public Overridable Function UpdateCustomObject(ByVal CustomObject As CustomObject, ByVal workQEnvironment As workQEnvironment) As CustomObject Implements ICustomObjects.UpdateCustomObject
         Dim qSql As New SqlClient.SqlConnection(GetConnectionString(workQEnvironment))
         Dim sqlTransaction As SqlClient.SqlTransaction = Nothing
         Dim blnNewRecord As Boolean = False

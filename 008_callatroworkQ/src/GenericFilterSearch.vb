@@ -361,19 +361,19 @@ Public Class GenericFilterSearch
 
         param_1 = cmd.Parameters.Add("@Operator", SqlDbType.NVarChar)
         Select Case param.Operator
-            Case CommonObjects.KeyOpValuePair.Operators.Equal
+            Case CommonObjects.KeyOpValuePair.Operators.Equals
                 param_1.Value = "="
-            Case CommonObjects.KeyOpValuePair.Operators.GreaterThen
+            Case CommonObjects.KeyOpValuePair.Operators.GreaterThan
                 param_1.Value = ">"
-            Case CommonObjects.KeyOpValuePair.Operators.LessThen
+            Case CommonObjects.KeyOpValuePair.Operators.LessThan
                 param_1.Value = "<"
-            Case CommonObjects.KeyOpValuePair.Operators.GreaterThenEqual
+            Case CommonObjects.KeyOpValuePair.Operators.GreaterThanOrEqualsTo
                 param_1.Value = ">="
-            Case CommonObjects.KeyOpValuePair.Operators.LessThenEqual
+            Case CommonObjects.KeyOpValuePair.Operators.LessThanOrEqualsTo
                 param_1.Value = "<="
             Case CommonObjects.KeyOpValuePair.Operators.Like
                 param_1.Value = "LIKE"
-            Case CommonObjects.KeyOpValuePair.Operators.NotEqual
+            Case CommonObjects.KeyOpValuePair.Operators.NotEquals
                 param_1.Value = "<>"
             Case Else
                 Throw New InvalidOperationException("Operator for custom value select is not valid")
@@ -420,9 +420,9 @@ Public Class GenericFilterSearch
                 'Note:\\Could improve this to optimise the number of legs of the resulting OR statement
                 'Currently the method pulls all rows of specified table irrespective of the content 
                 filterCustomFieldParam.Params.Add(strParamTableName & "." & DS.Tables(0).Columns(0).ColumnName, _
-                                                  CommonObjects.KeyOpValuePair.Operators.Equal, _
+                                                  CommonObjects.KeyOpValuePair.Operators.Equals, _
                                                   CStr(_row(0)), _
-                                                  CommonObjects.KeyOpValuePair.AvailableDataTypes.Int)
+                                                  CommonObjects.KeyOpValuePair.AvailableDataTypes.Number)
                 '###################################################################################################
                 '# Return the list of object record IDs that fall inside the specified criteria agains the relevant#
                 '# Custom_Field relationships                                                                      #
@@ -740,7 +740,7 @@ Public Class GenericFilterSearch
     Private Shared Function ConvertToSQLOpWithValue(ByVal [operator] As CommonObjects.KeyOpValuePair.Operators, ByVal value As String, type As CommonObjects.KeyOpValuePair.AvailableDataTypes) As String
         Dim s As String = ""
 
-        If type = CommonObjects.KeyOpValuePair.AvailableDataTypes.DateTime Then
+        If type = CommonObjects.KeyOpValuePair.AvailableDataTypes.Date Then
             ' The parsed date is only labelled UTC, not converted. CDate parses with the current
             ' culture.
             value = DateTime.SpecifyKind(CDate(value), DateTimeKind.Utc).FormatAsUTCString()
@@ -754,23 +754,23 @@ Public Class GenericFilterSearch
         End If
 
         Select Case [operator]
-            Case CommonObjects.KeyOpValuePair.Operators.Equal
+            Case CommonObjects.KeyOpValuePair.Operators.Equals
                 ' Every value, numbers included, is emitted as a quoted string literal, and the
                 ' server converts it implicitly.
                 s = " = '" & value & "'"
-            Case CommonObjects.KeyOpValuePair.Operators.GreaterThen
+            Case CommonObjects.KeyOpValuePair.Operators.GreaterThan
                 s = " > '" & value & "'"
-            Case CommonObjects.KeyOpValuePair.Operators.LessThen
+            Case CommonObjects.KeyOpValuePair.Operators.LessThan
                 s = " < '" & value & "'"
-            Case CommonObjects.KeyOpValuePair.Operators.GreaterThenEqual
+            Case CommonObjects.KeyOpValuePair.Operators.GreaterThanOrEqualsTo
                 s = " >= '" & value & "'"
-            Case CommonObjects.KeyOpValuePair.Operators.LessThenEqual
+            Case CommonObjects.KeyOpValuePair.Operators.LessThanOrEqualsTo
                 s = " <= '" & value & "'"
             Case CommonObjects.KeyOpValuePair.Operators.Like
                 ' The value is wrapped in % on both sides, so it matches anywhere in the column.
                 ' Any % or _ inside the value still act as wildcards.
                 s = " LIKE '%" & value & "%'"
-            Case CommonObjects.KeyOpValuePair.Operators.NotEqual
+            Case CommonObjects.KeyOpValuePair.Operators.NotEquals
                 s = " <> '" & value & "'"
             Case Else
                 Throw New InvalidOperationException("The operator was not recognised: " & [operator])
