@@ -1,0 +1,60 @@
+#!/bin/sh
+# Builds the workQ Connect portal (part 009) and serves it on 127.0.0.1 with nginx in front of
+# fastcgi-mono-server4 (Debian packages nginx, mono-fastcgi-server4).
+#   run/site.sh start   build, then start both servers (http://127.0.0.1:$WORKQ_CONNECT_PORT/)
+#   run/site.sh stop    stop both servers
+# WORKQ_CONNECT_PORT (8009) and WORKQ_CONNECT_FCGI_PORT (9009) choose the ports; the run folder
+# (pids, logs) is $WORKQ_CONNECT_RUN (/tmp/workQConnect-run).
+set -e
+HERE=$(cd "$(dirname "$0")" && pwd)
+SITE=$(cd "$HERE/../src" && pwd)
+PORT=${WORKQ_CONNECT_PORT:-8009}
+FCGI_PORT=${WORKQ_CONNECT_FCGI_PORT:-9009}
+RUN=${WORKQ_CONNECT_RUN:-/tmp/workQConnect-run}
+
+stop() {
+    if [ -f "$RUN/nginx.pid" ]; then
+        kill "$(cat "$RUN/nginx.pid")" 2>/dev/null || true
+        rm -f "$RUN/nginx.pid"
+    fi
+    if [ -f "$RUN/fastcgi.pid" ]; then
+        kill "$(cat "$RUN/fastcgi.pid")" 2>/dev/null || true
+        rm -f "$RUN/fastcgi.pid"
+    fi
+}
+
+wait_port() {
+    i=0
+    until curl -s -o /dev/null "http://127.0.0.1:$PORT/DataService.asmx"; do
+        i=$((i + 1))
+        if [ $i -gt 120 ]; then echo "site did not come up; see $RUN" >&2; exit 1; fi
+        sleep 1
+    done
+}
+
+case "$1" in
+start)
+    stop
+    if [ "$2" != "--no-build" ]; then
+        dotnet build "$SITE/workQConnect.vbproj" -nologo -v q
+    fi
+    mkdir -p "$RUN/tmp"
+    sed -e "s|@RUN@|$RUN|g" -e "s|@SITE@|$SITE|g" -e "s|@PORT@|$PORT|g" -e "s|@FCGI_PORT@|$FCGI_PORT|g" \
+        "$HERE/nginx.conf.template" > "$RUN/nginx.conf"
+    # Outside ENGINEROOM the licence and semaphore URLs point at the production host.
+    USERDOMAIN=${USERDOMAIN:-ENGINEROOM} nohup fastcgi-mono-server4 \
+        /applications=/:"$SITE" /socket=tcp:127.0.0.1:"$FCGI_PORT" \
+        /logfile="$RUN/fastcgi.log" /loglevels=Standard > "$RUN/fastcgi.out" 2>&1 &
+    echo $! > "$RUN/fastcgi.pid"
+    nginx -c "$RUN/nginx.conf" -g "daemon on;"
+    wait_port
+    echo "workQ Connect on http://127.0.0.1:$PORT/"
+    ;;
+stop)
+    stop
+    ;;
+*)
+    echo "usage: $0 start [--no-build] | stop" >&2
+    exit 2
+    ;;
+esac

@@ -1,0 +1,1 @@
+<%@ WebService Class="workQ_Connect.DataService" %>

@@ -1,0 +1,1 @@
+<%@ Application Inherits="workQ_Connect.Global_asax" %>

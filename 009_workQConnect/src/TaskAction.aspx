@@ -1,0 +1,10 @@
+<%@ Page Inherits="workQ_Connect.TaskAction" %>
+<!DOCTYPE html>
+<html>
+<head runat="server"><title>workQ task action</title></head>
+<body>
+    <form id="form1" runat="server">
+        <p><asp:Label ID="lblTaskSubject" runat="server" /><asp:Label ID="lblTaskStatus" runat="server" /></p>
+    </form>
+</body>
+</html>
