@@ -290,7 +290,7 @@ Partial Class RulesEditor
     Private Sub UpdatePartialParser()
         Try
             partialParser.Strings.Clear()
-            For i As Integer = 0 To codeSourceTop.Lines.Count
+            For i As Integer = 0 To codeSourceTop.Lines.Count - 1
                 partialParser.Strings.Add(codeSourceTop.Lines(i))
             Next
             partialParser.ReparseText()
