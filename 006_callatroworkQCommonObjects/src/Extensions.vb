@@ -337,7 +337,7 @@ Public Module Extensions
     ''' strNewValue removes the matches.
     ''' </summary>
     <Extension()> _
-    Public Function Replace(ByVal strBase As String, ByVal strOldValue As String, ByVal strNewValue As String, ByVal comparisonType As StringComparison) As String
+    Public Function Replace(ByVal strBase As String, ByVal strOldValue As String, ByVal strNewValue As String, Optional ByVal comparisonType As StringComparison = StringComparison.Ordinal) As String
 
         If strBase Is Nothing Then
             Return Nothing

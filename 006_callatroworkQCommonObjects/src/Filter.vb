@@ -24,7 +24,7 @@ Public Class FilterEditor
             Dim retFrm
             Dim theFilter As Filter
             If EditObject Is Nothing Then
-                theFilter = New Filter(, True, Environment.User_ID)
+                theFilter = New Filter(False, True, Environment.User_ID)
             Else
                 theFilter = CType(EditObject, Filter)
             End If
@@ -40,15 +40,15 @@ Public Class FilterEditor
                     theObj = New business(Environment)
                     ' The lookup object is loaded with a fresh filter for the current user,
                     ' not with the filter being edited.
-                    CType(theObj, business).GetBusinesss(New Filter(, True, Environment.User_ID))
+                    CType(theObj, business).GetBusinesss(New Filter(False, True, Environment.User_ID))
                 Case "callatro.workQ.CommonObjects.Client", "Client"
                     theObj = New Client(Environment)
-                    CType(theObj, Client).GetClients(New Filter(, True, Environment.User_ID))
+                    CType(theObj, Client).GetClients(New Filter(False, True, Environment.User_ID))
                 Case "callatro.workQ.CommonObjects.Contact", "Contact"
                     theObj = New Contact(Environment)
-                    CType(theObj, Contact).GetContacts(New Filter(, True, Environment.User_ID))
+                    CType(theObj, Contact).GetContacts(New Filter(False, True, Environment.User_ID))
                 Case "callatro.workQ.CommonObjects.User", "User"
-                    theObj = New User(New Filter(, True, Environment.User_ID), Environment)
+                    theObj = New User(New Filter(False, True, Environment.User_ID), Environment)
                 Case "callatro.workQ.CommonObjects.TaskTime", "TaskTime"
                     theObj = New TaskTime(Environment)
                 Case "callatro.workQ.CommonObjects.CustomObject"
@@ -149,15 +149,15 @@ Public Class ActivityChooser
             ' Stop the mouse from flickering between busy/not busy
             Mouse.OverrideCursor = Nothing
             retFrm.ShowDialog()
-            ' A null or empty mstrIDs means nothing was picked, and CreatorActivity keeps its
+            ' A null or empty mstrIDs means nothing was picked, and ChosenActivity keeps its
             ' old value.
             If Not String.IsNullOrEmpty(retFrm.mstrIDs) Then
-                theChosenActivity.CreatorActivity = retFrm.mstrIDs
+                theChosenActivity.ChosenActivity = retFrm.mstrIDs
                 Dim NodeData = theChosenActivity.DiagramSurfaceHolder.DiagSurface.SelectedElement.Node.Data.UniqueName
-                ' Without a ProcessModellerHost, only CreatorActivity is set and no connection
+                ' Without a ProcessModellerHost, only ChosenActivity is set and no connection
                 ' is drawn.
                 If theChosenActivity.DiagramSurfaceHolder.ProcessModellerHost IsNot Nothing Then
-                    theChosenActivity.DiagramSurfaceHolder.ProcessModellerHost.ConnectTwoActivities(theChosenActivity.CreatorActivity, NodeData)
+                    theChosenActivity.DiagramSurfaceHolder.ProcessModellerHost.ConnectTwoActivities(theChosenActivity.ChosenActivity, NodeData)
                 End If
             End If
 

@@ -28,10 +28,13 @@ Public Class Filter
     Private mGlobalManualParams As KeyOpValueList
     <XmlIgnore()>
     <DataMember(IsRequired:=True)>
-    Public ReadOnly Property Params As KeyOpValueList
+    Public Property Params As KeyOpValueList
         Get
             Return mParams
         End Get
+        Set(value As KeyOpValueList)
+            mParams = value
+        End Set
     End Property
     ''' <summary>
     ''' Compact form of Params, one entry per parameter joined by "-": key, operator number, bound

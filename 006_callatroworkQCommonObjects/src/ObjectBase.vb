@@ -74,7 +74,11 @@ Public Class ObjectBase
     ''' </summary>
     ''' <remarks></remarks>
     <DataMember()>
-    Public Property WM_ID As Integer
+    Public Property WM_ID As Integer Implements IWorkflowInfo.WM_ID
+
+    Public Property WI_ID As Integer Implements IWorkflowInfo.WI_ID
+
+    Public Property ValidationPassed As Boolean Implements IWorkflowInfo.ValidationPassed
 
     ''' <summary>
     ''' A list of Client-defined CUSTOM ADDRESSES that will be used to determine the sender of Notes communications.
@@ -167,7 +171,7 @@ Public Class ObjectBase
     ''' </summary>
     ''' <remarks></remarks>
     <DataMember()>
-    Public Property User_ID As Integer()
+    Public Property User_ID As Integer() Implements IWorkflowInfo.User_ID
 
     ''' <summary>
     ''' Contains the WorkflowItem_ID of the last record deleted by an External Source.

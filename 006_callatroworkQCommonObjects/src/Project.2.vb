@@ -33,7 +33,7 @@ Imports callatro.workQ.ServiceInterfaces
         Dim dstData As DataSet = Nothing
         Dim objService As IProjects = Nothing
         Try
-            objService = callatro.Common.ServiceFactory.GetHTTPService(Of ServiceInterfaces.IProjects)(workQEnvironment.FrameworkURL & PROJECTS_SERVICE)
+            objService = callatro.Common.ServiceFactory.GetHTTPService(Of IProjects)(workQEnvironment.FrameworkURL & PROJECTS_SERVICE)
             dstData = objService.GetProjectRoles(intPMID, workQEnvironment)
         Catch ex As Exception
             Throw New TraceableException(ex, workQEnvironment, Me, "GetProjectRoles")

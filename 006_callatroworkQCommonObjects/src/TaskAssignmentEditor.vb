@@ -21,7 +21,7 @@ Public Class TaskAssignmentEditor
                 Input.Mouse.OverrideCursor = Input.Cursors.Wait
 
                 TaskAssignment = Me.EditObject
-                intAMIDParam = New System.Data.SqlClient.SqlParameter("@AM_ID", Data.SqlDbType.Int)
+                intAMIDParam = New System.Data.SqlClient.SqlParameter("@AM_ID", System.Data.SqlDbType.Int)
                 intAMIDParam.Value = TaskAssignment.AM_ID
 
                 Param(Param.GetUpperBound(0)) = intAMIDParam

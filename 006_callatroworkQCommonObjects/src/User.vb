@@ -15,6 +15,11 @@ Public Class User
     Private mintLicenceID As Integer
     Private mintUserIDSource As Integer
 
+    ''' <summary>Semaphore subscriber IDs of the server-side services that publish objects.</summary>
+    Public Enum SemaphoreIDs
+        CustomService = -1
+    End Enum
+
     Public Sub New()
         MyBase.new()
         Try

@@ -45,7 +45,7 @@ Public Class WorkflowInfo
     ''' Neither WM_ID nor User_ID is a data member, so both are dropped by the data contract
     ''' serializer. GetWIO does copy them.
     ''' </summary>
-    Public Property WM_ID() As Integer
+    Public Property WM_ID() As Integer Implements IWorkflowInfo.WM_ID
         Get
             Return mintWM_ID
         End Get
@@ -84,7 +84,7 @@ Public Class WorkflowInfo
         End Set
     End Property
 
-    Public Property User_ID() As Integer()
+    Public Property User_ID() As Integer() Implements IWorkflowInfo.User_ID
         Get
             Return mintUserID
         End Get
@@ -167,6 +167,10 @@ Public Class WorkflowInfo
             mWorkflowGLobalBinding = value
         End Set
     End Property
+
+    Public Property WI_ID() As Integer Implements IWorkflowInfo.WI_ID
+
+    Public Property ValidationPassed() As Boolean Implements IWorkflowInfo.ValidationPassed
 
     ''' <summary>
     ''' ApplicationSettings is Nothing until assigned. AlteredColumns is not a data member, so it is

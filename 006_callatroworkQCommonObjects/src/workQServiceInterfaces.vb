@@ -495,6 +495,10 @@ Public Interface IWorkflowInfo
 
 #Region "General"
     Property GlobalBinding() As Integer
+    Property WM_ID() As Integer
+    Property WI_ID() As Integer
+    Property User_ID() As Integer()
+    Property ValidationPassed() As Boolean
 #End Region
 
 #Region "Custom"

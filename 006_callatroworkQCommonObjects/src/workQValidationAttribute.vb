@@ -12,6 +12,15 @@ Public Class workQValidationAttribute
         [Integer]
         [String]
         [Class]
+        IsNullOrEmpty
+        NullValue
+        ListItemNotSelected
+        Zero
+        PropertyEquals
+        IsEmpty
+        ValueEquals
+        Empty
+        PropertyEmpty
     End Enum
 
     Public Sub New(ByVal valueType As InvalidValueTypes, ByVal invalidValue As Object, _

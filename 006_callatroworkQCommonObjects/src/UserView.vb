@@ -1,0 +1,7 @@
+Imports System.Runtime.Serialization
+
+<DataContract()> <CLSCompliant(True)> _
+Public Class UserView
+    Inherits UserAGView
+
+End Class
