@@ -181,8 +181,8 @@ Friend Class Util
                     Dim filter = New Filter()
                     ' The parameter name comes from the BindingDescription column. The binding ID
                     ' is compared as a string.
-                    filter.Params.Enforce(ds.Tables(0)(0)("BindingDescription"), KeyOpValuePair.Operators.Equals, ExternalAppBindingID, KeyOpValuePair.AvailableDataTypes.String)
-                    filter.Params.Enforce("ExternalContactID", KeyOpValuePair.Operators.Equals, ExternalContactID, KeyOpValuePair.AvailableDataTypes.String)
+                    filter.Params.Enforce(ds.Tables(0)(0)("BindingDescription"), KeyOpValuePair.Operators.Equals, ExternalAppBindingID, KeyOpValuePair.AvailableDataTypes.Text)
+                    filter.Params.Enforce("ExternalContactID", KeyOpValuePair.Operators.Equals, ExternalContactID, KeyOpValuePair.AvailableDataTypes.Text)
 
                     Dim url As String = ds.Tables(0)(0)("WebserviceURL")
                     Dim MethodName As String = ds.Tables(0)(0)("ServiceMethodName")

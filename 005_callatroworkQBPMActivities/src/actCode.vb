@@ -177,7 +177,7 @@ Public Class actCode
             For Each Node As IDiagramNode In Me.DiagramSurfaceHolder.FlowDiag.Nodes
                 If TypeOf (Node.Data) Is actGenerateDocument Then
                     Dim activity As actGenerateDocument = Node.Data
-                    If activity.DocumentOutputType = OutputType.Word AndAlso Not IsNothing(activity.NamedRanges) Then
+                    If activity.DocumentOutputType = Enums.DocumentType.Document AndAlso Not IsNothing(activity.NamedRanges) Then
                         docNamedRanges.Add(activity.UniqueName, New List(Of String))
                         For Each namedRange As XLNamedRange In activity.NamedRanges
                             docNamedRanges(activity.UniqueName).Add(namedRange.Name)

@@ -121,7 +121,7 @@ System.ComponentModel.Description("IDs of the object instances related to this t
                        Dim currentDocument As actGenerateDocument = DirectCast(DirectCast(diagElement, Mindscape.WpfDiagramming.Foundation.IDiagramConnectable).Data, actGenerateDocument)
                        ' Only Excel-output documents with named ranges contribute. Keys are
                        ' unique names, so two such activities sharing a name make Add throw.
-                       If currentDocument.DocumentOutputType = DocumentOutputType.XL AndAlso currentDocument.NamedRanges IsNot Nothing Then
+                       If currentDocument.DocumentOutputType = Enums.DocumentType.Workbook AndAlso currentDocument.NamedRanges IsNot Nothing Then
                            ' For example, document Doc1 with ranges Total and Rate yields Doc1 ->
                            ' [Total, Rate].
                            result.Add(currentDocument.UniqueName, New List(Of String))

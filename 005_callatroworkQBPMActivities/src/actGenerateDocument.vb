@@ -8,6 +8,7 @@ Imports callatro.Common
 Imports callatro.WorkQ
 Imports callatro.workQ.CommonObjects
 Imports callatro.Common.Documents
+Imports Document = callatro.workQ.CommonObjects.Document
 Imports callatro.Common.TemplatesEngine
 Imports Microsoft.WindowsAzure.ServiceRuntime
 Imports System.Xml.Serialization
@@ -103,7 +104,7 @@ Public Class actGenerateDocument
     End Property
 
     <Category("Parameters")> _
-    <workQValidationAttribute(workQValidationAttribute.InvalidValueTypes.EmptyString, "", False, "The name of the document cannot be blank", "")> _
+    <workQValidationAttribute(workQValidationAttribute.InvalidValueTypes.IsEmpty, "", False, "The name of the document cannot be blank", "")> _
     <DisplayName("Document Name")> _
     <Description("Document Name")> _
     <Browsable(True)> _
@@ -117,7 +118,7 @@ Public Class actGenerateDocument
     End Property
 
     <Category("Parameters")> _
-    <workQValidationAttribute(workQValidationAttribute.InvalidValueTypes.EmptyString, "", False, "The extension of the document cannot be blank", "")> _
+    <workQValidationAttribute(workQValidationAttribute.InvalidValueTypes.IsEmpty, "", False, "The extension of the document cannot be blank", "")> _
     <DisplayName("Document Extension")> _
     <Description("Document Extension")> _
     <Browsable(True)> _
@@ -320,7 +321,7 @@ Public Class actGenerateDocument
             If Me.Template_ID = 0 Then
                 Throw New InvalidOperationException("Cannot initialise document activity without valid Template ID provided")
             End If
-            serviceDocs = GetHTTPService(Of IDocuments)(Me.workQEnvironment.FrameworkURL & CommonObjects.Constants.DOCUMENTS_SERVICE)
+            serviceDocs = ServiceFactory.GetHTTPService(Of IDocuments)(Me.workQEnvironment.FrameworkURL & CommonObjects.Constants.DOCUMENTS_SERVICE)
             Dim TemplateSet As DataSet = serviceDocs.ExecProcSelectTemplate_MasterByID(Me.Template_ID, Me.workQEnvironment)
             serviceDocs.Close()
             ' An ID with no template row throws rather than leaving the activity with no input
@@ -854,7 +855,7 @@ Public Class actGenerateDocument
                 binTable.Rows.Add(New Object() {binFile})
                 newDocument.Tables.Tables.Add(binTable)
 
-                Document.Save(newDocument, Me.workQEnvironment)
+                newDocument.Save()
 
             Catch ex As Exception
                 callatro.workQ.LoggingService.LoggingDBProviders.LogMessage("Exception processing save to storage - " & ex.Message, ex.StackTrace, "", "", "", 1, "1.0", workQEnvironment)

@@ -412,7 +412,7 @@ Public Class actProcessHumanTask
             Priority.Priority = "Normal"
             AssignedTo.AM_ID = AM_ID
             AssignedFrom.AM_ID = AM_ID
-            oIBPM = ServiceFactory.GetHTTPService(Of IBPM)(workQ.CommonObjects.workQEnvironment.FrameworkURL + CommonObjects.Constants.BPM_SERVICE)
+            oIBPM = ServiceFactory.GetHTTPService(Of IBPM)(workQEnvironment.FrameworkURL + CommonObjects.Constants.BPM_SERVICE)
             Dim oDs As DataSet = oIBPM.GetActivityOutcomes(AM_ID, WorkQEnvironment)
             ' Only the first table is read. Each row needs a non-null Rec_ID, and a repeated
             ' Rec_ID makes Add throw.
@@ -471,7 +471,7 @@ Public Class actProcessHumanTask
             mTask = New Task(New Filter() With {.GetDefaults = True}, workQEnvironment)
             mTask.WM_ID = WI_ID
             mTask.ActivityName = Name
-            Dim task_masterRow As Task_MasterRow = mTask.Tables.Task_Master.NewTask_MasterRow()
+            Dim task_masterRow As TaskSTDS.Task_MasterRow = mTask.Tables.Task_Master.NewTask_MasterRow()
             ' Only values 10 to 13 set an owner column, each from the first element of its list.
             ' Any other value leaves all four unset.
             Select Case GlobalBinding
@@ -637,7 +637,7 @@ Public Class actProcessHumanTask
             oTask_DetailRow.CreateDate = Now
             mTask.Tables.Task_Detail.Rows.Add(oTask_DetailRow)
             mTask.Action = Enums.ObjectAction.Insert
-            mTask.User_ID = workQEnvironment.User_ID
+            mTask.User_ID = {workQEnvironment.User_ID}
             mTask.Save()
             ' The saved id is read back from the first master row. Completion and undo depend on
             ' it.
@@ -652,7 +652,7 @@ Public Class actProcessHumanTask
                 Dim oFilter As New Filter With {.CallerUser_ID = workQEnvironment.User_ID}
                 With oFilter
                     .MasterTableName = oAttachment.Tables.Attachment_Master.TableName
-                    .Params.Add(oAttachment.Tables.Attachment_Master.ATM_IDColumn, Filter.Operators.EqualTo, CStr(ATM_IDToCheck), KeyOpValuePair.AvailableDataTypes.DataTypeNumeric)
+                    .Params.Add(oAttachment.Tables.Attachment_Master.ATM_IDColumn.ColumnName, KeyOpValuePair.Operators.Equals, CStr(ATM_IDToCheck), KeyOpValuePair.AvailableDataTypes.Number)
                 End With
                 oAttachment.GetAttachments(oFilter)
                 oAttachment.Tables.Attachment_Master.Rows(0).Item(oAttachment.Tables.Attachment_Master.TaskMast_IDColumn) = mTask.Tables.Task_Master.Rows(0).Item(mTask.Tables.Task_Master.TaskMast_IDColumn)
@@ -675,7 +675,7 @@ Public Class actProcessHumanTask
     Public Sub ProcessTaskCompletion()
         Dim oIBPM As IBPM = Nothing
         Try
-            oIBPM = ServiceFactory.GetHTTPService(Of IBPM)(workQ.CommonObjects.workQEnvironment.FrameworkURL + CommonObjects.Constants.BPM_SERVICE)
+            oIBPM = ServiceFactory.GetHTTPService(Of IBPM)(workQEnvironment.FrameworkURL + CommonObjects.Constants.BPM_SERVICE)
             Dim oDs As DataSet = oIBPM.GetTaskOutcome(Me.TaskMaster_ID, workQEnvironment)
             If oDs IsNot Nothing AndAlso oDs.Tables.Count > 0 AndAlso oDs.Tables(0).Rows.Count > 0 Then
                 Me.TaskOutcomeID = If(oDs.Tables(0).Rows(0).Item("OM_ID") Is System.DBNull.Value, 0, oDs.Tables(0).Rows(0).Item("OM_ID"))
@@ -711,7 +711,7 @@ Public Class actProcessHumanTask
                     Dim oFilter As New Filter With {.CallerUser_ID = workQEnvironment.User_ID}
                     With oFilter
                         .MasterTableName = oTask.Tables.Task_Master.TableName
-                        .Params.Add(oTask.Tables.Task_Master.TaskMast_IDColumn, Filter.Operators.EqualTo, CStr(TaskMaster_ID), KeyOpValuePair.AvailableDataTypes.DataTypeNumeric)
+                        .Params.Add(oTask.Tables.Task_Master.TaskMast_IDColumn.ColumnName, KeyOpValuePair.Operators.Equals, CStr(TaskMaster_ID), KeyOpValuePair.AvailableDataTypes.Number)
                     End With
                     oTask.GetTasks(oFilter)
                     If oTask.Tables.Task_Master.Rows.Count > 0 Then

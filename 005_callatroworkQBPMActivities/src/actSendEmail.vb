@@ -63,7 +63,7 @@ Imports Mindscape.WpfDiagramming.Foundation
     ''' </summary>
     <Browsable(True), Category("General"), _
      Description("Email Subject"), _
-     workQValidationAttribute(workQValidationAttribute.InvalidValueTypes.EmptyString, "", True, "Email subject not set", "")> _
+     workQValidationAttribute(workQValidationAttribute.InvalidValueTypes.IsEmpty, "", True, "Email subject not set", "")> _
     Public Property EmailSubject() As String
         Get
             Return mstrEmailSubject

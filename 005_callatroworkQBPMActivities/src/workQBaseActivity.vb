@@ -44,7 +44,7 @@ Public MustInherit Class workQBaseActivity
     ''' <summary>
     ''' Auto property that nothing here initialises. It stays Nothing until a caller assigns it.
     ''' </summary>
-    Property ApplicationSettings As Dictionary(Of String, String)
+    Property ApplicationSettings As Dictionary(Of String, String) Implements IWorkflowInfo.ApplicationSettings
 #End Region
 
 #Region "Constructor"
@@ -111,7 +111,7 @@ Public MustInherit Class workQBaseActivity
     End Sub
 #End Region
 #Region "Load Dataset From Activities"
-    Overridable Property TriggerObjectTables As DataSet
+    Overridable Property TriggerObjectTables As DataSet Implements IWorkflowInfo.TriggerObjectTables
         Get
             Return mdsTriggerObjectTables
         End Get
@@ -120,7 +120,7 @@ Public MustInherit Class workQBaseActivity
         End Set
     End Property
 
-    Overridable Property Client_ID As Integer()
+    Overridable Property Client_ID As Integer() Implements IWorkflowInfo.Client_ID
         Get
             Return mintClient_ID
         End Get
@@ -129,7 +129,7 @@ Public MustInherit Class workQBaseActivity
         End Set
 
     End Property
-    Overridable Property Contact_ID As Integer()
+    Overridable Property Contact_ID As Integer() Implements IWorkflowInfo.Contact_ID
         Get
             Return mintContact_ID
         End Get
@@ -138,7 +138,7 @@ Public MustInherit Class workQBaseActivity
         End Set
 
     End Property
-    Overridable Property TriggerObject_ID As Integer
+    Overridable Property TriggerObject_ID As Integer Implements IWorkflowInfo.TriggerObject_ID
         Get
             Return mintTriggerObject_ID
         End Get
@@ -164,7 +164,7 @@ Public MustInherit Class workQBaseActivity
     ''' type. Each one needs such a counterpart, or the lookup returns Nothing and the failure is
     ''' rethrown as a TraceableException.
     ''' </summary>
-    Public Function GetWIO() As IWorkflowInfo
+    Public Function GetWIO() As IWorkflowInfo Implements IWorkflowInfo.GetWIO
         Dim wio As IWorkflowInfo = New WorkflowInfo
         Dim val As Object
         Try
@@ -455,7 +455,7 @@ Public MustInherit Class workQBaseActivity
     Private mboolIsLastExecutedActivity As Boolean
     Private mboolValidationPassed As Boolean
     Private mlstValidationIterations As List(Of Integer)
-    Property Address_ID As Integer()
+    Property Address_ID As Integer() Implements IWorkflowInfo.Address_ID
         Get
             Return mintAddressID
         End Get
@@ -463,7 +463,7 @@ Public MustInherit Class workQBaseActivity
             mintAddressID = value
         End Set
     End Property
-    Property ATM_ID As Integer()
+    Property ATM_ID As Integer() Implements IWorkflowInfo.ATM_ID
         Get
             Return mintATMID
         End Get
@@ -471,7 +471,7 @@ Public MustInherit Class workQBaseActivity
             mintATMID = value
         End Set
     End Property
-    Overridable Property Business_ID As Integer()
+    Overridable Property Business_ID As Integer() Implements IWorkflowInfo.Business_ID
         Get
             Return mintBusinessID
         End Get
@@ -479,7 +479,7 @@ Public MustInherit Class workQBaseActivity
             mintBusinessID = value
         End Set
     End Property
-    Property NM_ID As Integer()
+    Property NM_ID As Integer() Implements IWorkflowInfo.NM_ID
         Get
             Return mintNMID
         End Get
@@ -487,7 +487,7 @@ Public MustInherit Class workQBaseActivity
             mintNMID = value
         End Set
     End Property
-    Property ExternalAppBindingID As Integer
+    Property ExternalAppBindingID As Integer Implements IWorkflowInfo.ExternalAppBindingID
         Get
             Return mintExternalAppBindingID
         End Get
@@ -495,7 +495,7 @@ Public MustInherit Class workQBaseActivity
             mintExternalAppBindingID = value
         End Set
     End Property
-    Property ExternalContactID As String
+    Property ExternalContactID As String Implements IWorkflowInfo.ExternalContactID
         Get
             Return mintExternalContactID
         End Get
@@ -503,7 +503,7 @@ Public MustInherit Class workQBaseActivity
             mintExternalContactID = value
         End Set
     End Property
-    Overridable Property User_ID As Integer()
+    Overridable Property User_ID As Integer() Implements IWorkflowInfo.User_ID
         Get
             Return mintUserID
         End Get

@@ -1,0 +1,61 @@
+Imports callatro.Common.BusinessRulesEditor
+
+''' <summary>A4: code and decision activities compile their rule's VB code and run it against the diagram.</summary>
+Public Class CodeActivityTests
+
+    Private Shared Function NewTitle() As actTitle
+        Return New actTitle("Title", "Title", "1", Nothing)
+    End Function
+
+    <Fact>
+    Public Sub CodeActivityRunsItsRuleAgainstTheOtherActivities()
+        Dim title As actTitle = NewTitle()
+        Dim code As New actCode("Code", "Code", "1", Nothing)
+        code.DecisionRule.Code = "Title1.Title = ""Approved"" & Code1.UniqueName"
+        code.InitDiagSurface(DiagramNode.HolderFor(title, code))
+
+        code.Execute(Nothing)
+
+        Assert.Equal("ApprovedCode1", title.Title)
+        Assert.True(code.HasExecuted)
+    End Sub
+
+    <Fact>
+    Public Sub DecisionRuleChoosesThePath()
+        Dim title As actTitle = NewTitle()
+        title.Title = "Approved"
+        Dim decision As New actDecision("Decision", "Decision", "1", Nothing)
+        decision.DecisionRule.Code = "If Title1.Title = ""Approved"" Then" & vbCrLf & "Decision1.SetOutcomeY()" & vbCrLf & "Else" & vbCrLf & "Decision1.SetOutcomeN()" & vbCrLf & "End If"
+        decision.InitDiagSurface(DiagramNode.HolderFor(decision, title))
+
+        decision.Execute(Nothing)
+
+        Assert.Equal(actDecision.OutputPath.Path2, decision.ComputedOutput)
+    End Sub
+
+    <Fact>
+    Public Sub RuleReadsAndWritesTheNamedRangesOfWordDocuments()
+        Dim title As actTitle = NewTitle()
+        Dim document As New actGenerateDocument("Doc", "Doc", "1", Nothing)
+        document.DocumentOutputType = Enums.DocumentType.Document
+        document.NamedRanges = New List(Of XLNamedRange) From {New XLNamedRange("Total", GetType(String), "12")}
+        Dim code As New actCode("Code", "Code", "1", Nothing)
+        code.DecisionRule.Code = "Title1.Title = Total" & vbCrLf & "Total = ""13"""
+        code.InitDiagSurface(DiagramNode.HolderFor(title, document, code))
+
+        code.Execute(Nothing)
+
+        Assert.Equal("12", title.Title)
+        Assert.Equal("13", document.NamedRanges(0).Value)
+    End Sub
+
+    <Fact>
+    Public Sub ActivityLookupByUnknownNameFails()
+        Dim code As New actCode("Code", "Code", "1", Nothing)
+        code.InitDiagSurface(DiagramNode.HolderFor(code))
+
+        Dim ex As TraceableException = Assert.Throws(Of TraceableException)(Function() code.GetActivityByUniqueName("Missing1"))
+        Assert.IsType(Of ArgumentOutOfRangeException)(ex.InnerException)
+    End Sub
+
+End Class
