@@ -164,7 +164,7 @@ Public Class FileHandling
     ''' </summary>
     Public Sub WriteFile(ByVal buffer As Byte(), ByVal strFile As String, ByVal strDirectory As String, ByVal lngOffset As Long)
 
-        Dim strFileString As String = strDirectory & "\" & strFile
+        Dim strFileString As String = Path.Combine(strDirectory, strFile)
 
         Try
 
@@ -231,14 +231,14 @@ Public Class FileHandling
             End If
         End If
 
-        Dim fleSource As New FileInfo(strSourceDirectory & "\" & strSourceFileName)
+        Dim fleSource As New FileInfo(Path.Combine(strSourceDirectory, strSourceFileName))
 
         If fleSource.Exists Then
             If boolMoveFile Then
-                fleSource.MoveTo(strDestinationDirectory & "\" & strDestFileName)
+                fleSource.MoveTo(Path.Combine(strDestinationDirectory, strDestFileName))
             Else
                 ' False makes CopyTo throw if the destination file already exists.
-                fleSource.CopyTo(strDestinationDirectory & "\" & strDestFileName, False)
+                fleSource.CopyTo(Path.Combine(strDestinationDirectory, strDestFileName), False)
             End If
             dteModified = fleSource.LastWriteTime
         End If
@@ -379,7 +379,7 @@ Public Class FileHandling
 
             ' The trailing separator makes the Replace below strip the prefix together with
             ' its backslash, leaving a relative path.
-            If Not strSourceDirectory.EndsWith("\") Then strSourceDirectory += "\"
+            If Not strSourceDirectory.EndsWith(Path.DirectorySeparatorChar) Then strSourceDirectory += Path.DirectorySeparatorChar
 
             Dim fleInfo As New DirectoryInfo(strSourceDirectory)
             Dim aryFiles() As FileInfo = fleInfo.GetFiles("*", SearchOption.AllDirectories)
@@ -388,20 +388,20 @@ Public Class FileHandling
 
                 strSourceSubDirectory = flle.Directory.FullName
 
-                If Not strSourceSubDirectory.EndsWith("\") Then strSourceSubDirectory += "\"
+                If Not strSourceSubDirectory.EndsWith(Path.DirectorySeparatorChar) Then strSourceSubDirectory += Path.DirectorySeparatorChar
 
                 ' For example, source "C:\a\" and a file in "C:\a\b" give "b\", so the file
                 ' lands under "b\" in the destination. A top-level file gives "" and lands in
                 ' the destination root.
                 strSourceSubDirectory = strSourceSubDirectory.Replace(strSourceDirectory, "")
-                strDestinationSubDirectory = strDestinationDirectory & "\" & strSourceSubDirectory
+                strDestinationSubDirectory = Path.Combine(strDestinationDirectory, strSourceSubDirectory)
 
                 If Not Directory.Exists(strDestinationSubDirectory) Then
                     Directory.CreateDirectory(strDestinationSubDirectory)
                 End If
 
                 strSourceFile = flle.FullName
-                strDestinationFile = strDestinationSubDirectory & flle.Name
+                strDestinationFile = Path.Combine(strDestinationSubDirectory, flle.Name)
                 File.Copy(strSourceFile, strDestinationFile, True)
             Next
 

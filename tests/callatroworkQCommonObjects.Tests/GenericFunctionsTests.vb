@@ -1,0 +1,60 @@
+' C3: encryption, serialisation, compression and text helpers of GenericFunctions.
+Public Class GenericFunctionsTests
+
+    Private Const KEY As String = "a pass phrase"
+    Private Const IV As String = "1234567812345678"
+
+    <Fact>
+    Public Sub TaskLinkParametersSurviveEncryptionAndTheUrl()
+        ' The e-mail task link: encrypted and URL-escaped by the activity, decoded by the portal.
+        Dim strPlain As String = "L.1!T.42!TA.6!TO.3"
+        Dim strLink As String = GenericFunctions.EncryptString(strPlain, KEY, IV, True)
+        Assert.DoesNotContain("+", strLink)
+        Assert.DoesNotContain("/", strLink)
+
+        Dim strFromQuery As String = Uri.UnescapeDataString(strLink)
+        Assert.Equal(strPlain, GenericFunctions.DecryptString(strFromQuery, KEY, IV, True))
+        Assert.Equal(strPlain, GenericFunctions.DecryptString(GenericFunctions.EncryptString(strPlain, KEY, IV), KEY, IV))
+    End Sub
+
+    <Fact>
+    Public Sub WrongKeyOrShortVectorFailsAsTraceableException()
+        Dim strCipher As String = GenericFunctions.EncryptString("secret", KEY, IV)
+        Dim ex = Assert.Throws(Of TraceableException)(Function() GenericFunctions.DecryptString(strCipher, "another phrase", IV))
+        Assert.Equal("DecryptString", ex.MethodName)
+        Assert.Throws(Of TraceableException)(Function() GenericFunctions.EncryptString("secret", KEY, "short"))
+    End Sub
+
+    <Fact>
+    Public Sub ObjectsRoundTripThroughXmlAndBinary()
+        Dim sec As New TaskSecurity With {.ShowAllNotes = True, .HideAttachmentsFromParallelPaths = True}
+        Dim back As TaskSecurity = GenericFunctions.DeSerialiseObjectFromXML(GenericFunctions.SerialiseObjectToXML(sec), GetType(TaskSecurity))
+        Assert.True(back.ShowAllNotes)
+        Assert.True(back.HideAttachmentsFromParallelPaths)
+        Assert.False(back.ShowAllAttachments)
+
+        Dim field As New CustomObjectField With {.Name = "Amount", .NewValue = "12", .NewValidity = True}
+        Dim fieldBack As CustomObjectField = GenericFunctions.DeSerialiseObjectFromBinary(GenericFunctions.SerialiseObjectToBinary(field))
+        Assert.Equal("Amount", fieldBack.Name)
+        Assert.Equal("12", fieldBack.NewValue)
+        Assert.True(fieldBack.NewValidity)
+
+        Assert.Throws(Of TraceableException)(Function() GenericFunctions.DeSerialiseObjectFromBinary(New Byte() {1, 2, 3}))
+    End Sub
+
+    <Fact>
+    Public Sub TextDeflatesAndInflates()
+        Dim strText As String = String.Concat(Enumerable.Repeat("workQ task list ", 50))
+        Dim bytDeflated As Byte() = GenericFunctions.DeflateString(strText)
+        Assert.True(bytDeflated.Length < strText.Length)
+        Assert.Equal(strText, GenericFunctions.InflateString(bytDeflated))
+    End Sub
+
+    <Fact>
+    Public Sub StrippedStringReplacesPunctuationExceptLegalCharacters()
+        Assert.Equal("a_b_c_d", GenericFunctions.StrippedString("a.b,c/d", "_", Nothing))
+        Assert.Equal("a.b_c_d", GenericFunctions.StrippedString("a.b,c/d", "_", "."))
+        Assert.Equal(New Drawing.Size(4, 2), GenericFunctions.GetSizeOfStringInChars("ab" & vbLf & "cde" & vbLf))
+    End Sub
+
+End Class
