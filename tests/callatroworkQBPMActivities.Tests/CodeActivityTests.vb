@@ -58,4 +58,37 @@ Public Class CodeActivityTests
         Assert.IsType(Of ArgumentOutOfRangeException)(ex.InnerException)
     End Sub
 
+    <Fact>
+    Public Sub RuleThatDoesNotCompileIsLoggedAndRuleWithoutCodeIsRefused()
+        Dim title As actTitle = NewTitle()
+        Dim code As New actCode("Code", "Code", "1", Nothing)
+        code.DecisionRule.Code = "Title1.Title = "
+        code.InitDiagSurface(DiagramNode.HolderFor(title, code))
+
+        code.Execute(Nothing)
+
+        Assert.True(code.HasExecuted)
+        Assert.Null(title.Title)
+        Dim empty As New actCode("Code", "Code", "2", Nothing)
+        empty.InitDiagSurface(DiagramNode.HolderFor(empty))
+        Dim ex As TraceableException = Assert.Throws(Of TraceableException)(Sub() empty.Execute(Nothing))
+        Assert.IsType(Of InvalidOperationException)(ex.InnerException)
+        Assert.False(empty.HasExecuted)
+    End Sub
+
+    <Fact>
+    Public Sub FormRuleCompilesToAnAssemblyThatWorksOnTheFields()
+        ' Compiled as actCustomObjectBase does; run as the portal does (from the bytes, with no activity).
+        Dim bytes As Byte() = CType(CodeFragmentCreator.CreateCodeFragment(Of IFormCodeFragment)(New List(Of String) From {"Form1"}, "Form1",
+            "Total.NewValue = CStr(CInt(Amount.NewValue) * 2)" & vbCrLf & "Total.NewValidity = True", New Dictionary(Of String, List(Of String)),
+            New List(Of String) From {"Amount", "Total"}, True), Byte())
+        Dim fragment As Object = Reflection.Assembly.Load(bytes).CreateInstance("wqDynamicCodeFragment")
+        Dim fields As New List(Of CustomObjectField) From {New CustomObjectField With {.Name = "Amount", .NewValue = "21"}, New CustomObjectField With {.Name = "Total"}}
+
+        Dim result As List(Of CustomObjectField) = CType(fragment.GetType.GetMethod("CalculateAndValidate").Invoke(fragment, New Object() {Nothing, fields}), List(Of CustomObjectField))
+
+        Assert.Equal("42", result(1).NewValue)
+        Assert.True(result(1).NewValidity)
+    End Sub
+
 End Class
