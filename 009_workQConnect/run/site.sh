@@ -25,7 +25,7 @@ stop() {
 
 wait_port() {
     i=0
-    until curl -s -o /dev/null "http://127.0.0.1:$PORT/DataService.asmx"; do
+    until curl -sf -o /dev/null "http://127.0.0.1:$PORT/DataService.asmx"; do
         i=$((i + 1))
         if [ $i -gt 120 ]; then echo "site did not come up; see $RUN" >&2; exit 1; fi
         sleep 1

@@ -1,4 +1,4 @@
-<%@ Page Inherits="workQ_Connect.AccountGrid" %>
+<%@ Page AutoEventWireup="false" Inherits="workQ_Connect.AccountGrid" %>
 <!DOCTYPE html>
 <html>
 <head runat="server"><title>workQ Accounts</title><script src="Scripts/grid.js"></script></head>

@@ -1,4 +1,4 @@
-<%@ Page Inherits="workQ_Connect.BusinessGrid" %>
+<%@ Page AutoEventWireup="false" Inherits="workQ_Connect.BusinessGrid" %>
 <!DOCTYPE html>
 <html>
 <head runat="server"><title>workQ Businesses</title><script src="Scripts/grid.js"></script></head>

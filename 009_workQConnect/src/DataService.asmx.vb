@@ -53,7 +53,7 @@ Public Class DataService
         Catch fault As System.ServiceModel.FaultException(Of AuthenticationException)
             Util.LogFile.Debug("Wrong username or password", fault)
             Return AUTH_WRONG_USERNAME_PASSWORD
-        Catch fe As Security.Authentication.AuthenticationException
+        Catch fe As System.Security.Authentication.AuthenticationException
             Util.LogFile.Debug("Wrong username or password", fe)
             Return AUTH_WRONG_USERNAME_PASSWORD
         Catch ex As Exception

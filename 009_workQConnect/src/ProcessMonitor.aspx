@@ -1,4 +1,4 @@
-<%@ Page Inherits="workQ_Connect.ProcessMonitor" %>
+<%@ Page AutoEventWireup="false" Inherits="workQ_Connect.ProcessMonitor" %>
 <!DOCTYPE html>
 <html>
 <head runat="server"><title>workQ process monitor</title><script src="Scripts/grid.js"></script></head>

@@ -1,4 +1,4 @@
-<%@ Page Inherits="workQ_Connect.TaskGrid" %>
+<%@ Page AutoEventWireup="false" Inherits="workQ_Connect.TaskGrid" %>
 <!DOCTYPE html>
 <html>
 <head runat="server"><title>workQ Tasks</title><script src="Scripts/grid.js"></script></head>

@@ -1,4 +1,4 @@
-<%@ Page Inherits="workQ_Connect.TeamGrid" %>
+<%@ Page AutoEventWireup="false" Inherits="workQ_Connect.TeamGrid" %>
 <!DOCTYPE html>
 <html>
 <head runat="server"><title>workQ Team</title><script src="Scripts/grid.js"></script></head>

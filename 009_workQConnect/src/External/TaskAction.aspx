@@ -1,4 +1,4 @@
-<%@ Page Inherits="workQ_Connect.External.TaskAction" %>
+<%@ Page AutoEventWireup="false" Inherits="workQ_Connect.External.TaskAction" %>
 <!DOCTYPE html>
 <html>
 <head runat="server"><title>workQ task action</title></head>
