@@ -8,19 +8,20 @@ Public Class ServiceHelperTests
         tbl.Columns.Add("ID", GetType(Integer))
         tbl.Columns.Add("Name", GetType(String))
         tbl.Columns.Add("Qty", GetType(Integer))
+        tbl.Columns.Add("Note", GetType(String))
         For intRow As Integer = 1 To intRows
-            tbl.Rows.Add(intRow, "n" & intRow, intRow * 10)
+            tbl.Rows.Add(intRow, "n" & intRow, intRow * 10, DBNull.Value)
         Next
         Return tbl
     End Function
 
     <Fact>
-    Public Sub SingleModifiedRowListsOnlyTheColumnsThatChanged()
+    Public Sub SingleModifiedRowListsOnlyTheColumnsThatChangedNullsIncluded()
         Dim ds As New DataSet
         Dim tbl As DataTable = NewTable(ds, "Business_Master", 2)
         ds.AcceptChanges()
         tbl.Rows(1)("Name") = "changed"
-        tbl.Rows(1)("Qty") = 99
+        tbl.Rows(1)("Qty") = DBNull.Value
 
         Dim dic = ServiceHelper.GetChangesPerColumn(ds)
 
@@ -37,7 +38,7 @@ Public Class ServiceHelperTests
         ds.AcceptChanges()
         tblMany.Rows(0)("Name") = "a"
         tblMany.Rows(2)("Name") = "b"
-        tblAdded.Rows.Add(2, "new", 5)
+        tblAdded.Rows.Add(2, "new", 5, DBNull.Value)
 
         Dim dic = ServiceHelper.GetChangesPerColumn(ds)
 

@@ -21,8 +21,9 @@ Public Class ServiceHelper
                     ' list.
                     If tblTable.Rows(0).RowState = DataRowState.Modified Then
 
-                        If Not tblTable.Rows(0)(colColumn, DataRowVersion.Original) = _
-                               tblTable.Rows(0)(colColumn, DataRowVersion.Current) Then
+                        ' Object.Equals also compares DBNull, which the = operator rejects.
+                        If Not Object.Equals(tblTable.Rows(0)(colColumn, DataRowVersion.Original), _
+                               tblTable.Rows(0)(colColumn, DataRowVersion.Current)) Then
 
                             Call ListColmuns.Add(colColumn.ColumnName)
                         End If
