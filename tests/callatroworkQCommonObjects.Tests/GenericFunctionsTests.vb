@@ -14,6 +14,8 @@ Public Class GenericFunctionsTests
 
         Dim strFromQuery As String = Uri.UnescapeDataString(strLink)
         Assert.Equal(strPlain, GenericFunctions.DecryptString(strFromQuery, KEY, IV, True))
+        ' TA.6 is the submit action the task action pages parse back.
+        Assert.Equal(Enums.ObjectAction._incat_TaskSubmit, [Enum].Parse(GetType(Enums.ObjectAction), "6"))
         Assert.Equal(strPlain, GenericFunctions.DecryptString(GenericFunctions.EncryptString(strPlain, KEY, IV), KEY, IV))
     End Sub
 
