@@ -19,6 +19,8 @@ Public Class PgProc
     ''' <summary>Names of the input arguments, as the function declares them.</summary>
     Public InArgs As New List(Of String)
     Public ReturnsVoid As Boolean
+    ''' <summary>The function opens a cursor for a result set whose columns are known only when it runs.</summary>
+    Public ReturnsCursor As Boolean
     ''' <summary>The table or view whose rows the function returns, or 0.</summary>
     Public ResultRelation As UInteger
 End Class
@@ -39,13 +41,13 @@ Public Class PgCatalog
             If mProcs.TryGetValue(name, p) Then Return p
             Using con As New NpgsqlConnection(mConnectionString)
                 con.Open()
-                Using cmd As New NpgsqlCommand("SELECT p.proname, p.proargnames, p.proargmodes::text[], p.prorettype = 'void'::regtype, t.typrelid::bigint " &
+                Using cmd As New NpgsqlCommand("SELECT p.proname, p.proargnames, p.proargmodes::text[], p.prorettype = 'void'::regtype, t.typrelid::bigint, p.prorettype = 'refcursor'::regtype " &
                                                "FROM pg_proc p JOIN pg_namespace n ON n.oid = p.pronamespace JOIN pg_type t ON t.oid = p.prorettype " &
                                                "WHERE n.nspname = 'public' AND lower(p.proname) = lower(@name) ORDER BY p.proname = @name DESC LIMIT 1", con)
                     cmd.Parameters.AddWithValue("name", name)
                     Using r = cmd.ExecuteReader()
                         If Not r.Read() Then Return Nothing
-                        p = New PgProc With {.Name = r.GetString(0), .ReturnsVoid = r.GetBoolean(3), .ResultRelation = CUInt(r.GetInt64(4))}
+                        p = New PgProc With {.Name = r.GetString(0), .ReturnsVoid = r.GetBoolean(3), .ResultRelation = CUInt(r.GetInt64(4)), .ReturnsCursor = r.GetBoolean(5)}
                         Dim names As String() = If(r.IsDBNull(1), New String() {}, CType(r.GetValue(1), String()))
                         Dim modes As String() = If(r.IsDBNull(2), Nothing, CType(r.GetValue(2), String()))
                         For i As Integer = 0 To names.Length - 1

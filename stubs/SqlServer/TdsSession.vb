@@ -518,8 +518,30 @@ Public Class TdsSession
                 End If
             Next
             cmd.CommandText = "SELECT * FROM """ & proc.Name & """(" & String.Join(", ", args) & ")"
-            If proc.ReturnsVoid Then
+            If proc.ReturnsVoid OrElse (proc.ReturnsCursor AndAlso mFmtOnly) Then
                 If Not mFmtOnly Then cmd.ExecuteNonQuery()
+            ElseIf proc.ReturnsCursor Then
+                ' A cursor lives only inside a transaction.
+                Dim localTx As NpgsqlTransaction = If(mTx Is Nothing, mPg.BeginTransaction(), Nothing)
+                Try
+                    Dim cursors As New List(Of String)
+                    Using reader As NpgsqlDataReader = cmd.ExecuteReader()
+                        While reader.Read()
+                            cursors.Add(reader.GetString(0))
+                        End While
+                    End Using
+                    For Each cursor In cursors
+                        Using fetch As New NpgsqlCommand("FETCH ALL FROM """ & cursor.Replace("""", """""") & """", mPg)
+                            Using reader As NpgsqlDataReader = fetch.ExecuteReader()
+                                WriteRowSet(reader, Nothing, w, TOK_DONEINPROC)
+                            End Using
+                        End Using
+                    Next
+                    If localTx IsNot Nothing Then localTx.Commit()
+                Catch When localTx IsNot Nothing
+                    localTx.Rollback()
+                    Throw
+                End Try
             Else
                 Using reader As NpgsqlDataReader = cmd.ExecuteReader(If(mFmtOnly, CommandBehavior.SchemaOnly, CommandBehavior.Default))
                     Dim fieldNames As New List(Of String)

@@ -1,0 +1,198 @@
+-- workQ database: the views that the Select<View>ByID and Select<View>ByIDList procedures read.
+-- Their columns are those of 006's *ViewSTDS tables (process monitor and priority-count views:
+-- what their readers show). The first column of each view is the one the procedures select by.
+
+CREATE VIEW "UserFullName" AS
+    SELECT "User_ID", concat_ws(' ', "FirstName", "LastName") AS "FullName" FROM "User_Master";
+
+CREATE VIEW "GetAddresss_View" AS
+    SELECT a."Address_ID", a."Contact_ID", a."OwnerUser_ID", a."Business_ID", a."AddType_ID", t."AddTypeCode",
+           a."StreetNumber" AS "Number", a."NumberSuffix", a."StreetName", a."StreetType", a."StreetDirection",
+           a."MajorMunicipality" AS "City", a."GoverningDistrict" AS "State", a."PostalArea" AS "PostCode",
+           c."CommonName" AS "Country", a."Phone", a."Mobile", a."Email", a."Fax", a."Skype", a."Facebook",
+           a."IsPrimaryAddress", a."IsPrimaryMobile", a."IsPrimaryEmail", a."IsPrimaryPhone", a."IsPrimaryFax",
+           a."IsPrimarySkype", a."Date_MovedIn"
+    FROM "Address" a
+    LEFT JOIN "Address_Type" t ON t."AddType_ID" = a."AddType_ID"
+    LEFT JOIN "Country" c ON c."Country_ID" = a."Country_ID";
+
+CREATE VIEW "GetAttachments_View" AS
+    SELECT a."ATM_ID", a."Filename", a."Description", a."Extension", a."IsLocked", a."LockDate",
+           lu."FullName" AS "LockUser", ou."FullName" AS "OwnerUser", a."Contact_ID", a."Client_ID", a."Business_ID",
+           a."TaskMast_ID", a."CreateDate", a."GM_ID", g."GroupDesc"
+    FROM "Attachment_Master" a
+    LEFT JOIN "UserFullName" lu ON lu."User_ID" = a."LockUser_ID"
+    LEFT JOIN "UserFullName" ou ON ou."User_ID" = a."OwnerUser_ID"
+    LEFT JOIN "Group_Master" g ON g."GM_ID" = a."GM_ID";
+
+CREATE VIEW "GetBusinesss_View" AS
+    SELECT b."Business_ID", b."CustomFields", b."BusinessCode", b."BusinessName", b."TradingName", b."BusinessNumber",
+           c."CategoryCode", c."CategoryDescription", g."GroupDesc",
+           (SELECT count(*)::integer FROM "Note_Master" n WHERE n."Business_ID" = b."Business_ID") AS "CountNM_ID",
+           (SELECT count(*)::integer FROM "Attachment_Master" m WHERE m."Business_ID" = b."Business_ID") AS "CountATM_ID"
+    FROM "Business_Master" b
+    LEFT JOIN "Business_Category" c ON c."BusinessCat_ID" = b."BusinessCat_ID"
+    LEFT JOIN "Group_Master" g ON g."GM_ID" = b."GM_ID";
+
+CREATE VIEW "GetClients_View" AS
+    SELECT l."Client_ID", l."CustomFields", l."ClientCode", l."ClientDesc", c."CategoryCode", c."CategoryDesc", g."GroupDesc",
+           (SELECT count(*)::integer FROM "Note_Master" n WHERE n."Client_ID" = l."Client_ID") AS "CountNM_ID",
+           (SELECT count(*)::integer FROM "Attachment_Master" m WHERE m."Client_ID" = l."Client_ID") AS "CountATM_ID"
+    FROM "Client_Master" l
+    LEFT JOIN "Client_Category" c ON c."CCat_ID" = l."CCat_ID"
+    LEFT JOIN "Group_Master" g ON g."GM_ID" = l."GM_ID";
+
+CREATE VIEW "GetContacts_View" AS
+    SELECT c."Contact_ID", c."Contact_ID"::text AS "Code", c."Business_ID", c."OwnerUser_ID", c."Client_ID", c."CustomFields",
+           (SELECT count(*)::integer FROM "Note_Master" n WHERE n."Contact_ID" = c."Contact_ID") AS "CountNM_ID",
+           (SELECT count(*)::integer FROM "Attachment_Master" m WHERE m."Contact_ID" = c."Contact_ID") AS "CountATM_ID",
+           r."RoleDesc" AS "Category", ou."FullName" AS "Owner", t."TitleDesc" AS "Title",
+           concat_ws(' ', c."FirstName", c."LastName") AS "Contact Name", mu."FullName" AS "Contact Manager",
+           a."Phone", a."Mobile", a."Email", concat_ws(' ', a."StreetNumber", a."StreetName", a."StreetType") AS "Address Line 1",
+           p."MethodDesc" AS "Preferred Method", c."IsMainContact" AS "Primary", s."SourceDesc" AS "Source", g."GroupDesc",
+           (SELECT tm."TaskSubject" FROM "Task_Master" tm WHERE tm."Contact_ID" = c."Contact_ID" ORDER BY tm."TaskMast_ID" DESC LIMIT 1) AS "LastTaskCategory",
+           NULL::text AS "InvestmentValue"
+    FROM "Contact_Master" c
+    LEFT JOIN "Role_Master" r ON r."Role_ID" = c."Role_ID"
+    LEFT JOIN "UserFullName" ou ON ou."User_ID" = c."OwnerUser_ID"
+    LEFT JOIN "UserFullName" mu ON mu."User_ID" = c."ManagerUser_ID"
+    LEFT JOIN "Title" t ON t."Title_ID" = c."Title_ID"
+    LEFT JOIN "Contact_Methods" p ON p."PrefContact_ID" = c."PrefContact_ID"
+    LEFT JOIN "Source" s ON s."Source_ID" = c."Source_ID"
+    LEFT JOIN "Group_Master" g ON g."GM_ID" = c."GM_ID"
+    LEFT JOIN LATERAL (SELECT * FROM "Address" x WHERE x."Contact_ID" = c."Contact_ID"
+                       ORDER BY x."IsPrimaryAddress" DESC, x."Address_ID" LIMIT 1) a ON true;
+
+CREATE VIEW "GetDocuments_View" AS
+    SELECT d."Document_ID", d."Filename", d."Description", d."GM_ID", d."IsLocked", d."LockDate", lu."FullName" AS "LockUser",
+           ou."FullName" AS "OwnerUser", d."CreateDate", d."DateLastModified", g."GroupDesc"
+    FROM "Document" d
+    LEFT JOIN "UserFullName" lu ON lu."User_ID" = d."LockUser_ID"
+    LEFT JOIN "UserFullName" ou ON ou."User_ID" = d."User_ID"
+    LEFT JOIN "Group_Master" g ON g."GM_ID" = d."GM_ID";
+
+CREATE VIEW "DocumentSearch_View" AS
+    SELECT d."Document_ID", d."Filename" AS "Title", ou."FullName" AS "Author", d."Description" AS "Type", d."URI", d."CreateDate"
+    FROM "Document" d
+    LEFT JOIN "UserFullName" ou ON ou."User_ID" = d."User_ID";
+
+CREATE VIEW "GetGroups_View" AS
+    SELECT "GM_ID", "GroupDesc" FROM "Group_Master";
+
+CREATE VIEW "GetNotes_View" AS
+    SELECT n."NM_ID", n."TaskMast_ID", n."Contact_ID", n."Client_ID", n."OwnerUser_ID", n."Business_ID", n."NoteText" AS "Note",
+           c."CultureName", u."FullName" AS "UserFullName", n."CreateDate", n."Cul_ID", n."User_ID"
+    FROM "Note_Master" n
+    LEFT JOIN "Cultures" c ON c."Cul_ID" = n."Cul_ID"
+    LEFT JOIN "UserFullName" u ON u."User_ID" = n."User_ID";
+
+CREATE VIEW "GetProjects_View" AS
+    SELECT p."PM_ID", p."ProjectName", p."PC_ID", c."CategoryDescription" AS "Category", p."Business_ID", b."BusinessName",
+           p."FixedRate", p."FixedHours", p."CreateDate"
+    FROM "Project_Master" p
+    LEFT JOIN "Project_Category" c ON c."PC_ID" = p."PC_ID"
+    LEFT JOIN "Business_Master" b ON b."Business_ID" = p."Business_ID";
+
+CREATE VIEW "GetRoles_View" AS
+    SELECT "Role_ID", "RoleCode", "RoleDesc", "IsSecurityRole", "DefaultChargeoutRate", "IsActive" FROM "Role_Master";
+
+CREATE VIEW "GetTags_View" AS
+    SELECT "Tag_ID", "TagText" FROM "Tag";
+
+CREATE VIEW "GetTaskTime_View" AS
+    SELECT tm."Business_ID", r."TimeRecordDate", p."ProjectName", tm."TaskMast_ID"::text AS "TaskCode", tm."TaskSubject",
+           u."FullName" AS "UserFullName", um."Cost" AS "HourlyRate", round(r."MinutesOnTask" / 60.0, 2) AS "TotalHours"
+    FROM "TimeSheet_Record" r
+    JOIN "Task_Master" tm ON tm."TaskMast_ID" = r."TaskMast_ID"
+    LEFT JOIN "Project_Master" p ON p."PM_ID" = tm."PM_ID"
+    LEFT JOIN "UserFullName" u ON u."User_ID" = r."User_ID"
+    LEFT JOIN "User_Master" um ON um."User_ID" = r."User_ID";
+
+CREATE VIEW "GetTasks_View" AS
+    SELECT tm."TaskMast_ID", td."TaskDtl_ID", tm."IsPerpetual", pr."PriorityDesc", tm."TaskMast_ID"::text AS "TaskCode",
+           tm."TaskSubject", gb."BindingDescription" AS "BindingName", td."ReviewDate", am."ActivityDescription",
+           ut."FullName" AS "AssignedTo", uf."FullName" AS "AssignedFrom", td."FollowUpAssignee", td."FollowUpAssigner",
+           td."CreateDate", td."User_ID", tm."CompletionDate", tm."Status"::text AS "Status", tm."WI_ID",
+           td."AssignedTo_ID", td."AssignedFrom_ID", tm."AM_ID", td."TaskReason_ID", tm."Contact_ID", tm."Business_ID",
+           tm."Client_ID", tm."Staff_User_ID", om."OutcomeDescription", td."OM_ID", tm."ATM_ID", at."Extension",
+           p."ProjectName",
+           (SELECT count(*)::integer FROM "Note_Master" n WHERE n."TaskMast_ID" = tm."TaskMast_ID") AS "CountNM_ID",
+           (SELECT count(*)::integer FROM "Attachment_Master" m WHERE m."TaskMast_ID" = tm."TaskMast_ID") AS "CountATM_ID",
+           cf."CustomField_ID", cf."IsEditAction", tm."ObjectInstanceIDList", tm."MetaData", tm."AcceptOnDocDownload"
+    FROM "Task_Master" tm
+    LEFT JOIN LATERAL (SELECT * FROM "Task_Detail" x WHERE x."TaskMast_ID" = tm."TaskMast_ID"
+                       ORDER BY x."TaskDtl_ID" DESC LIMIT 1) td ON true
+    LEFT JOIN "Priority" pr ON pr."Priority_ID" = tm."Priority_ID"
+    LEFT JOIN "Global_Bindings" gb ON gb."GBinding_ID" = tm."GBinding_ID"
+    LEFT JOIN "Activity_Master" am ON am."AM_ID" = tm."AM_ID"
+    LEFT JOIN "UserFullName" ut ON ut."User_ID" = td."AssignedTo_ID"
+    LEFT JOIN "UserFullName" uf ON uf."User_ID" = td."AssignedFrom_ID"
+    LEFT JOIN "Outcome_Master" om ON om."OM_ID" = td."OM_ID"
+    LEFT JOIN "Attachment_Master" at ON at."ATM_ID" = tm."ATM_ID"
+    LEFT JOIN "Project_Master" p ON p."PM_ID" = tm."PM_ID"
+    LEFT JOIN LATERAL (SELECT * FROM "Custom_Fields_Activity_Master" x WHERE x."AM_ID" = tm."AM_ID"
+                       ORDER BY x."CFAM_ID" LIMIT 1) cf ON true;
+
+CREATE VIEW "GetUsers_View" AS
+    SELECT u."User_ID", u."UserCode" AS "Code", f."FullName" AS "UserName", u."LoginName", NULL::text AS "Office"
+    FROM "User_Master" u
+    JOIN "UserFullName" f ON f."User_ID" = u."User_ID";
+
+CREATE VIEW "GetWorkflowActivity_View" AS
+    SELECT tm."Business_ID", wm."WorkflowDesc", am."ActivityDescription", pr."PriorityDesc", gb."BindingDescription" AS "BindingName",
+           td."ReviewDate", ut."FullName" AS "AssignedTo", um."Cost" AS "UserCost", uf."FullName" AS "AssignedFrom",
+           td."FollowUpAssignee" AS "AssigneeFollowUpDate", td."FollowUpAssigner" AS "AssignerFollowUpDate", td."CreateDate",
+           tm."CompletionDate", tm."AssignToIDList", tm."AssignToRole", tm."Status"::text AS "Status", om."OutcomeDescription"
+    FROM "Task_Master" tm
+    LEFT JOIN LATERAL (SELECT * FROM "Task_Detail" x WHERE x."TaskMast_ID" = tm."TaskMast_ID"
+                       ORDER BY x."TaskDtl_ID" DESC LIMIT 1) td ON true
+    LEFT JOIN "Workflow_Master" wm ON wm."WM_ID" = tm."WM_ID"
+    LEFT JOIN "Activity_Master" am ON am."AM_ID" = tm."AM_ID"
+    LEFT JOIN "Priority" pr ON pr."Priority_ID" = tm."Priority_ID"
+    LEFT JOIN "Global_Bindings" gb ON gb."GBinding_ID" = tm."GBinding_ID"
+    LEFT JOIN "UserFullName" ut ON ut."User_ID" = td."AssignedTo_ID"
+    LEFT JOIN "User_Master" um ON um."User_ID" = td."AssignedTo_ID"
+    LEFT JOIN "UserFullName" uf ON uf."User_ID" = td."AssignedFrom_ID"
+    LEFT JOIN "Outcome_Master" om ON om."OM_ID" = td."OM_ID";
+
+CREATE VIEW "ProcessMonitorWorkflows" AS
+    SELECT wm."WM_ID", wm."WorkflowName", wm."WorkflowDesc", wm."Status",
+           (SELECT count(*)::integer FROM "Workflow_Instance" wi WHERE wi."WM_ID" = wm."WM_ID"
+                AND NOT wi."IsCancelled" AND coalesce(wi."Status", '') <> 'Completed') AS "ActiveInstances"
+    FROM "Workflow_Master" wm;
+
+CREATE VIEW "ProcessMonitorActivities" AS
+    SELECT am."AM_ID", am."ActivityDescription", am."Status",
+           (SELECT count(*)::integer FROM "Task_Master" tm WHERE tm."AM_ID" = am."AM_ID" AND tm."CompletionDate" IS NULL) AS "OpenTasks"
+    FROM "Activity_Master" am;
+
+CREATE VIEW "ProcessMonitorWorkflowInstances" AS
+    SELECT wi."WM_ID", wi."WI_ID", wi."Status", wi."Create_Date", wi."Date_Last_Modified", wi."IsSuspended", wi."IsCancelled"
+    FROM "Workflow_Instance" wi;
+
+CREATE VIEW "ProcessMonitorActivityInstances" AS
+    SELECT tm."AM_ID", tm."TaskMast_ID", tm."TaskSubject", tm."Status", tm."Staff_User_ID", u."FullName" AS "AssignedTo",
+           tm."CompletionDate"
+    FROM "Task_Master" tm
+    LEFT JOIN "UserFullName" u ON u."User_ID" = tm."Staff_User_ID";
+
+CREATE VIEW "TaskHighPriorityCount_View" AS
+    SELECT u."User_ID", count(tm."TaskMast_ID")::integer AS "TaskCount"
+    FROM "User_Master" u
+    LEFT JOIN "Task_Master" tm ON tm."Staff_User_ID" = u."User_ID" AND tm."CompletionDate" IS NULL
+         AND tm."Priority_ID" IN (SELECT "Priority_ID" FROM "Priority" WHERE "PriorityCode" = 'H')
+    GROUP BY u."User_ID";
+
+CREATE VIEW "TaskMediumPriorityCount_View" AS
+    SELECT u."User_ID", count(tm."TaskMast_ID")::integer AS "TaskCount"
+    FROM "User_Master" u
+    LEFT JOIN "Task_Master" tm ON tm."Staff_User_ID" = u."User_ID" AND tm."CompletionDate" IS NULL
+         AND tm."Priority_ID" IN (SELECT "Priority_ID" FROM "Priority" WHERE "PriorityCode" = 'M')
+    GROUP BY u."User_ID";
+
+CREATE VIEW "TaskLowPriorityCount_View" AS
+    SELECT u."User_ID", count(tm."TaskMast_ID")::integer AS "TaskCount"
+    FROM "User_Master" u
+    LEFT JOIN "Task_Master" tm ON tm."Staff_User_ID" = u."User_ID" AND tm."CompletionDate" IS NULL
+         AND tm."Priority_ID" IN (SELECT "Priority_ID" FROM "Priority" WHERE "PriorityCode" = 'L')
+    GROUP BY u."User_ID";
