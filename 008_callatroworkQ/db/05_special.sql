@@ -61,8 +61,6 @@ CREATE FUNCTION "GetTableDefaults"() RETURNS TABLE("TableName" text, "ColumnName
     SELECT c.table_name::text, c.column_name::text,
            CASE WHEN c.column_default = 'now()' THEN '(getdate())'
                 WHEN c.column_default = 'gen_random_uuid()' THEN '(newid())'
-                WHEN c.column_default = 'false' THEN '((0))'
-                WHEN c.column_default = 'true' THEN '((1))'
                 ELSE '(' || c.column_default || ')' END
     FROM information_schema.columns c
     JOIN information_schema.tables t ON t.table_schema = c.table_schema AND t.table_name = c.table_name AND t.table_type = 'BASE TABLE'
