@@ -176,23 +176,19 @@ CREATE VIEW "ProcessMonitorActivityInstances" AS
     FROM "Task_Master" tm
     LEFT JOIN "UserFullName" u ON u."User_ID" = tm."Staff_User_ID";
 
-CREATE VIEW "TaskHighPriorityCount_View" AS
-    SELECT u."User_ID", count(tm."TaskMast_ID")::integer AS "TaskCount"
+-- Open tasks per user and priority code (H, M, L), the three priority-count views' source.
+CREATE VIEW "TaskPriorityCount" AS
+    SELECT u."User_ID", p."PriorityCode", count(tm."TaskMast_ID")::integer AS "TaskCount"
     FROM "User_Master" u
-    LEFT JOIN "Task_Master" tm ON tm."Staff_User_ID" = u."User_ID" AND tm."CompletionDate" IS NULL
-         AND tm."Priority_ID" IN (SELECT "Priority_ID" FROM "Priority" WHERE "PriorityCode" = 'H')
-    GROUP BY u."User_ID";
+    CROSS JOIN "Priority" p
+    LEFT JOIN "Task_Master" tm ON tm."Staff_User_ID" = u."User_ID" AND tm."Priority_ID" = p."Priority_ID" AND tm."CompletionDate" IS NULL
+    GROUP BY u."User_ID", p."PriorityCode";
+
+CREATE VIEW "TaskHighPriorityCount_View" AS
+    SELECT "User_ID", "TaskCount" FROM "TaskPriorityCount" WHERE "PriorityCode" = 'H';
 
 CREATE VIEW "TaskMediumPriorityCount_View" AS
-    SELECT u."User_ID", count(tm."TaskMast_ID")::integer AS "TaskCount"
-    FROM "User_Master" u
-    LEFT JOIN "Task_Master" tm ON tm."Staff_User_ID" = u."User_ID" AND tm."CompletionDate" IS NULL
-         AND tm."Priority_ID" IN (SELECT "Priority_ID" FROM "Priority" WHERE "PriorityCode" = 'M')
-    GROUP BY u."User_ID";
+    SELECT "User_ID", "TaskCount" FROM "TaskPriorityCount" WHERE "PriorityCode" = 'M';
 
 CREATE VIEW "TaskLowPriorityCount_View" AS
-    SELECT u."User_ID", count(tm."TaskMast_ID")::integer AS "TaskCount"
-    FROM "User_Master" u
-    LEFT JOIN "Task_Master" tm ON tm."Staff_User_ID" = u."User_ID" AND tm."CompletionDate" IS NULL
-         AND tm."Priority_ID" IN (SELECT "Priority_ID" FROM "Priority" WHERE "PriorityCode" = 'L')
-    GROUP BY u."User_ID";
+    SELECT "User_ID", "TaskCount" FROM "TaskPriorityCount" WHERE "PriorityCode" = 'L';

@@ -1,18 +1,14 @@
-Imports System.Runtime.Serialization
 Imports callatro.workQ.CommonObjects
 
 ' The workQ database behind the SQL Server stand-in (stubs/SqlServer/service.sh start), and a
-' signed-in user's environment that points at it; its constructor is private, so tests make one
-' the way the services do, from its data contract.
+' signed-in user's environment (006's tests' TestEnvironment) that points at it.
 Friend Module TestDatabase
     Public ReadOnly ConnectionString As String = If(Environment.GetEnvironmentVariable("WORKQ_DB_CONNECTION"),
         "Data Source=127.0.0.1,14330;Initial Catalog=workQ;User ID=workq;Password=workq")
 
     Function Env() As workQEnvironment
-        Dim e As workQEnvironment = DirectCast(FormatterServices.GetUninitializedObject(GetType(workQEnvironment)), workQEnvironment)
+        Dim e As workQEnvironment = TestEnvironment.Create(Nothing)
         e.DatabaseConnection = ConnectionString
-        e.User_ID = 3
-        e.Licence_ID = 1
         Return e
     End Function
 
