@@ -18,6 +18,7 @@ Public Module Program
         Next
         Dim catalogs As New Dictionary(Of String, PgCatalog)(StringComparer.OrdinalIgnoreCase)
         Dim listener As New TcpListener(IPAddress.Loopback, port)
+        listener.Server.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, True)
         listener.Start()
         Console.WriteLine("SqlServer stand-in listening on 127.0.0.1:" & port)
         Do

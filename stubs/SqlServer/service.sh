@@ -13,6 +13,15 @@ sqlport="${WORKQ_SQL_PORT:-14330}"
 state="${WORKQ_SQL_STATE:-/tmp/workq-sqlserver}"
 pgbin="$(ls -d /usr/lib/postgresql/*/bin | sort -V | tail -1)"
 
+stop_standin() {
+    if [ -f "$state/sqlserver.pid" ]; then
+        pid="$(cat "$state/sqlserver.pid")"
+        kill "$pid" 2>/dev/null || true
+        for _ in $(seq 1 50); do kill -0 "$pid" 2>/dev/null || break; sleep 0.1; done
+        rm -f "$state/sqlserver.pid"
+    fi
+}
+
 case "${1:-}" in
 start)
     mkdir -p "$state"
@@ -21,8 +30,12 @@ start)
         chown postgres "$state/pgdata"
         runuser -u postgres -- "$pgbin/initdb" -D "$state/pgdata" -A trust -U postgres -E UTF8 >/dev/null
     fi
-    runuser -u postgres -- "$pgbin/pg_ctl" -D "$state/pgdata" -l "$state/pgdata/postgres.log" \
-        -o "-p $pgport -h 127.0.0.1 -k /tmp" -w start >/dev/null
+    if ! runuser -u postgres -- "$pgbin/pg_ctl" -D "$state/pgdata" status >/dev/null 2>&1; then
+        runuser -u postgres -- "$pgbin/pg_ctl" -D "$state/pgdata" -l "$state/pgdata/postgres.log" \
+            -o "-p $pgport -h 127.0.0.1 -k /tmp" -w start >/dev/null
+    fi
+    # A stand-in already running keeps what it read of the database it had: start a new one.
+    stop_standin
     bash "$root/008_callatroworkQ/db/load.sh" -h 127.0.0.1 -p "$pgport" -U postgres
     exe="$(ls -t "$here"/bin/*/net48/SqlServer.exe 2>/dev/null | head -1 || true)"
     if [ -z "$exe" ]; then
@@ -39,10 +52,7 @@ start)
     exit 1
     ;;
 stop)
-    if [ -f "$state/sqlserver.pid" ]; then
-        kill "$(cat "$state/sqlserver.pid")" 2>/dev/null || true
-        rm -f "$state/sqlserver.pid"
-    fi
+    stop_standin
     if [ -f "$state/pgdata/PG_VERSION" ]; then
         runuser -u postgres -- "$pgbin/pg_ctl" -D "$state/pgdata" -m fast -w stop >/dev/null 2>&1 || true
     fi
