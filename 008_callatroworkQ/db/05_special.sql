@@ -95,8 +95,8 @@ BEGIN
         cmp := 'v ' || op || ' $2';
     END IF;
     OPEN result FOR EXECUTE format(
-        'SELECT %1$I FROM (SELECT %1$I, (xpath($1, %2$I::xml))[1]::text AS v FROM %3$I WHERE %2$I IS NOT NULL AND %2$I <> '''') x WHERE ' || cmp,
-        keycol, 'CustomFields', "TableName") USING path, "NodeVal";
+        'SELECT %1$I FROM (SELECT %1$I, (xpath($1, %2$I::xml))[1]::text AS v FROM %3$I WHERE %2$I IS NOT NULL AND %2$I <> '''') x WHERE ',
+        keycol, 'CustomFields', "TableName") || cmp USING path, "NodeVal";
     RETURN result;
 END
 $$;

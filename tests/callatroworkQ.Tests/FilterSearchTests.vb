@@ -35,6 +35,19 @@ Public Class FilterSearchTests
     End Sub
 
     <Fact>
+    Public Sub VirtualFieldsAreSearchedInTheObjectsCustomFieldValues()
+        Dim u As String = TestDatabase.Unique("")
+        Dim values As New KeyOpValueList()
+        values.Add("Colour", KeyOpValuePair.Operators.Unset, "Red" & u, KeyOpValuePair.AvailableDataTypes.Text)
+        values(0).ConnectorName = "Paint"
+        Dim intRed As Integer = TestDatabase.Insert("Business_Master", "BusinessName", "Red" & u, "CustomFields", values.ToXmlWithMultipleConnectors())
+        TestDatabase.Insert("Business_Master", "BusinessName", "Plain" & u)
+        Dim param As New KeyOpValuePair("Colour", KeyOpValuePair.Operators.Like, "red" & u, KeyOpValuePair.AvailableDataTypes.Text) With {.ConnectorName = "Paint", .IsVirtualField = True}
+
+        Assert.Equal({intRed}, Search("Business_Master", param))
+    End Sub
+
+    <Fact>
     Public Sub CustomFieldsAreSavedPerBindingAndReadBackAsGroups()
         Dim strOwner As String = CStr(New Random().Next(100000, Integer.MaxValue))
         Dim group As New KeyOpValueList()
