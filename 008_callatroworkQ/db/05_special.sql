@@ -107,7 +107,7 @@ CREATE FUNCTION "GetFilterColumnData"("FilterTableList" text, "IgnoreColumnList"
 RETURNS TABLE("ColName" text, "ColDesc" text, "DisplayMember" text, "IsVirtual" boolean, "ConnectorName" text) LANGUAGE sql STABLE AS $$
     SELECT f."ColName", f."ColDesc", f."DisplayMember", false, NULL::text
     FROM "FilterColumns" f
-    WHERE split_part(f."ColName", '.', 1) = ANY (string_to_array("FilterTableList", ','))
+    WHERE split_part(f."ColName" COLLATE "default", '.', 1) = ANY (string_to_array("FilterTableList", ','))
       AND f."ColName" <> ALL (string_to_array(coalesce("IgnoreColumnList", ''), ','))
     ORDER BY f."FilterColumn_ID"
 $$;

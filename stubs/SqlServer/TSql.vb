@@ -74,7 +74,7 @@ Public Module TSql
         Dim result As String = sb.ToString()
         result = Regex.Replace(result, "(?<![\w""])(""dbo""|dbo)\.", "", RegexOptions.IgnoreCase)
         ' SQL Server compares LIKE case-insensitively and converts numbers to text for it.
-        result = LikeOnColumn.Replace(result, "CAST($1 AS text) $2ILIKE '")
+        result = LikeOnColumn.Replace(result, "CAST($1 AS text) COLLATE ""default"" $2ILIKE '")
         Return result
     End Function
 End Module

@@ -22,9 +22,9 @@ Public Class FilterSearchTests
         Dim intCore As Integer = TestDatabase.Insert("Business_Master", "BusinessName", "Core" & u, "BusinessNumber", "N1" & u, "BusinessCat_ID", intCat)
         Const Text As KeyOpValuePair.AvailableDataTypes = KeyOpValuePair.AvailableDataTypes.Text
 
-        ' (name = Acme OR name = Bolt) AND number LIKE %n1% (case-insensitive, as SQL Server compares)
+        ' (name = acme OR name = Bolt) AND number LIKE %n1%, text compared without regard to case
         Assert.Equal({intAcme}, Search("Business_Master",
-            New KeyOpValuePair("BusinessName", KeyOpValuePair.Operators.Equals, "Acme" & u, Text),
+            New KeyOpValuePair("BusinessName", KeyOpValuePair.Operators.Equals, "acme" & u, Text),
             New KeyOpValuePair("BusinessName", KeyOpValuePair.Operators.Equals, "Bolt" & u, Text),
             New KeyOpValuePair("BusinessNumber", KeyOpValuePair.Operators.Like, "n1" & u, Text)))
         Assert.Equal({intAcme, intBolt, intCore}, Search("Business_Master",
