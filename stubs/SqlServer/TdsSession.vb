@@ -1,7 +1,7 @@
 ' Stands in for SQL Server (part of the TDS stand-in, see Program.vb): one client connection.
 ' It speaks the part of TDS 7.2-7.4 that SqlClient uses (PRELOGIN without encryption, LOGIN7, SQL
-' batches, RPC calls, transaction-manager requests, attention) and runs each request on its own
-' PostgreSQL connection.
+' batches, RPC calls, transaction-manager requests, attention) and runs its requests on a
+' PostgreSQL connection of its own.
 Imports System.Net.Sockets
 
 Public Class TdsSession
@@ -27,7 +27,7 @@ Public Class TdsSession
     Private mFmtOnly As Boolean
     Private mBrowse As Boolean
 
-    ''' <summary>One row set of an answer: its columns, their base relations and its rows.</summary>
+    ''' <summary>A column of a row set: its name and TDS type, and its table column when it has one.</summary>
     Private Class ColumnOut
         Public Name As String
         Public Type As TdsType
@@ -268,6 +268,7 @@ Public Class TdsSession
         If rollback AndAlso mTx IsNot Nothing Then
             Try : mTx.Rollback() : Catch : End Try
             mTx = Nothing
+            mSavepoints.Clear()
         End If
     End Sub
 #End Region
