@@ -108,17 +108,12 @@ CREATE VIEW "GetTaskTime_View" AS
     LEFT JOIN "UserFullName" u ON u."User_ID" = r."User_ID"
     LEFT JOIN "User_Master" um ON um."User_ID" = r."User_ID";
 
-CREATE VIEW "GetTasks_View" AS
-    SELECT tm."TaskMast_ID", td."TaskDtl_ID", tm."IsPerpetual", pr."PriorityDesc", tm."TaskMast_ID"::text AS "TaskCode",
-           tm."TaskSubject", gb."BindingDescription" AS "BindingName", td."ReviewDate", am."ActivityDescription",
-           ut."FullName" AS "AssignedTo", uf."FullName" AS "AssignedFrom", td."FollowUpAssignee", td."FollowUpAssigner",
-           td."CreateDate", td."User_ID", tm."CompletionDate", tm."Status"::text AS "Status", tm."WI_ID",
-           td."AssignedTo_ID", td."AssignedFrom_ID", tm."AM_ID", td."TaskReason_ID", tm."Contact_ID", tm."Business_ID",
-           tm."Client_ID", tm."Staff_User_ID", om."OutcomeDescription", td."OM_ID", tm."ATM_ID", at."Extension",
-           p."ProjectName",
-           (SELECT count(*)::integer FROM "Note_Master" n WHERE n."TaskMast_ID" = tm."TaskMast_ID") AS "CountNM_ID",
-           (SELECT count(*)::integer FROM "Attachment_Master" m WHERE m."TaskMast_ID" = tm."TaskMast_ID") AS "CountATM_ID",
-           cf."CustomField_ID", cf."IsEditAction", tm."ObjectInstanceIDList", tm."MetaData", tm."AcceptOnDocDownload"
+-- Each task with its latest detail row and the names the task views show.
+CREATE VIEW "TaskCurrent" AS
+    SELECT tm.*, td."TaskDtl_ID", td."ReviewDate", td."AssignedTo_ID", td."AssignedFrom_ID", td."FollowUpAssignee",
+           td."FollowUpAssigner", td."TaskReason_ID", td."OM_ID", td."CreateDate", td."User_ID", pr."PriorityDesc",
+           gb."BindingDescription" AS "BindingName", am."ActivityDescription", ut."FullName" AS "AssignedTo",
+           uf."FullName" AS "AssignedFrom", om."OutcomeDescription"
     FROM "Task_Master" tm
     LEFT JOIN LATERAL (SELECT * FROM "Task_Detail" x WHERE x."TaskMast_ID" = tm."TaskMast_ID"
                        ORDER BY x."TaskDtl_ID" DESC LIMIT 1) td ON true
@@ -127,10 +122,22 @@ CREATE VIEW "GetTasks_View" AS
     LEFT JOIN "Activity_Master" am ON am."AM_ID" = tm."AM_ID"
     LEFT JOIN "UserFullName" ut ON ut."User_ID" = td."AssignedTo_ID"
     LEFT JOIN "UserFullName" uf ON uf."User_ID" = td."AssignedFrom_ID"
-    LEFT JOIN "Outcome_Master" om ON om."OM_ID" = td."OM_ID"
-    LEFT JOIN "Attachment_Master" at ON at."ATM_ID" = tm."ATM_ID"
-    LEFT JOIN "Project_Master" p ON p."PM_ID" = tm."PM_ID"
-    LEFT JOIN LATERAL (SELECT * FROM "Custom_Fields_Activity_Master" x WHERE x."AM_ID" = tm."AM_ID"
+    LEFT JOIN "Outcome_Master" om ON om."OM_ID" = td."OM_ID";
+
+CREATE VIEW "GetTasks_View" AS
+    SELECT t."TaskMast_ID", t."TaskDtl_ID", t."IsPerpetual", t."PriorityDesc", t."TaskMast_ID"::text AS "TaskCode",
+           t."TaskSubject", t."BindingName", t."ReviewDate", t."ActivityDescription", t."AssignedTo", t."AssignedFrom",
+           t."FollowUpAssignee", t."FollowUpAssigner", t."CreateDate", t."User_ID", t."CompletionDate",
+           t."Status"::text AS "Status", t."WI_ID", t."AssignedTo_ID", t."AssignedFrom_ID", t."AM_ID", t."TaskReason_ID",
+           t."Contact_ID", t."Business_ID", t."Client_ID", t."Staff_User_ID", t."OutcomeDescription", t."OM_ID", t."ATM_ID",
+           at."Extension", p."ProjectName",
+           (SELECT count(*)::integer FROM "Note_Master" n WHERE n."TaskMast_ID" = t."TaskMast_ID") AS "CountNM_ID",
+           (SELECT count(*)::integer FROM "Attachment_Master" m WHERE m."TaskMast_ID" = t."TaskMast_ID") AS "CountATM_ID",
+           cf."CustomField_ID", cf."IsEditAction", t."ObjectInstanceIDList", t."MetaData", t."AcceptOnDocDownload"
+    FROM "TaskCurrent" t
+    LEFT JOIN "Attachment_Master" at ON at."ATM_ID" = t."ATM_ID"
+    LEFT JOIN "Project_Master" p ON p."PM_ID" = t."PM_ID"
+    LEFT JOIN LATERAL (SELECT * FROM "Custom_Fields_Activity_Master" x WHERE x."AM_ID" = t."AM_ID"
                        ORDER BY x."CFAM_ID" LIMIT 1) cf ON true;
 
 CREATE VIEW "GetUsers_View" AS
@@ -139,21 +146,13 @@ CREATE VIEW "GetUsers_View" AS
     JOIN "UserFullName" f ON f."User_ID" = u."User_ID";
 
 CREATE VIEW "GetWorkflowActivity_View" AS
-    SELECT tm."Business_ID", wm."WorkflowDesc", am."ActivityDescription", pr."PriorityDesc", gb."BindingDescription" AS "BindingName",
-           td."ReviewDate", ut."FullName" AS "AssignedTo", um."Cost" AS "UserCost", uf."FullName" AS "AssignedFrom",
-           td."FollowUpAssignee" AS "AssigneeFollowUpDate", td."FollowUpAssigner" AS "AssignerFollowUpDate", td."CreateDate",
-           tm."CompletionDate", tm."AssignToIDList", tm."AssignToRole", tm."Status"::text AS "Status", om."OutcomeDescription"
-    FROM "Task_Master" tm
-    LEFT JOIN LATERAL (SELECT * FROM "Task_Detail" x WHERE x."TaskMast_ID" = tm."TaskMast_ID"
-                       ORDER BY x."TaskDtl_ID" DESC LIMIT 1) td ON true
-    LEFT JOIN "Workflow_Master" wm ON wm."WM_ID" = tm."WM_ID"
-    LEFT JOIN "Activity_Master" am ON am."AM_ID" = tm."AM_ID"
-    LEFT JOIN "Priority" pr ON pr."Priority_ID" = tm."Priority_ID"
-    LEFT JOIN "Global_Bindings" gb ON gb."GBinding_ID" = tm."GBinding_ID"
-    LEFT JOIN "UserFullName" ut ON ut."User_ID" = td."AssignedTo_ID"
-    LEFT JOIN "User_Master" um ON um."User_ID" = td."AssignedTo_ID"
-    LEFT JOIN "UserFullName" uf ON uf."User_ID" = td."AssignedFrom_ID"
-    LEFT JOIN "Outcome_Master" om ON om."OM_ID" = td."OM_ID";
+    SELECT t."Business_ID", wm."WorkflowDesc", t."ActivityDescription", t."PriorityDesc", t."BindingName", t."ReviewDate",
+           t."AssignedTo", um."Cost" AS "UserCost", t."AssignedFrom", t."FollowUpAssignee" AS "AssigneeFollowUpDate",
+           t."FollowUpAssigner" AS "AssignerFollowUpDate", t."CreateDate", t."CompletionDate", t."AssignToIDList",
+           t."AssignToRole", t."Status"::text AS "Status", t."OutcomeDescription"
+    FROM "TaskCurrent" t
+    LEFT JOIN "Workflow_Master" wm ON wm."WM_ID" = t."WM_ID"
+    LEFT JOIN "User_Master" um ON um."User_ID" = t."AssignedTo_ID";
 
 CREATE VIEW "ProcessMonitorWorkflows" AS
     SELECT wm."WM_ID", wm."WorkflowName", wm."WorkflowDesc", wm."Status",
