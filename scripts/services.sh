@@ -12,11 +12,14 @@ case "${1:-}" in
     echo $! > "$run/azurite.pid"
     moto_server -H 127.0.0.1 -p 5000 > "$run/moto.log" 2>&1 &
     echo $! > "$run/moto.pid"
+    # SQL Server: the TDS stand-in in front of PostgreSQL, loaded with the workQ database
+    bash "$here/stubs/SqlServer/service.sh" start || exit 1
     for port in 10000 10001 5000; do
       for i in $(seq 100); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
     done
     ;;
   stop)
+    bash "$here/stubs/SqlServer/service.sh" stop
     for pidfile in "$run"/*.pid; do
       # azurite stops on SIGINT only
       [ -f "$pidfile" ] && kill -INT "$(cat "$pidfile")" 2>/dev/null && kill "$(cat "$pidfile")" 2>/dev/null; rm -f "$pidfile"
