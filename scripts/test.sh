@@ -3,6 +3,8 @@
 set -uo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
+# Points the licence and semaphore services at localhost, never at the production host (Constants).
+export USERDOMAIN=${USERDOMAIN:-ENGINEROOM}
 dotnet build workQ.sln -nologo -v q || exit 1
 bash scripts/services.sh start || { bash scripts/services.sh stop; exit 1; }
 passed=0; failed=0; status=0
