@@ -32,7 +32,7 @@ Public Class TaskAction
                     With _t
                         Dim _filter As New Filter
                         _filter.MasterTableName = "Task_Master"
-                        _filter.Params.AddRange({New KeyOpValuePair("TaskMast_ID", KeyOpValuePair.Operators.Equals, _ReqParams("T"))})
+                        _filter.Params = New KeyOpValueList({New KeyOpValuePair("TaskMast_ID", KeyOpValuePair.Operators.Equals, _ReqParams("T"))})
 
                         .GetTasks(_filter)
 
