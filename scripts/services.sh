@@ -14,7 +14,10 @@ case "${1:-}" in
     echo $! > "$run/moto.pid"
     # SQL Server: the TDS stand-in in front of PostgreSQL, loaded with the workQ database
     bash "$here/stubs/SqlServer/service.sh" start || exit 1
-    for port in 10000 10001 5000; do
+    # the workQ framework server stand-in (workQBase.svc, Workflow.svc; licence and semaphore on net.tcp 6091)
+    mono "$here"/stubs/FrameworkServer/bin/*/net48/FrameworkServer.exe > "$run/framework.log" 2>&1 &
+    echo $! > "$run/framework.pid"
+    for port in 10000 10001 5000 ${WORKQ_FRAMEWORK_PORT:-8091} 6091; do
       for i in $(seq 100); do (echo > /dev/tcp/127.0.0.1/$port) 2>/dev/null && break; sleep 0.2; done
     done
     ;;

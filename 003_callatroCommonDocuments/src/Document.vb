@@ -27,22 +27,18 @@ Public Class Document
     ''' <summary>
     ''' Reads the keys AttachmentStorageURL, AttachmentStorageAppNameAndVer,
     ''' AttachmentStorageCredentials and AttachmentStorageMethod, and a missing key throws
-    ''' KeyNotFoundException. strDocBinding and strDocCode are not read here.
+    ''' KeyNotFoundException. In Azure, strDocBinding names the container and strDocCode the blob.
     ''' </summary>
     Public Sub Upload(ByVal ApplicationSettings As Dictionary(Of String, String), ByVal bytDoc() As Byte, ByVal strDocBinding As String, ByVal strDocCode As String)
         Try
-            URL = ApplicationSettings("AttachmentStorageURL")
-            AppNameAndVersion = ApplicationSettings("AttachmentStorageAppNameAndVer")
-            Dim UserPass As List(Of String) = Me.lstCredential(ApplicationSettings)
-            UserName = UserPass(0)
-            Password = UserPass(1)
+            ReadSettings(ApplicationSettings)
 
 
             'assign correct document repository type
             Select Case ApplicationSettings("AttachmentStorageMethod")
                 Case "Azure"
                     DocType = DocTypes.Azure
-                    UploadAzureDoc(bytDoc)
+                    UploadAzureDoc(bytDoc, strDocBinding, strDocCode)
                 Case "GoogleDocsDomain"
                     DocType = DocTypes.Google
                     UploadGoogleDoc(bytDoc)
@@ -57,7 +53,15 @@ Public Class Document
         End Try
     End Sub
     Public Sub Delete(ByVal ApplicationSettings As Dictionary(Of String, String), ByVal bytDoc() As Byte, ByVal strDocBinding As String, ByVal strDocCode As String)
-
+        ReadSettings(ApplicationSettings)
+        If ApplicationSettings("AttachmentStorageMethod") = "Azure" Then BlobStorageClient.DeleteBlob(strDocBinding, strDocCode, New Uri(URL), UserName, Password)
+    End Sub
+    Private Sub ReadSettings(ByVal ApplicationSettings As Dictionary(Of String, String))
+        URL = ApplicationSettings("AttachmentStorageURL")
+        AppNameAndVersion = ApplicationSettings("AttachmentStorageAppNameAndVer")
+        Dim UserPass As List(Of String) = Me.lstCredential(ApplicationSettings)
+        UserName = UserPass(0)
+        Password = UserPass(1)
     End Sub
     ''' <summary>
     ''' Splits on '/' and keeps the first two parts, so "user/pass/x" gives "user" and "pass". A
@@ -77,11 +81,12 @@ Public Class Document
             Throw ex
         End Try
     End Function
-    Private Sub UploadAzureDoc(ByVal bytDoc() As Byte)
+    Private Sub UploadAzureDoc(ByVal bytDoc() As Byte, ByVal strContainer As String, ByVal strBlob As String)
         Try
-
+            BlobStorageClient.CreateBlob(strContainer, strBlob, bytDoc, New Uri(URL), UserName, Password)
+            Status = DocStatus.Uploaded
         Catch ex As Exception
-            Throw ex
+            Status = DocStatus.Failed
         End Try
     End Sub
     Private Sub UploadGoogleDoc(ByVal bytDoc() As Byte)

@@ -282,6 +282,7 @@ Public Module Extensions
             If fltCreateMessage.HasDetail Then
 
                 Dim reader As XmlReader = fltCreateMessage.GetReaderAtDetailContents()
+                reader.MoveToContent()
                 ' The name of the first detail element picks the typed fault to rethrow. A
                 ' fault with no detail, or with another element name, ends here without a
                 ' throw, and wQEnvironment keeps its value.

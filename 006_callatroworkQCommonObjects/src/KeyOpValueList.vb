@@ -607,6 +607,7 @@ Public Class KeyOpValueList
             dtData.Columns(dtData.Columns.Count - 1).ExtendedProperties.Add("MetaDataInstance", KeyOpValuePair.MetaDataInstance)
             lstCustomFieldValues.Add(KeyOpValuePair.ParamValue)
         Next
+        dtData.Rows.Add(lstCustomFieldValues.ToArray)
         Return dsData
     End Function
 

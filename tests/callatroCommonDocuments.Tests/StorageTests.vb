@@ -134,11 +134,12 @@ Public Class FileSystemTests
     End Sub
 End Class
 
-' D5: Document.Upload reads its settings and routes by storage method.
+' D5: Document.Upload reads its settings and routes by storage method; in Azure it stores in blob storage
+' (credentials "/" give an empty account and key: the local development store, azurite).
 Public Class DocumentTests
     Private Shared Function Settings(ByVal credentials As String) As Dictionary(Of String, String)
         Return New Dictionary(Of String, String) From {
-            {"AttachmentStorageURL", "http://127.0.0.1/docs"},
+            {"AttachmentStorageURL", "http://127.0.0.1:10000/devstoreaccount1"},
             {"AttachmentStorageAppNameAndVer", "workQ-1.0"},
             {"AttachmentStorageCredentials", credentials},
             {"AttachmentStorageMethod", "Azure"}}
@@ -153,6 +154,24 @@ Public Class DocumentTests
         Assert.Equal("ann", doc.UserName)
         Assert.Equal("secret", doc.Password)
         Assert.Equal("workQ-1.0", doc.AppNameAndVersion)
+    End Sub
+
+    <Fact>
+    Public Sub UploadStoresTheBytesDeleteRemovesThemARefusedStoreFails()
+        Dim container As String = "d5-" & Guid.NewGuid().ToString("N")
+        Dim doc As New Document()
+        BlobStorageClient.CreateContainer(container, False, Nothing, "", "")
+
+        doc.Upload(Settings("/"), {4, 5, 6}, container, "contract.pdf")
+        Assert.Equal(Document.DocStatus.Uploaded, doc.Status)
+        Assert.Equal(New Byte() {4, 5, 6}, BlobStorageClient.GetBlob(container, "contract.pdf", Nothing, "", ""))
+        doc.Delete(Settings("/"), Nothing, container, "contract.pdf")
+        Assert.Empty(BlobStorageClient.ListBlobs(container, Nothing, "", ""))
+        BlobStorageClient.DeleteContainer(container, Nothing, "", "")
+
+        ' The store refuses a blob in a container it does not have.
+        doc.Upload(Settings("/"), {4}, container & "x", "contract.pdf")
+        Assert.Equal(Document.DocStatus.Failed, doc.Status)
     End Sub
 
     <Fact>

@@ -52,8 +52,12 @@ Public Class FilterAndKeyOpValueListTests
         Assert.True(finance.GetParamByName("Owner").IsRequired)
         Assert.Equal("North", groups(1).GetParamByName("Region").ParamValue)
 
+        Dim ds As DataSet = lst.SaveToDataSet()
+        ' Each connector's table carries one row of its values, the last connector's too.
+        Assert.Equal("Ann", ds.Tables("Finance").Rows.Cast(Of DataRow).Single()("Owner"))
+        Assert.Equal("North", ds.Tables("Sales").Rows.Cast(Of DataRow).Single()("Region"))
         Dim fromDataSet As New KeyOpValueList
-        fromDataSet.LoadFromDataSet(lst.SaveToDataSet())
+        fromDataSet.LoadFromDataSet(ds)
         Assert.Equal(3, fromDataSet.Count)
         Assert.Equal("Sales", fromDataSet.GetParamByName("Region").ConnectorName)
         Assert.True(fromDataSet.GetParamByName("Owner").IsRequired)

@@ -10,4 +10,12 @@ Friend Module TestEnvironment
         env.Licence_ID = 1
         Return env
     End Function
+
+    ''' <summary>A signed-in user's environment pointing at the framework and SQL Server stand-ins.</summary>
+    Function SignedIn() As workQEnvironment
+        Dim env As workQEnvironment = Create("http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("WORKQ_FRAMEWORK_PORT"), "8091"))
+        env.DatabaseConnection = If(Environment.GetEnvironmentVariable("WORKQ_DB_CONNECTION"),
+            "Data Source=127.0.0.1,14330;Initial Catalog=workQ;User ID=workq;Password=workq")
+        Return env
+    End Function
 End Module

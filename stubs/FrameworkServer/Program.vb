@@ -1,0 +1,62 @@
+' Stands in for the workQ framework server, which is not part of this project: one WCF ServiceHost per
+' path on http://127.0.0.1:<port>/ (WORKQ_FRAMEWORK_PORT, default 8091) for workQBase.svc/<Entity> and
+' Workflow.svc/Default, and the licence and semaphore services on net.tcp://localhost:6091, where
+' Constants points its callers outside production. The work is handed on to parts 008 and 007; the
+' licence service refuses every call.
+'   mono FrameworkServer.exe        (stop it with a signal)
+Imports System.ServiceModel.Description
+Imports callatro.Common
+Imports Constants = callatro.workQ.CommonObjects.Constants
+Imports callatro.workQ.CustomObjectsService
+
+Module Program
+
+    Sub Main()
+        Dim strPort As String = If(Environment.GetEnvironmentVariable("WORKQ_FRAMEWORK_PORT"), "8091")
+        Dim strBase As String = "http://127.0.0.1:" & strPort
+        Dim services As New List(Of Tuple(Of String, Type, Type)) From {
+            Tuple.Create(Constants.ADDRESSS_SERVICE, GetType(AddressService), GetType(IAddresss)),
+            Tuple.Create(Constants.ATTACHMENTS_SERVICE, GetType(AttachmentService), GetType(IAttachments)),
+            Tuple.Create(Constants.BPM_SERVICE, GetType(MiscService), GetType(IBPM)),
+            Tuple.Create(Constants.BUSINESSS_SERVICE, GetType(BusinessService), GetType(IBusinesss)),
+            Tuple.Create(Constants.CLIENTS_SERVICE, GetType(ClientService), GetType(IClients)),
+            Tuple.Create(Constants.CONTACTS_SERVICE, GetType(ContactService), GetType(IContacts)),
+            Tuple.Create(Constants.GROUPS_SERVICE, GetType(GroupService), GetType(IGroups)),
+            Tuple.Create(Constants.LOGGER_SERVICE, GetType(LoggerService), GetType(ILogger)),
+            Tuple.Create(Constants.NOTES_SERVICE, GetType(NoteService), GetType(INotes)),
+            Tuple.Create(Constants.PROJECTS_SERVICE, GetType(ProjectService), GetType(IProjects)),
+            Tuple.Create(Constants.ROLES_SERVICE, GetType(RoleService), GetType(IRoles)),
+            Tuple.Create(Constants.SENDEMAIL_SERVICE, GetType(SendEmailService), GetType(ISendEmail)),
+            Tuple.Create(Constants.STUDIO_SERVICE, GetType(StudioService), GetType(IStudio)),
+            Tuple.Create(Constants.TAGS_SERVICE, GetType(TagService), GetType(ITags)),
+            Tuple.Create(Constants.TASKS_SERVICE, GetType(TaskService), GetType(ITasks)),
+            Tuple.Create(Constants.USERS_SERVICE, GetType(UserService), GetType(IUsers)),
+            Tuple.Create(Constants.CUSTOM_OBJECTS_SERVICE, GetType(CustomObjectsDBProviders), GetType(ICustomObjects)),
+            Tuple.Create(Constants.DOCUMENTS_SERVICE, GetType(DocumentService), GetType(IDocuments)),
+            Tuple.Create(Constants.WORKFLOW_SERVICE, GetType(WorkflowService), GetType(IWorkflowService))}
+        Dim hosts As New List(Of ServiceHost)
+        For Each service In services
+            Dim host As New ServiceHost(service.Item2, New Uri(strBase & service.Item1))
+            host.AddServiceEndpoint(service.Item3, New workQHTTPBinding(30), "")
+            hosts.Add(host)
+        Next
+
+        ' Mono listens on one net.tcp port for one service only: one class serves both contracts, and
+        ' both endpoints listen on the port's root with the same binding instance.
+        Dim tcpHost As New ServiceHost(GetType(LicenceSemaphoreService))
+        Dim tcpBinding As New workQTCPBinding(30)
+        For Each strUrl As String In {Constants.LICENCE_SERVICE_URL, Constants.SEMAPHORE_SERVICE}
+            Dim endpoint As ServiceEndpoint = tcpHost.AddServiceEndpoint(If(strUrl.Contains("/Licence.svc"), GetType(ILicence), GetType(ISemaphore)), tcpBinding, strUrl)
+            endpoint.ListenUri = New Uri(strUrl.Substring(0, strUrl.IndexOf("/", "net.tcp://".Length) + 1))
+        Next
+        hosts.Add(tcpHost)
+
+        For Each host As ServiceHost In hosts
+            host.Description.Behaviors.Find(Of ServiceDebugBehavior)().IncludeExceptionDetailInFaults = True
+            host.Open()
+        Next
+        Console.WriteLine("workQ framework stand-in listening on " & strBase & " and " & Constants.LICENCE_SERVICE_URL)
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
+    End Sub
+
+End Module

@@ -1,0 +1,124 @@
+Imports System.Data.SqlClient
+Imports System.ServiceModel
+
+' C1, C5 and C6 through the framework server stand-in (stubs/FrameworkServer, started by scripts/services.sh)
+' and the workQ database behind the SQL Server stand-in, as a signed-in user.
+Public Class FrameworkTests
+
+    Private Shared Function Unique(strPrefix As String) As String
+        Return strPrefix & Guid.NewGuid().ToString("N").Substring(0, 10)
+    End Function
+
+    ''' <summary>Test data: a business category, written with its insert procedure.</summary>
+    Private Shared Function NewBusinessCategory(strCode As String) As Integer
+        Using con As New SqlConnection(TestEnvironment.SignedIn().DatabaseConnection)
+            Dim cmd As New SqlCommand("InsertBusiness_CategoryByID", con) With {.CommandType = CommandType.StoredProcedure}
+            cmd.Parameters.AddWithValue("@KeyVal", 0)
+            cmd.Parameters.AddWithValue("@CategoryCode", strCode)
+            cmd.Parameters.AddWithValue("@CategoryDescription", strCode)
+            Dim prmKey As SqlParameter = cmd.Parameters.Add("@BusinessCat_ID", SqlDbType.Int)
+            prmKey.Direction = ParameterDirection.Output
+            con.Open()
+            cmd.ExecuteNonQuery()
+            Return CInt(prmKey.Value)
+        End Using
+    End Function
+
+    ''' <summary>Gives each column that takes no null and has no value yet a zero, False or now.</summary>
+    Private Shared Sub FillRequired(row As DataRow)
+        For Each col As DataColumn In row.Table.Columns
+            If Not col.AllowDBNull AndAlso row.IsNull(col) Then row(col) = If(col.DataType Is GetType(Boolean), CObj(False), If(col.DataType Is GetType(Date), CObj(Now), CObj(0)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub BusinessIsSavedThenLoadedSearchedAndViewed()
+        Dim env As workQEnvironment = TestEnvironment.SignedIn()
+        Dim strName As String = Unique("Business")
+        Dim intCat As Integer = NewBusinessCategory(strName)
+        Dim biz As New Business(env)
+        Dim row As BusinessSTDS.Business_MasterRow = biz.Tables.Business_Master.NewBusiness_MasterRow()
+        row.BusinessName = strName
+        row.BusinessCode = strName
+        row.BusinessCat_ID = intCat
+        FillRequired(row)
+        biz.Tables.Business_Master.AddBusiness_MasterRow(row)
+        biz.Save()
+        Dim intID As Integer = biz.Tables.Business_Master(0).Business_ID
+        Assert.True(intID > 0)
+        Assert.Equal(DataRowState.Unchanged, biz.Tables.Business_Master(0).RowState)
+
+        Dim filter As New Filter With {.MasterTableName = "Business_Master"}
+        filter.Params.Add("Business_Master.BusinessName", KeyOpValuePair.Operators.Equals, strName, KeyOpValuePair.AvailableDataTypes.Text)
+        Dim loaded As New Business(env)
+        loaded.GetBusinesss(filter)
+        Assert.Equal(intID, loaded.Tables.Business_Master.Single().Business_ID)
+        Assert.Equal(strName, loaded.Tables.Business_Category.Single().CategoryCode)
+
+        Dim view As BusinessView = BusinessAG.GetView(filter, env)
+        Assert.Equal(strName, view.DataCache.Tables(0).Rows.Cast(Of DataRow)().Single()("BusinessName"))
+        Assert.Equal(1, view.QtyResultsReturned)
+        Assert.False(view.ResultsOverLimit)
+        view.Search(filter, env)
+        Assert.Equal({intID}, view.IDFilter)
+
+        ' A change goes back as an update of the same row.
+        loaded.Tables.Business_Master(0).TradingName = "Trading " & strName
+        loaded.Save()
+        loaded.GetBusinesss(filter)
+        Assert.Equal("Trading " & strName, loaded.Tables.Business_Master.Single().TradingName)
+    End Sub
+
+    <Fact>
+    Public Sub TaskMasterIsSavedWithItsDetailUnderTheNewKey()
+        Dim env As workQEnvironment = TestEnvironment.SignedIn()
+        Dim strSubject As String = Unique("Task")
+        Dim oTask As New Task(env)
+        Dim master As TaskSTDS.Task_MasterRow = oTask.Tables.Task_Master.NewTask_MasterRow()
+        master.TaskSubject = strSubject
+        FillRequired(master)
+        oTask.Tables.Task_Master.AddTask_MasterRow(master)
+        Dim detail As TaskSTDS.Task_DetailRow = oTask.Tables.Task_Detail.NewTask_DetailRow()
+        detail.TaskMast_ID = master.TaskMast_ID
+        detail.AssignedTo_ID = 3
+        FillRequired(detail)
+        oTask.Tables.Task_Detail.AddTask_DetailRow(detail)
+        oTask.Save()
+        Dim intID As Integer = oTask.Tables.Task_Master(0).TaskMast_ID
+        Assert.True(intID > 0)
+
+        Dim filter As New Filter With {.MasterTableName = "Task_Master"}
+        filter.Params.Add("Task_Master.TaskSubject", KeyOpValuePair.Operators.Equals, strSubject, KeyOpValuePair.AvailableDataTypes.Text)
+        Dim loaded As New Task(env)
+        loaded.GetTasks(filter)
+        Assert.Equal(intID, loaded.Tables.Task_Master.Single().TaskMast_ID)
+        Assert.Equal(3, loaded.Tables.Task_Detail.Single(Function(d) d.TaskMast_ID = intID).AssignedTo_ID)
+        Assert.Equal(strSubject, TaskAG.GetView(filter, env).DataCache.Tables(0).Rows.Cast(Of DataRow)().Single()("TaskSubject"))
+    End Sub
+
+    <Fact>
+    Public Sub LoggerWritesALogRowWithItsMessageAndMethod()
+        Dim env As workQEnvironment = TestEnvironment.SignedIn()
+        Dim strMessage As String = Unique("Logged")
+        Dim intLog_ID As Integer = New Logger(env).LogError(New TraceableException(New InvalidOperationException(strMessage), env, "FrameworkTests", "LoggerWrites"))
+        Assert.True(intLog_ID > 0)
+        Using con As New SqlConnection(env.DatabaseConnection)
+            Dim cmd As New SqlCommand("SelectLogByID", con) With {.CommandType = CommandType.StoredProcedure}
+            cmd.Parameters.AddWithValue("@KeyVal", intLog_ID)
+            Dim tbl As New DataTable
+            Dim adapter As New SqlDataAdapter(cmd)
+            adapter.Fill(tbl)
+            Assert.True(tbl.Rows.Count = 1, "no Log row " & intLog_ID)
+            Assert.Equal(strMessage, tbl.Rows(0)("LogMessage"))
+            Assert.Equal("LoggerWrites", tbl.Rows(0)("MethodName"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValidateIsRefusedByTheLicenceService()
+        Dim env As workQEnvironment = TestEnvironment.SignedIn()
+        Dim ex = Assert.Throws(Of FaultException(Of System.Security.Authentication.AuthenticationException))(Sub() env.Validate())
+        Assert.Equal("User session has expired", ex.Message)
+    End Sub
+
+End Class
