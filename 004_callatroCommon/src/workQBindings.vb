@@ -44,6 +44,16 @@ Public Class workQTCPBinding
         MaxBufferSize = Integer.MaxValue
         Apply(ReaderQuotas)
     End Sub
+
+    ''' <summary>
+    ''' Without transaction flow: Mono's NetTcpBinding always adds it, and its channel factory leaves
+    ''' an ambient transaction on the thread that opens a channel, which later database work there joins.
+    ''' </summary>
+    Public Overrides Function CreateBindingElements() As Channels.BindingElementCollection
+        Dim elements As Channels.BindingElementCollection = MyBase.CreateBindingElements()
+        elements.Remove(elements.Find(Of Channels.TransactionFlowBindingElement)())
+        Return elements
+    End Function
 End Class
 
 ''' <summary>Duplex over http.</summary>

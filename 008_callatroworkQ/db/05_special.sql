@@ -220,3 +220,69 @@ $$;
 CREATE FUNCTION "DeactivateDocumentQueueItem"("DocQueue_ID" integer) RETURNS void LANGUAGE sql AS $$
     UPDATE "Document_Queue" SET "Status" = 'INACTIVE', "DateLastModified" = now() WHERE "DocQueue_ID" = $1
 $$;
+
+-- The framework server's own reads (its IBPM, ISendEmail, IUsers, IProjects and IStudio operations).
+
+-- An activity's default property values: Activity_Master.Properties holds them as XML, one element
+-- per property (<Properties><Subject>Review</Subject></Properties>).
+CREATE FUNCTION "GetActivityDefaults"("AM_ID" integer) RETURNS TABLE("PropertyCode" text, "PropertyValue" text) LANGUAGE sql STABLE AS $$
+    SELECT p.code, p.value FROM "Activity_Master" a,
+        XMLTABLE('/*/*' PASSING CAST(nullif(a."Properties", '') AS xml) COLUMNS code text PATH 'local-name()', value text PATH '.') p
+    WHERE a."AM_ID" = $1
+$$;
+
+-- The custom-field sets (custom objects) an activity works on.
+CREATE FUNCTION "GetCustomFieldsActivityByAM_ID"("AM_ID" integer) RETURNS SETOF "Custom_Fields_Activity_Master" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "Custom_Fields_Activity_Master" WHERE "AM_ID" = $1 ORDER BY "CFAM_ID"
+$$;
+
+-- The e-mail address of a business (IDOwner 0), client (1), contact (2) or user (3): a primary one
+-- first; a client's is one of its contacts', the main contact's first.
+CREATE FUNCTION "GetEmailAddressByIDOwner"("ID" integer, "IDOwner" integer) RETURNS TABLE("Email" varchar) LANGUAGE sql STABLE AS $$
+    SELECT a."Email" FROM "Address" a
+    LEFT JOIN "Contact_Master" c ON c."Contact_ID" = a."Contact_ID"
+    WHERE coalesce(a."Email", '') <> ''
+      AND CASE $2 WHEN 0 THEN a."Business_ID" = $1 WHEN 1 THEN c."Client_ID" = $1 WHEN 2 THEN a."Contact_ID" = $1 WHEN 3 THEN a."OwnerUser_ID" = $1 END
+    ORDER BY c."IsMainContact" IS TRUE DESC, a."IsPrimaryEmail" IS TRUE DESC, a."Address_ID"
+    LIMIT 1
+$$;
+
+-- What one entry of a recipient list stands for: a role ID gives the addresses (;-separated) of the
+-- users in that role who are bound to the binding's owner object (Binding_Group, directly or
+-- through their group); any other entry (an address) comes back as it is.
+CREATE FUNCTION "GetEmailFromBindingAndRole"("GBinding_ID" integer, "Owner_ID" integer, "RoleID" text) RETURNS TABLE("Email" text) LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN trim($3) ~ '^[0-9]+$' THEN coalesce((
+        SELECT string_agg(DISTINCT e."Email", ';') FROM "Binding_Group" b
+        LEFT JOIN "Group_User" g ON g."GM_ID" = b."GM_ID"
+        JOIN "Role_User" r ON r."User_ID" IN (b."Staff_User_ID", g."Staff_User_ID") AND r."Role_ID"::text = trim($3)
+        CROSS JOIN LATERAL "GetEmailAddressByIDOwner"(r."User_ID", 3) e
+        WHERE b."GBinding_ID" = $1 AND b."Owner_ID" = $2), '')
+    ELSE $3 END
+$$;
+
+-- The outcome chosen on a task (its latest detail row).
+CREATE FUNCTION "GetTaskOutcome"("TaskMast_ID" integer) RETURNS TABLE("OM_ID" integer, "OutcomeDescription" varchar, "ObjectInstanceIDList" varchar) LANGUAGE sql STABLE AS $$
+    SELECT "OM_ID", "OutcomeDescription", "ObjectInstanceIDList" FROM "TaskCurrent" WHERE "TaskMast_ID" = $1
+$$;
+
+CREATE FUNCTION "GetDisabledConnectors"() RETURNS TABLE("ConnectorCode" varchar) LANGUAGE sql STABLE AS $$
+    SELECT "ConnectorCode" FROM "Connector_Master" WHERE NOT coalesce("Enabled", false) ORDER BY "ConMast_ID"
+$$;
+
+CREATE FUNCTION "GetSecurityRolesForUser"("User_ID" integer) RETURNS TABLE("Role_ID" integer) LANGUAGE sql STABLE AS $$
+    SELECT r."Role_ID" FROM "Role_User" u JOIN "Role_Master" r ON r."Role_ID" = u."Role_ID"
+    WHERE u."User_ID" = $1 AND r."IsSecurityRole" ORDER BY r."Role_ID"
+$$;
+
+CREATE FUNCTION "GetProjectRoles"("PM_ID" integer)
+RETURNS TABLE("RP_ID" integer, "PM_ID" integer, "Role_ID" integer, "RoleCode" varchar, "RoleDesc" varchar, "ChargeoutRate" numeric) LANGUAGE sql STABLE AS $$
+    SELECT p."RP_ID", p."PM_ID", p."Role_ID", r."RoleCode", r."RoleDesc", p."ChargeoutRate"
+    FROM "Role_Project" p JOIN "Role_Master" r ON r."Role_ID" = p."Role_ID"
+    WHERE p."PM_ID" = $1 ORDER BY p."RP_ID"
+$$;
+
+-- The workflows that can be started on an object of a binding.
+CREATE FUNCTION "GetPossibleTriggersByGlobalBinding"("GBinding_ID" integer)
+RETURNS TABLE("WM_ID" integer, "WorkflowName" varchar, "WorkflowDesc" varchar) LANGUAGE sql STABLE AS $$
+    SELECT "WM_ID", "WorkflowName", "WorkflowDesc" FROM "Workflow_Master" WHERE "GBinding_ID" = $1 ORDER BY "WM_ID"
+$$;

@@ -152,7 +152,21 @@ Public Class ContactService
     End Function
 
     Public Function CreateLoginForContact(ByVal intContact_ID As Integer, ByVal strUserName As String, ByVal strPassword As String, ByVal workQEnvironment As workQEnvironment) As Integer Implements IContacts.CreateLoginForContact
-        Throw New NotSupportedException()
+        Dim filter As New Filter With {.MasterTableName = "User_Master"}
+        filter.Params.Add("UserContact_ID", KeyOpValuePair.Operators.Equals, CStr(intContact_ID), KeyOpValuePair.AvailableDataTypes.Number)
+        Dim users As List(Of Integer) = GenericFilterSearch.ExecuteGenericFilterSearch(filter, workQEnvironment)
+        If users.Count > 0 Then Return UserService.SetLoginName(users(0), strUserName, workQEnvironment)
+        Dim contact As DataTable = TableHandlers.ExecProcSelectContact_MasterByID(intContact_ID, Nothing, Nothing, workQEnvironment).Tables(0)
+        If contact.Rows.Count = 0 Then Return 0
+        ' The contact's user: a new User_Master row carrying the contact's names and the login name.
+        Dim ds As DataSet = TableHandlers.ExecProcSelectUser_MasterByID(0, Nothing, Nothing, workQEnvironment)
+        Dim user As DataRow = ds.Tables(0).NewRow()
+        user("FirstName") = contact.Rows(0)("FirstName")
+        user("LastName") = contact.Rows(0)("LastName")
+        user("LoginName") = strUserName
+        user("UserContact_ID") = intContact_ID
+        ds.Tables(0).Rows.Add(user)
+        Return workQDBProviders.ApplyUser_Master(ds, "", "", workQEnvironment)
     End Function
 
 End Class
@@ -237,7 +251,7 @@ Public Class ProjectService
     End Function
 
     Public Function GetProjectRoles(ByVal intPMID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IProjects.GetProjectRoles
-        Throw New NotSupportedException()
+        Return ExecProc("GetProjectRoles", workQEnvironment, "PM_ID", intPMID)
     End Function
 
 End Class
@@ -330,15 +344,15 @@ Public Class TaskService
     End Function
 
     Public Function RejectTask(ByVal intTaskDtlId As Integer, ByVal intReasonId As Integer, ByVal intUserId As Integer, ByVal workQEnvironment As workQEnvironment) As Boolean Implements ITasks.RejectTask
-        Throw New NotSupportedException()
+        Return ActOnDetail(intTaskDtlId, Enums.ObjectAction._incat_TaskReject, intUserId, "TaskReason_ID", intReasonId, workQEnvironment)
     End Function
 
     Public Function AcceptTask(ByVal intTaskDtlId As Integer, ByVal intUserId As Integer, ByVal workQEnvironment As workQEnvironment) As Boolean Implements ITasks.AcceptTask
-        Throw New NotSupportedException()
+        Return ActOnDetail(intTaskDtlId, Enums.ObjectAction._incat_TaskAccept, intUserId, Nothing, Nothing, workQEnvironment)
     End Function
 
     Public Function CloseTask(ByVal intTaskDtlId As Integer, ByVal intOutcomeId As Integer, ByVal intUserId As Integer, ByVal workQEnvironment As workQEnvironment) As Boolean Implements ITasks.CloseTask
-        Throw New NotSupportedException()
+        Return ActOnDetail(intTaskDtlId, Enums.ObjectAction._incat_TaskSubmit, intUserId, "OM_ID", intOutcomeId, workQEnvironment)
     End Function
 
     Public Function CancelTask(ByVal intTaskDtlId As Integer, ByVal intUserId As Integer, ByVal workQEnvironment As workQEnvironment) As Boolean Implements ITasks.CancelTask
@@ -351,6 +365,21 @@ Public Class TaskService
 
     Public Function RebaseAllEligibleTasks(ByVal workQEnvironment As workQEnvironment) As Integer Implements ITasks.RebaseAllEligibleTasks
         Throw New NotSupportedException()
+    End Function
+
+    ''' <summary>
+    ''' Records an action on a task detail row: its status (the action's ObjectAction value), the user who
+    ''' took it and, where the action has one, its reason or outcome. False when there is no such row.
+    ''' </summary>
+    Private Shared Function ActOnDetail(intTaskDtlId As Integer, action As Enums.ObjectAction, intUserId As Integer, strColumn As String, value As Object, env As workQEnvironment) As Boolean
+        Dim ds As DataSet = TableHandlers.ExecProcSelectTask_DetailByID(intTaskDtlId, Nothing, Nothing, env)
+        If ds.Tables(0).Rows.Count = 0 Then Return False
+        Dim detail As DataRow = ds.Tables(0).Rows(0)
+        detail("Status") = CShort(action)
+        detail("User_ID") = intUserId
+        If strColumn IsNot Nothing Then detail(strColumn) = value
+        workQDBProviders.ApplyTask_Detail(ds, "", "", env)
+        Return True
     End Function
 
 End Class
@@ -381,11 +410,24 @@ Public Class UserService
     End Function
 
     Public Function GetSecurityRolesForUser(ByVal intUserID As Integer, ByVal workQEnvironment As workQEnvironment) As List(Of Enums.UserRoles) Implements IUsers.GetSecurityRolesForUser
-        Throw New NotSupportedException()
+        ' Security roles that 006 names (Enums.UserRoles); others have no value a client could read.
+        Return ExecProcColumn(Of Integer)("GetSecurityRolesForUser", workQEnvironment, "User_ID", intUserID).Where(Function(id) [Enum].IsDefined(GetType(Enums.UserRoles), id)).Cast(Of Enums.UserRoles)().ToList()
     End Function
 
     Public Function CreateLoginForUser(ByVal intUser_ID As Integer, ByVal strUserName As String, ByVal strPassword As String, ByVal workQEnvironment As workQEnvironment) As Integer Implements IUsers.CreateLoginForUser
-        Throw New NotSupportedException()
+        Return SetLoginName(intUser_ID, strUserName, workQEnvironment)
+    End Function
+
+    ''' <summary>
+    ''' The sign-in service is not rebuilt: a login is the login name on the user's row (the password is
+    ''' kept nowhere). The user's ID, or 0 when there is no such user.
+    ''' </summary>
+    Friend Shared Function SetLoginName(intUser_ID As Integer, strUserName As String, env As workQEnvironment) As Integer
+        Dim ds As DataSet = TableHandlers.ExecProcSelectUser_MasterByID(intUser_ID, Nothing, Nothing, env)
+        If ds.Tables(0).Rows.Count = 0 Then Return 0
+        ds.Tables(0).Rows(0)("LoginName") = strUserName
+        workQDBProviders.ApplyUser_Master(ds, "", "", env)
+        Return intUser_ID
     End Function
 
 End Class
@@ -400,6 +442,9 @@ Public Class DocumentService
     End Sub
 
     Public Function UpdateDocument(ByVal Document As Document, ByVal workQEnvironment As workQEnvironment) As Document Implements IDocumentsAG.UpdateDocument
+        ' A new document's file (table DocumentBinaries) is for the document storage, which is not stood
+        ' in for here: the Document rows are saved.
+        If Document.Tables.Tables.Contains(CommonObjects.Constants.workQDocumentsAuxTable) Then Document.Tables.Tables.Remove(CommonObjects.Constants.workQDocumentsAuxTable)
         Return Update(Document, workQEnvironment)
     End Function
 
@@ -416,7 +461,7 @@ Public Class DocumentService
     End Function
 
     Public Function ExecProcSelectTemplate_MasterByID(ByVal intTemplate_ID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IDocuments.ExecProcSelectTemplate_MasterByID
-        Throw New NotSupportedException()
+        Return TableHandlers.ExecProcSelectTemplate_MasterByID(intTemplate_ID, Nothing, Nothing, workQEnvironment)
     End Function
 
     Public Function ExecProcApplyDsToTemplate_Master(ByVal ds As DataSet, ByVal workQEnvironment As workQEnvironment) As Object Implements IDocuments.ExecProcApplyDsToTemplate_Master

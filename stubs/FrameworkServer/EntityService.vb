@@ -27,6 +27,7 @@ Public Class EntityService(Of TEntity As New, TView As {ResultsView, New})
         Dim entity As New TEntity
         Dim ds As DataSet = TablesOf(entity)
         Dim master As DataTable = ds.Tables(mstrMasterTableName)
+        If filter.GetDefaults Then GenericFilterSearch.GetDB_TableDefaults(ds, env)
         For Each intID As Integer In Search(filter, env)
             LoadRow(master, intID, env)
         Next

@@ -128,8 +128,8 @@ Public Class LicenceSemaphoreService
         For Each callback As ISemaphoreCallback In callbacks
             Try
                 callback.CustomObjectPublished(view)
-            Catch ex As CommunicationException
-                ' A subscriber that has gone away misses the news.
+            Catch ex As Exception
+                ' A subscriber that has gone away or is closing misses the news.
             End Try
         Next
     End Sub

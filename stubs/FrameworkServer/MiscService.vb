@@ -25,7 +25,7 @@ Public Class MiscService
     End Function
 
     Public Function GetTaskTimeView(ByVal filter As Filter, ByVal workQEnvironment As workQEnvironment) As TaskTimeView Implements IBPM.GetTaskTimeView
-        Throw New NotSupportedException()
+        Return New TaskTimeService().GetTaskTimeView(filter, workQEnvironment)
     End Function
 
     Public Function GetWorkflowActivityView(ByVal filter As Filter, ByVal workQEnvironment As workQEnvironment) As WorkflowActivityView Implements IBPM.GetWorkflowActivityView
@@ -53,7 +53,7 @@ Public Class MiscService
     End Function
 
     Public Function GetDisabledConnectors(ByVal workQEnvironment As workQEnvironment) As List(Of String) Implements IBPM.GetDisabledConnectors
-        Throw New NotSupportedException()
+        Return ExecProcColumn(Of String)("GetDisabledConnectors", workQEnvironment)
     End Function
 
     Public Function GetAvailableDocumentGroupsByType(ByVal strType As String, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IBPM.GetAvailableDocumentGroupsByType
@@ -77,7 +77,7 @@ Public Class MiscService
     End Function
 
     Public Function GetEmailAddressByIDOwner(ByVal intID As Integer, ByVal IDOwner As Enums.EmailAddressOwner, ByVal workQEnvironment As workQEnvironment) As String Implements IBPM.GetEmailAddressByIDOwner
-        Throw New NotSupportedException()
+        Return ExecProcColumn(Of String)("GetEmailAddressByIDOwner", workQEnvironment, "ID", intID, "IDOwner", CInt(IDOwner)).FirstOrDefault()
     End Function
 
     Public Function ExecProcDeleteWorkflowActivityByName(ByVal strWorkflowName As String, ByVal strActivityName As String, ByVal intAM_ID As Integer, ByVal workQEnvironment As workQEnvironment) As Boolean Implements IBPM.ExecProcDeleteWorkflowActivityByName
@@ -149,11 +149,11 @@ Public Class MiscService
     End Function
 
     Public Function GetTaskOutcome(ByVal intTaskMastID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IBPM.GetTaskOutcome
-        Throw New NotSupportedException()
+        Return ExecProc("GetTaskOutcome", workQEnvironment, "TaskMast_ID", intTaskMastID)
     End Function
 
     Public Function GetActivityOutcomes(ByVal intAM_ID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IBPM.GetActivityOutcomes
-        Throw New NotSupportedException()
+        Return ExecProc("GetActivityOutcomes", workQEnvironment, "AM_ID", intAM_ID)
     End Function
 
     Public Function GetAssigneeList(ByVal intTaskCatID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IBPM.GetAssigneeList
@@ -301,7 +301,7 @@ Public Class MiscService
     End Function
 
     Public Function GetActivityDefaults(ByVal intAM_ID As Integer, ByVal workQEnvironment As workQEnvironment) As Dictionary(Of String, String) Implements IBPM.GetActivityDefaults
-        Throw New NotSupportedException()
+        Return ExecProc("GetActivityDefaults", workQEnvironment, "AM_ID", intAM_ID).Tables(0).Rows.Cast(Of DataRow)().ToDictionary(Function(r) CStr(r("PropertyCode")), Function(r) CStr(r("PropertyValue")))
     End Function
 
     Public Function GetAdditionalTimeSheetTasks(ByVal intUserID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IBPM.GetAdditionalTimeSheetTasks
@@ -337,7 +337,7 @@ Public Class MiscService
     End Function
 
     Public Function GetCustomFieldsSchemaByBinding(ByVal strObjectType As String, ByVal workQEnvironment As workQEnvironment) As KeyOpValueList() Implements IBPM.GetCustomFieldsSchemaByBinding
-        Throw New NotSupportedException()
+        Return GenericFilterSearch.GetCustomFieldsByBinding(strObjectType, workQEnvironment)
     End Function
 
     Public Function GetCustomObjectFields(ByVal intCustomField_ID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IBPM.GetCustomObjectFields
@@ -345,7 +345,22 @@ Public Class MiscService
     End Function
 
     Public Function GetCustomFieldsWithTypesByAM_ID(ByVal intAM_ID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IBPM.GetCustomFieldsWithTypesByAM_ID
-        Throw New NotSupportedException()
+        Dim fields As New DataTable("CustomFields")
+        fields.Columns.Add("Field", GetType(String))
+        fields.Columns.Add("Type", GetType(String))
+        For Each link As DataRow In ExecProc("GetCustomFieldsActivityByAM_ID", workQEnvironment, "AM_ID", intAM_ID).Tables(0).Rows
+            For Each row As DataRow In TableHandlers.ExecProcSelectCustom_FieldsByID(CInt(link("CustomField_ID")), Nothing, Nothing, workQEnvironment).Tables(0).Rows
+                If IsDBNull(row("CustomFields")) OrElse CStr(row("CustomFields")) = "" Then Continue For
+                For Each group As KeyOpValueList In KeyOpValueList.LoadFromXmlForMultipleGroups(CStr(row("CustomFields")))
+                    For Each field As KeyOpValuePair In group
+                        fields.Rows.Add(field.Key, field.Type.ToString())
+                    Next
+                Next
+            Next
+        Next
+        Dim ds As New DataSet("CustomFields")
+        ds.Tables.Add(fields)
+        Return ds
     End Function
 
     Public Function SetCustomFieldsSchemaByBinding(ByVal strOwnerObject As String, ByVal params As KeyOpValueList(), ByVal workQEnvironment As workQEnvironment) As Boolean Implements IBPM.SetCustomFieldsSchemaByBinding
@@ -367,5 +382,18 @@ Public Class MiscService
     Public Function SelectConnector_MasterByID(ByVal intConMast_ID As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IBPM.SelectConnector_MasterByID
         Throw New NotSupportedException()
     End Function
+
+    ''' <summary>The time recorded on the tasks of the businesses the filter finds (GetTaskTime_View is keyed on Business_ID).</summary>
+    Private Class TaskTimeService
+        Inherits EntityService(Of TaskTime, TaskTimeView)
+
+        Public Sub New()
+            MyBase.New("Business_Master", "GetTaskTime_View")
+        End Sub
+
+        Public Function GetTaskTimeView(filter As Filter, env As workQEnvironment) As TaskTimeView
+            Return GetView(filter, env)
+        End Function
+    End Class
 
 End Class

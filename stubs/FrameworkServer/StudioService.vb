@@ -9,7 +9,7 @@ Public Class StudioService
     End Function
 
     Public Function GetPossibleTriggersByGlobalBinding(ByVal GBinding As Integer, ByVal workQEnvironment As workQEnvironment) As DataSet Implements IStudio.GetPossibleTriggersByGlobalBinding
-        Throw New NotSupportedException()
+        Return ExecProc("GetPossibleTriggersByGlobalBinding", workQEnvironment, "GBinding_ID", GBinding)
     End Function
 
 End Class
