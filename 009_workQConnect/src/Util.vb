@@ -82,21 +82,21 @@ Public Module Util
 #Region "Lists"
 
     Public Function GetBusinesses(ByVal wqenv As workQEnvironment) As DataSet
-        Return BusinessAG.GetView(ListFilter("Business_Master"), wqenv).DataCache
+        Return BusinessAG.GetView(ListFilter("Business_Master", "Business_ID"), wqenv).DataCache
     End Function
 
     Public Function GetContacts(ByVal wqenv As workQEnvironment) As DataSet
-        Return ContactAG.GetView(ListFilter("Contact_Master"), wqenv).DataCache
+        Return ContactAG.GetView(ListFilter("Contact_Master", "Contact_ID"), wqenv).DataCache
     End Function
 
     Public Function GetClients(ByVal wqenv As workQEnvironment) As DataSet
-        Return ClientAG.GetView(ListFilter(Constants.OWNER_CLIENT), wqenv).DataCache
+        Return ClientAG.GetView(ListFilter(Constants.OWNER_CLIENT, "Client_ID"), wqenv).DataCache
     End Function
 
     Public Function GetUsers(ByVal wqenv As workQEnvironment) As DataSet
         Dim svc As IUsers = ServiceFactory.GetHTTPService(Of IUsers)(wqenv.FrameworkURL & Constants.USERS_SERVICE)
         Try
-            Return svc.GetUsersView(ListFilter(Constants.OWNER_USER), wqenv).DataCache
+            Return svc.GetUsersView(ListFilter(Constants.OWNER_USER, "User_ID"), wqenv).DataCache
         Finally
             svc.Close()
         End Try
@@ -110,7 +110,7 @@ Public Module Util
     ''' The tasks assigned to the user, with the attachments and notes of each when asked for.
     ''' </summary>
     Public Function GetTasksData(ByVal boolIncludeAttachments As Boolean, ByVal boolIncludeNotes As Boolean, ByVal wqenv As workQEnvironment) As DataSet
-        Dim filter As Filter = ListFilter("Task_Master")
+        Dim filter As Filter = ListFilter("Task_Master", "TaskMast_ID")
         filter.Params.Add("Task_Detail.AssignedTo_ID", KeyOpValuePair.Operators.Equals, CStr(wqenv.User_ID), KeyOpValuePair.AvailableDataTypes.Text)
         Dim dsTasks As DataSet = TaskAG.GetView(filter, wqenv).DataCache
         For Each drTask As DataRow In dsTasks.Tables(0).Select()
@@ -165,14 +165,15 @@ Public Module Util
             drNote = objNote.Tables.Note_Master.Rows(0)
         Else
             drNote = objNote.Tables.Note_Master.NewRow()
+            drNote("Cul_ID") = 0
         End If
-        ' An ID of 0 is "not on that object"; the office is the staff user the note is kept for.
+        ' An ID of 0 is "not on that object" (Note_Master takes no nulls); the office is the staff user the note is kept for.
         drNote("NoteText") = strNote
-        drNote("TaskMast_ID") = IDOrNull(intTaskMast_ID)
-        drNote("Contact_ID") = IDOrNull(intContact_ID)
-        drNote("Client_ID") = IDOrNull(intClient_ID)
-        drNote("Business_ID") = IDOrNull(intBusiness_ID)
-        drNote("User_ID") = IDOrNull(intOffice_ID)
+        drNote("TaskMast_ID") = intTaskMast_ID
+        drNote("Contact_ID") = intContact_ID
+        drNote("Client_ID") = intClient_ID
+        drNote("Business_ID") = intBusiness_ID
+        drNote("User_ID") = intOffice_ID
         drNote("OwnerUser_ID") = intOwnerUser_ID
         drNote("CreateDate") = dteCreateDate
         If intNM_ID <= 0 Then objNote.Tables.Note_Master.Rows.Add(drNote)
@@ -299,13 +300,11 @@ Public Module Util
 
 #Region "Helpers"
 
-    ''' <summary>All rows of a master table (no search limit).</summary>
-    Private Function ListFilter(ByVal strMasterTableName As String) As Filter
-        Return New Filter With {.MasterTableName = strMasterTableName, .ReturnAllResults = True}
-    End Function
-
-    Private Function IDOrNull(ByVal intID As Integer) As Object
-        Return If(intID > 0, CObj(intID), DBNull.Value)
+    ''' <summary>All rows of a master table (no search limit): those with a key above 0, as a search without a condition finds none.</summary>
+    Private Function ListFilter(ByVal strMasterTableName As String, ByVal strKey As String) As Filter
+        Dim filter As New Filter With {.MasterTableName = strMasterTableName, .ReturnAllResults = True}
+        filter.Params.Add(strKey, KeyOpValuePair.Operators.GreaterThan, "0", KeyOpValuePair.AvailableDataTypes.Number)
+        Return filter
     End Function
 
     Private Function IDFilter(ByVal strMasterTableName As String, ByVal strKey As String, ByVal intID As Integer) As Filter

@@ -61,8 +61,6 @@ Public Class EntityService(Of TEntity As New, TView As {ResultsView, New})
         End If
         view.QtyResultsReturned = ids.Count
         Dim cache As DataSet = DirectCast(view.GetType().GetProperty("DataCache").GetValue(view, Nothing), DataSet)
-        ' A view's row may lack what its typed table requires (a task on no contact, a note on no business).
-        cache.EnforceConstraints = False
         If ids.Count > 0 Then
             Dim read As DataSet = DirectCast(GetType(TableHandlers).GetMethod("ExecProcSelect" & mstrViewName & "ByIDList").Invoke(Nothing, {String.Join(",", ids), Nothing, Nothing, env}), DataSet)
             CopyRows(read.Tables(0), If(cache.Tables(read.Tables(0).TableName), cache.Tables(0)))
