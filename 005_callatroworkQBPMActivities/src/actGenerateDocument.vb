@@ -458,7 +458,7 @@ Public Class actGenerateDocument
     Public Sub ProcessDocumentCompletion(ByVal binFile As Byte())
         Try
             Dim wio As WorkflowInfo = GetWIO()
-            Dim strFileExt As String = "." & CType(Me.GetType().GetProperty("DocumentExtension").GetValue(Me, Nothing), String)
+            Dim strFileExt As String = CType(Me.GetType().GetProperty("DocumentExtension").GetValue(Me, Nothing), String)
             Dim strName As String = CType(Me.GetType().GetProperty("Name").GetValue(Me, Nothing), String) & strFileExt
             If Me.DocumentInputType = CommonObjects.Enums.DocumentType.Workbook AndAlso Me.DocumentOutputType = CommonObjects.Enums.DocumentType.Workbook Then
                 ' Re-reads the finished workbook with values. This refreshes NamedRanges,

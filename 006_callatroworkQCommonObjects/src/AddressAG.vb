@@ -100,7 +100,7 @@ Public Class AddressAG
 	Public Shared Function GetNotesObject(intAddress_ID As Integer, env As workQEnvironment) As Note
 		Try
 			Dim filter As New Filter
-			GetNotesObject = New Note
+			GetNotesObject = New Note(env)
 			filter.MasterTableName = "Note_Master"
 			filter.Params.Add("Note_Master.Address_ID", KeyOpValuePair.Operators.Equals, intAddress_ID, KeyOpValuePair.AvailableDataTypes.Text)
 			GetNotesObject.GetNotes(filter)
@@ -123,7 +123,7 @@ Public Class AddressAG
 	Public Shared Function GetAttachmentsObject(intAddress_ID As Integer, env As workQEnvironment) As Attachment
 		Try
 			Dim filter As New Filter
-			GetAttachmentsObject = New Attachment
+			GetAttachmentsObject = New Attachment(env)
 			filter.MasterTableName = "Attachment_Master"
 			filter.Params.Add("Attachment_Master.Address_ID", KeyOpValuePair.Operators.Equals, intAddress_ID, KeyOpValuePair.AvailableDataTypes.Text)
 			GetAttachmentsObject.GetAttachments(filter)

@@ -167,7 +167,7 @@ Imports System.Runtime.Serialization
         Try
 
             Dim fltr As New Filter
-            Dim oReturn As New Address
+            Dim oReturn As New Address(env)
 
             fltr.MasterTableName = "Address"
             fltr.Params.Add("Address.Business_ID", KeyOpValuePair.Operators.Equals, intBusiness_ID, KeyOpValuePair.AvailableDataTypes.Text)
@@ -198,7 +198,7 @@ Imports System.Runtime.Serialization
         Try
 
             Dim fltr As New Filter
-            Dim oReturn As New Note
+            Dim oReturn As New Note(env)
 
             fltr.MasterTableName = "Note_Master"
             fltr.Params.Add("Note_Master.Business_ID", KeyOpValuePair.Operators.Equals, intBusiness_ID, KeyOpValuePair.AvailableDataTypes.Text)
@@ -230,7 +230,7 @@ Imports System.Runtime.Serialization
         Try
 
             Dim fltr As New Filter
-            Dim oReturn As New Attachment
+            Dim oReturn As New Attachment(env)
 
             fltr.MasterTableName = "Attachment_Master"
             fltr.Params.Add("Attachment_Master.Business_ID", KeyOpValuePair.Operators.Equals, intBusiness_ID, KeyOpValuePair.AvailableDataTypes.Text)

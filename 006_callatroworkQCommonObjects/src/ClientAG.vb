@@ -290,7 +290,7 @@ End Class
         Try
 
             Dim fltr As New Filter
-            Dim oReturn As New Address
+            Dim oReturn As New Address(env)
 
             fltr.MasterTableName = "Address"
             fltr.Params.Add("Address.Client_ID", KeyOpValuePair.Operators.Equals, intClient_ID, KeyOpValuePair.AvailableDataTypes.Text)
@@ -321,7 +321,7 @@ End Class
         Try
 
             Dim fltr As New Filter
-            Dim oReturn As New Note
+            Dim oReturn As New Note(env)
 
             fltr.MasterTableName = "Note_Master"
             fltr.Params.Add("Note_Master.Client_ID", KeyOpValuePair.Operators.Equals, intClient_ID, KeyOpValuePair.AvailableDataTypes.Text)
@@ -353,7 +353,7 @@ End Class
         Try
 
             Dim fltr As New Filter
-            Dim oReturn As New Attachment
+            Dim oReturn As New Attachment(env)
 
             fltr.MasterTableName = "Attachment_Master"
             fltr.Params.Add("Attachment_Master.Client_ID", KeyOpValuePair.Operators.Equals, intClient_ID, KeyOpValuePair.AvailableDataTypes.Text)

@@ -165,7 +165,7 @@ Public Class ContactAG : Inherits ObjectBase
             Dim filter As Filter
             Dim objAddresss As Address
             filter = New Filter
-            objAddresss = New Address
+            objAddresss = New Address(env)
             filter.MasterTableName = "Address"
 
             filter.Params.Add("Address.Contact_ID", KeyOpValuePair.Operators.Equals, intContact_ID, KeyOpValuePair.AvailableDataTypes.Text)
@@ -202,7 +202,7 @@ Public Class ContactAG : Inherits ObjectBase
         Try
             'Create a filter for notes related to the current Contact
             Dim filter As Filter = New Filter
-            Dim objNotes As Note = New Note
+            Dim objNotes As Note = New Note(env)
             filter.MasterTableName = "Note_Master"
 
             filter.Params.Add("Note_Master.Contact_ID", KeyOpValuePair.Operators.Equals, intContact_ID, KeyOpValuePair.AvailableDataTypes.Text)
@@ -240,7 +240,7 @@ Public Class ContactAG : Inherits ObjectBase
             'Create a filter for attachments related to the current Contact
             Dim objAttachments As Attachment
             Dim filter As Filter = New Filter
-            objAttachments = New Attachment
+            objAttachments = New Attachment(env)
             filter.MasterTableName = "Attachment_Master"
 
             filter.Params.Add("Attachment_Master.Contact_ID", KeyOpValuePair.Operators.Equals, intContact_ID, KeyOpValuePair.AvailableDataTypes.Text)

@@ -209,7 +209,7 @@ End Class
     Public Shared Function GetAttachmentsObject(ByVal intNM_ID As Integer, ByVal env As workQEnvironment) As Attachment
         Try
             Dim filter As New Filter
-            Dim objAttachment As New Attachment
+            Dim objAttachment As New Attachment(env)
             filter.MasterTableName = "Attachment_Master"
             filter.Params.Add("Attachment_Master.NM_ID", KeyOpValuePair.Operators.Equals, CStr(intNM_ID), KeyOpValuePair.AvailableDataTypes.Text)
 

@@ -208,7 +208,7 @@ End Class
     Public Shared Function GetNotesObject(ByVal intPM_ID As Integer, ByVal env As workQEnvironment) As Note
         Try
             Dim filter As New Filter
-            Dim objNote As New Note
+            Dim objNote As New Note(env)
             filter.MasterTableName = "Note_Master"
             filter.Params.Add("Note_Master.PM_ID", KeyOpValuePair.Operators.Equals, CStr(intPM_ID), KeyOpValuePair.AvailableDataTypes.Text)
 
@@ -234,7 +234,7 @@ End Class
     Public Shared Function GetAttachmentsObject(ByVal intPM_ID As Integer, ByVal env As workQEnvironment) As Attachment
         Try
             Dim filter As New Filter
-            Dim objAttachment As New Attachment
+            Dim objAttachment As New Attachment(env)
             filter.MasterTableName = "Attachment_Master"
             filter.Params.Add("Attachment_Master.PM_ID", KeyOpValuePair.Operators.Equals, CStr(intPM_ID), KeyOpValuePair.AvailableDataTypes.Text)
 

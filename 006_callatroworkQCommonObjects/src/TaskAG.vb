@@ -219,7 +219,7 @@ Public Class TaskAG
     Public Shared Function GetNotesObject(ByVal intTaskMast_ID As Integer, ByVal env As workQEnvironment) As Note
         Try
             Dim MyFilter As New Filter
-            Dim objNote As New Note
+            Dim objNote As New Note(env)
             MyFilter.MasterTableName = "Note_Master"
             MyFilter.Params.Add("Note_Master.TaskMast_ID", KeyOpValuePair.Operators.Equals, intTaskMast_ID, KeyOpValuePair.AvailableDataTypes.Text)
             objNote.GetNotes(MyFilter)
@@ -244,7 +244,7 @@ Public Class TaskAG
     Public Shared Function GetAttachmentsObject(ByVal intTaskMast_ID As Integer, ByVal env As workQEnvironment) As Attachment
         Try
             Dim MyFilter As New Filter
-            Dim objAttachment As New Attachment
+            Dim objAttachment As New Attachment(env)
             MyFilter.MasterTableName = "Attachment_Master"
             MyFilter.Params.Add("Attachment_Master.TaskMast_ID", KeyOpValuePair.Operators.Equals, intTaskMast_ID, KeyOpValuePair.AvailableDataTypes.Text)
             objAttachment.GetAttachments(MyFilter)

@@ -168,7 +168,7 @@ Public Class User
     Public Shared Function GetNotesObject(ByVal intUser_ID As Integer, ByVal env As workQEnvironment) As CommonObjects.Note
         Try
             Dim filter As New Filter
-            Dim ret As New Note
+            Dim ret As New Note(env)
             filter.MasterTableName = "Note_Master"
             filter.Params.Add("Note_Master.OwnerUser_ID", KeyOpValuePair.Operators.Equals, CStr(intUser_ID), KeyOpValuePair.AvailableDataTypes.Text)
             ret.GetNotes(filter)

@@ -147,7 +147,7 @@ Public Class UserAG
     Overridable Function GetAddresssObject(ByVal intUser_ID As Integer, ByVal env As workQEnvironment) As Address
         Try
             Dim objFilter As New Filter
-            Dim objAddresss As New Address
+            Dim objAddresss As New Address(env)
             objFilter.MasterTableName = "Address"
             objFilter.Params.Add("Address.User_ID", KeyOpValuePair.Operators.Equals, CStr(intUser_ID), KeyOpValuePair.AvailableDataTypes.Text)
 
@@ -180,7 +180,7 @@ Public Class UserAG
         Try
 
             Dim objFilter As New Filter
-            Dim objAttachment As New Attachment
+            Dim objAttachment As New Attachment(env)
             objFilter.MasterTableName = "Attachment_Master"
             objFilter.Params.Add("Attachment_Master.User_ID", KeyOpValuePair.Operators.Equals, CStr(intUser_ID), KeyOpValuePair.AvailableDataTypes.Text)
 

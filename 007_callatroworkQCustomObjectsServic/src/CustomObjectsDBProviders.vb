@@ -365,7 +365,7 @@ Public Class CustomObjectsDBProviders
                 Case Else
                     wfoWFInfo.GlobalBinding = WorkflowGlobalBinding.Standalone
             End Select
-            wfoWFInfo.TriggerObject_ID = CInt(CustomObject.Tables.CustomObject.Rows(0).Item(CustomObject.Tables.CustomObject.IDColumn))
+            wfoWFInfo.TriggerObject_ID = If(CustomObject.Tables.CustomObject.Rows.Count = 0, CustomObject.LastDeletedRecord_ID, CInt(CustomObject.Tables.CustomObject.Rows(0).Item(CustomObject.Tables.CustomObject.IDColumn)))
             Dim dstCustomObject As New DataSet
             dstCustomObject.Merge(CustomObject.Tables)
             wfoWFInfo.TriggerObjectTables = dstCustomObject

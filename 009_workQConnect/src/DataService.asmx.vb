@@ -314,8 +314,8 @@ Public Class DataService
     Public Function GetProcessMonitorWorkflows(ByVal strAM_IDList As String) As DataSet
         Dim dsResult As DataSet = Nothing
         Try
-            dsResult = Util.GetProcessMonitorWorkflows("2", GetProcMonitorEnvironments())
-            Dim dtActivities As DataTable = Util.GetProcessMonitorActivities("2", GetProcMonitorEnvironments()).Tables(0)
+            dsResult = Util.GetProcessMonitorWorkflows(strAM_IDList, GetProcMonitorEnvironments())
+            Dim dtActivities As DataTable = Util.GetProcessMonitorActivities(strAM_IDList, GetProcMonitorEnvironments()).Tables(0)
             dtActivities.DataSet.Tables.Remove(dtActivities)
             dsResult.Tables.Add(dtActivities)
         Catch ex As Exception
@@ -339,7 +339,7 @@ Public Class DataService
     Public Function GetProcessMonitorActivities(ByVal strAM_IDList As String) As DataSet
         Dim dsResult As DataSet = Nothing
         Try
-            dsResult = Util.GetProcessMonitorActivities("2", GetProcMonitorEnvironments())
+            dsResult = Util.GetProcessMonitorActivities(strAM_IDList, GetProcMonitorEnvironments())
         Catch ex As Exception
             LogFile.Error("Error getting ProcessMonitorActivities view in DataService.GetProcessMonitorActivities", ex)
         End Try

@@ -114,6 +114,8 @@ Public Module Util
         filter.Params.Add("Task_Detail.AssignedTo_ID", KeyOpValuePair.Operators.Equals, CStr(wqenv.User_ID), KeyOpValuePair.AvailableDataTypes.Text)
         Dim dsTasks As DataSet = TaskAG.GetView(filter, wqenv).DataCache
         For Each drTask As DataRow In dsTasks.Tables(0).Select()
+            ' The filter matches any of the task's details; the list holds tasks whose current one is the user's.
+            If CInt(drTask("AssignedTo_ID")) <> wqenv.User_ID Then dsTasks.Tables(0).Rows.Remove(drTask) : Continue For
             If boolIncludeAttachments Then dsTasks.Merge(GetAllAttachmentsForWorkflowOrTask(CInt(drTask("TaskMast_ID")), wqenv))
             If boolIncludeNotes Then dsTasks.Merge(GetAllNotesForWorkflowOrTask(CInt(drTask("TaskMast_ID")), wqenv))
         Next

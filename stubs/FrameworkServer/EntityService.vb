@@ -119,9 +119,10 @@ Public Class EntityService(Of TEntity As New, TView As {ResultsView, New})
         CopyRows(DirectCast(miSelect.Invoke(Nothing, {intID, Nothing, Nothing, env}), DataSet).Tables(0), target)
     End Sub
 
+    ''' <summary>A master's child rows, newest (highest key) first: a task's current detail is Task_Detail(0).</summary>
     Private Shared Function ChildKeys(rel As DataRelation, parentKey As Object, env As workQEnvironment) As List(Of Integer)
         If rel.ChildTable.PrimaryKey.Length <> 1 OrElse GetType(TableHandlers).GetMethod("ExecProcSelect" & rel.ChildTable.TableName & "ByID") Is Nothing Then Return New List(Of Integer)
-        Dim cmd As New SqlCommand("SELECT [" & rel.ChildTable.PrimaryKey(0).ColumnName & "] FROM [" & rel.ChildTable.TableName & "] WHERE [" & rel.ChildColumns(0).ColumnName & "] = @Parent")
+        Dim cmd As New SqlCommand("SELECT [" & rel.ChildTable.PrimaryKey(0).ColumnName & "] FROM [" & rel.ChildTable.TableName & "] WHERE [" & rel.ChildColumns(0).ColumnName & "] = @Parent ORDER BY [" & rel.ChildTable.PrimaryKey(0).ColumnName & "] DESC")
         cmd.Parameters.AddWithValue("@Parent", parentKey)
         Return ReadKeys(cmd, env)
     End Function

@@ -1,9 +1,10 @@
 ' Part of the stand-in for the workQ framework server (see Program.vb): the /workQBase.svc/SendEmail endpoint.
 ' Operations that no code of the project calls throw NotSupportedException.
 ' Mail goes out with System.Net.Mail to the SMTP server at WORKQ_SMTP_HOST:WORKQ_SMTP_PORT (default
-' 127.0.0.1:2525). Documents are Attachment_Master rows: a body document's text is the body, and each
-' attached document goes as a file. In a body, *|KEY|* is a key of params, and the section named
-' strSectionCode is the text between *|<code>|* and *|END:<code>|*.
+' 127.0.0.1:2525). Documents are Attachment_Master rows: a body document's text is the body (a Word
+' document's HTML, made with Aspose.Words as 005's actSendEmail makes it), and each attached document
+' goes as a file. In a body, *|KEY|* is a key of params, and the section named strSectionCode is the
+' text between *|<code>|* and *|END:<code>|*.
 Imports System.IO
 Imports System.Net.Mail
 Imports MailAttachment = System.Net.Mail.Attachment
@@ -59,10 +60,16 @@ Public Class SendEmailService
         Next
     End Sub
 
-    ''' <summary>The text of the document (Attachment_Master row) with that ID; "" when there is none.</summary>
+    ''' <summary>The text of the document (Attachment_Master row) with that ID, a .docx as HTML; "" when there is none.</summary>
     Private Shared Function DocumentText(intATM_ID As Integer, env As workQEnvironment) As String
         Dim documents As DataTable = TableHandlers.ExecProcSelectAttachment_MasterByID(intATM_ID, Nothing, Nothing, env).Tables(0)
-        Return If(documents.Rows.Count = 0, "", Text.Encoding.UTF8.GetString(DirectCast(documents.Rows(0)("Attachment"), Byte())))
+        If documents.Rows.Count = 0 Then Return ""
+        Dim binDocument As Byte() = DirectCast(documents.Rows(0)("Attachment"), Byte())
+        If Not String.Equals(Path.GetExtension(documents.Rows(0)("Filename").ToString()), ".docx", StringComparison.OrdinalIgnoreCase) Then Return Text.Encoding.UTF8.GetString(binDocument)
+        Using html As New MemoryStream()
+            Call New Aspose.Words.Document(New MemoryStream(binDocument)).Save(html, Aspose.Words.SaveFormat.Html)
+            Return Text.Encoding.UTF8.GetString(html.ToArray())
+        End Using
     End Function
 
     Private Shared Function Merge(strText As String, values As Dictionary(Of String, String)) As String

@@ -42,6 +42,21 @@ Public Class GenerateDocumentTests
         Assert.StartsWith("Report ", row.Filename)
         Assert.EndsWith(".xlsx", row.Filename)
         Assert.Equal(5, row.GM_ID)
+
+        ' Bound to a contact, the workbook is kept as the contact's attachment, named after the activity.
+        Dim invoice As New actGenerateDocument("Invoice", "Document", "1", env) With {.AM_ID = Workflow.NewActivity(""), .Template_ID = intTemplate_ID, .DocumentOutputType = Enums.DocumentType.Workbook,
+                                                                                     .GlobalBinding = Enums.GlobalBinding.Contact, .Contact_ID = {Workflow.NewContact("Invoice")}}
+        Workflow.Diagram(start, invoice)
+        invoice.InitProps()
+        invoice.Execute(env)
+        invoice.ProcessDocumentCompletion(binTemplate)
+
+        Dim attachment As New Attachment(env)
+        Dim atmFilter As New Filter With {.MasterTableName = "Attachment_Master"}
+        atmFilter.Params.Add("ATM_ID", KeyOpValuePair.Operators.Equals, CStr(invoice.ProducedDocumentIDs.Single()), KeyOpValuePair.AvailableDataTypes.Number)
+        attachment.GetAttachments(atmFilter)
+        Dim atm As AttachmentSTDS.Attachment_MasterRow = attachment.Tables.Attachment_Master.Single()
+        Assert.Equal({"Invoice.xlsx", ".xlsx", CStr(invoice.Contact_ID(0))}, {atm.Filename, atm.Extension, CStr(atm.Contact_ID)})
     End Sub
 
 End Class

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.ServiceModel
 
-' C1, C5 and C6 through the framework server stand-in (stubs/FrameworkServer, started by scripts/services.sh)
+' C1 (with an object's related attachments and notes), C5 and C6 through the framework server stand-in (stubs/FrameworkServer, started by scripts/services.sh)
 ' and the workQ database behind the SQL Server stand-in, as a signed-in user.
 Public Class FrameworkTests
 
@@ -30,6 +30,16 @@ Public Class FrameworkTests
             If Not col.AllowDBNull AndAlso row.IsNull(col) Then row(col) = If(col.DataType Is GetType(Boolean), CObj(False), If(col.DataType Is GetType(Date), CObj(Now), CObj(0)))
         Next
     End Sub
+
+    ''' <summary>Test data: a row of the typed table's columns, saved with the given values and FillRequired's; its key.</summary>
+    Private Shared Function InsertRow(dt As DataTable, ParamArray values() As Object) As Integer
+        Dim row As DataRow = dt.NewRow()
+        For i As Integer = 0 To values.Length - 1 Step 2
+            row(CStr(values(i))) = values(i + 1)
+        Next
+        FillRequired(row)
+        Return TestDatabase.Insert(dt.TableName, dt.Columns.Cast(Of DataColumn)().Where(Function(c) Not dt.PrimaryKey.Contains(c) AndAlso Not row.IsNull(c)).SelectMany(Function(c) {c.ColumnName, row(c)}).ToArray())
+    End Function
 
     <Fact>
     Public Sub BusinessIsSavedThenLoadedSearchedAndViewed()
@@ -94,6 +104,19 @@ Public Class FrameworkTests
         Assert.Equal(intID, loaded.Tables.Task_Master.Single().TaskMast_ID)
         Assert.Equal(3, loaded.Tables.Task_Detail.Single(Function(d) d.TaskMast_ID = intID).AssignedTo_ID)
         Assert.Equal(strSubject, TaskAG.GetView(filter, env).DataCache.Tables(0).Rows.Cast(Of DataRow)().Single()("TaskSubject"))
+    End Sub
+
+    <Fact>
+    Public Sub RelatedAttachmentsAndNotesComeBackAsObjects()
+        Dim env As workQEnvironment = TestEnvironment.SignedIn()
+        Dim intTask As Integer = TestDatabase.Insert("Task_Master", "TaskSubject", Unique("Task"))
+        Dim intATM_ID As Integer = InsertRow(New AttachmentSTDS().Attachment_Master, "TaskMast_ID", intTask, "Filename", Unique("A"), "Extension", ".txt", "Attachment", New Byte() {1, 2})
+        Dim intBusiness As Integer = TestDatabase.Insert("Business_Master", "BusinessName", Unique("Business"))
+        Dim intNotes As Integer() = {InsertRow(New NoteSTDS().Note_Master, "Business_ID", intBusiness, "NoteText", "First"),
+                                     InsertRow(New NoteSTDS().Note_Master, "Business_ID", intBusiness, "NoteText", "Second")}
+
+        Assert.Equal({intATM_ID}, TaskAG.GetAttachmentsObject(intTask, env).Tables.Attachment_Master.Select(Function(r) r.ATM_ID))
+        Assert.Equal(intNotes, BusinessAG.GetNotesObject(intBusiness, env).Tables.Note_Master.Select(Function(r) r.NM_ID).OrderBy(Function(i) i))
     End Sub
 
     <Fact>

@@ -3,6 +3,7 @@ Imports System.ServiceModel
 Imports callatro.Common
 
 ' O1: a custom object saved, read back, published and triggering its "Created" workflow, then deleted,
+' triggering its "Deleted" one,
 ' through the framework stand-in's /CustomObjects endpoint (007's CustomObjectsDBProviders).
 Public Class CustomObjectServiceTests
 
@@ -32,6 +33,8 @@ Public Class CustomObjectServiceTests
         TestDatabase.Insert("Custom_Fields", "OwnerObject", u, "MasterTableName", u, "LinkedCustomField_ID", intBase)
         Dim intEvent As Integer = TestDatabase.Insert("Workflow_Event_Trigger", "EventCode", "Created", "EventKey", "Created")
         Dim intWM_ID As Integer = TestDatabase.Insert("Workflow_Master", "WorkflowName", u, "GBinding_ID", CInt(Enums.WorkflowGlobalBinding.Business), "Event_ID", intEvent)
+        Dim intDeletedEvent As Integer = TestDatabase.Insert("Workflow_Event_Trigger", "EventCode", "Deleted", "EventKey", "Deleted")
+        Dim intDeletedWM_ID As Integer = TestDatabase.Insert("Workflow_Master", "WorkflowName", u & " deleted", "GBinding_ID", CInt(Enums.WorkflowGlobalBinding.Business), "Event_ID", intDeletedEvent)
 
         Dim subscriber As New Subscriber
         Dim semaphore As ISemaphore = ServiceFactory.GetDuplexHTTPService(Of ISemaphore)(CommonObjects.Constants.SEMAPHORE_SERVICE, New InstanceContext(subscriber))
@@ -66,6 +69,7 @@ Public Class CustomObjectServiceTests
         loaded.Save()
         loaded.GetCustomObject(filter)
         Assert.Empty(loaded.Tables.CustomObject)
+        Assert.Equal(1, TableHandlers.ExecProcSelectProcessMonitorWorkflowInstancesByIDList(CStr(intDeletedWM_ID), Nothing, Nothing, TestDatabase.Env()).Tables(0).Rows.Count)
     End Sub
 
 End Class

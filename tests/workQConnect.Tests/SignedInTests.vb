@@ -44,9 +44,14 @@ Public Class SignedInTests
     Private Function SaveTask(intAssignedTo_ID As Integer, ParamArray values() As Object) As Integer
         Dim tables As New TaskSTDS
         Dim intTask As Integer = TestDatabase.Insert("Task_Master", Required(tables.Task_Master, New Object() {"TaskSubject", "T" & u}.Concat(values).ToArray()))
-        TestDatabase.Insert("Task_Detail", Required(tables.Task_Detail, "TaskMast_ID", intTask, "AssignedTo_ID", intAssignedTo_ID))
+        Reassign(intTask, intAssignedTo_ID)
         Return intTask
     End Function
+
+    ''' <summary>A newer detail of the task, assigned to intAssignedTo_ID: the task's current one.</summary>
+    Private Shared Sub Reassign(intTaskMast_ID As Integer, intAssignedTo_ID As Integer)
+        TestDatabase.Insert("Task_Detail", Required(New TaskSTDS().Task_Detail, "TaskMast_ID", intTaskMast_ID, "AssignedTo_ID", intAssignedTo_ID))
+    End Sub
 
     ''' <summary>The name/value pairs given, then 0, False or now for each other column the typed table requires.</summary>
     Private Shared Function Required(dt As DataTable, ParamArray values() As Object) As Object()
@@ -78,6 +83,8 @@ Public Class SignedInTests
     Public Sub TaskList_HoldsTheUsersTasksWithTheirAttachmentsAndNotes()
         Dim intTask As Integer = SaveTask(env.User_ID)
         Dim intOthersTask As Integer = SaveTask(env.User_ID + 1000)
+        Dim intReassigned As Integer = SaveTask(env.User_ID)
+        Reassign(intReassigned, env.User_ID + 1000)
         Dim intAttachment As Integer = TestDatabase.Insert("Attachment_Master", "TaskMast_ID", intTask, "Filename", "A" & u, "Attachment", New Byte() {1, 2})
         Dim intNote As Integer = TestDatabase.Insert("Note_Master", "TaskMast_ID", intTask, "NoteText", "N" & u)
         Dim svc As DataService = SignedInService()
@@ -86,6 +93,10 @@ Public Class SignedInTests
 
         Assert.Contains(intTask, Column(ds.Tables(0), "TaskMast_ID"))
         Assert.DoesNotContain(intOthersTask, Column(ds.Tables(0), "TaskMast_ID"))
+        Assert.DoesNotContain(intReassigned, Column(ds.Tables(0), "TaskMast_ID"))
+        Dim envNewAssignee As workQEnvironment = TestEnvironment.SignedIn()
+        envNewAssignee.User_ID = env.User_ID + 1000
+        Assert.Contains(intReassigned, Column(Util.GetTasksData(False, False, envNewAssignee).Tables(0), "TaskMast_ID"))
         Assert.Contains(intAttachment, Column(ds.Tables("GetAttachments_View"), "ATM_ID"))
         Assert.Contains(intNote, Column(ds.Tables("GetNotes_View"), "NM_ID"))
         Assert.Equal({intAttachment}, Column(svc.GetAllAttachmentsForWorkflowOrTask(intTask), "ATM_ID"))
@@ -94,7 +105,9 @@ Public Class SignedInTests
 
     <Fact>
     Public Sub ActionTasks_AcceptsRejectsAndSubmitsWithAnOutcome_CountingWhatWasActioned()
-        Dim intAccepted As Integer = SaveTask(env.User_ID)
+        ' Reassigned to this user from another: the newer detail is the one actioned.
+        Dim intAccepted As Integer = SaveTask(env.User_ID + 1000)
+        Reassign(intAccepted, env.User_ID)
         Dim intRejected As Integer = SaveTask(env.User_ID)
         Dim intSubmitted As Integer = SaveTask(env.User_ID)
         Dim intOutcome As Integer = TestDatabase.Insert("Outcome_Master", "OutcomeCode", "O" & u, "OutcomeDescription", "Outcome " & u)
@@ -194,6 +207,29 @@ Public Class SignedInTests
 
         Assert.Equal({"Amount", "Total"}, result.Select(Function(f) f.Name))
         Assert.Equal("42", result(1).NewValue)
+    End Sub
+
+    ''' <summary>W9 data: the process monitor's workflows and activities, one call per environment, merged.</summary>
+    <Fact>
+    Public Sub ProcessMonitor_GivesTheWorkflowsAndActivitiesAskedFor()
+        Dim intWM_ID As Integer = TestDatabase.Insert("Workflow_Master", "WorkflowName", "M" & u)
+        Dim intOtherWM_ID As Integer = TestDatabase.Insert("Workflow_Master", "WorkflowName", "N" & u)
+        Dim intAM_ID As Integer = TestDatabase.Insert("Activity_Master", "ActivityDescription", "M" & u)
+        TestDatabase.Insert("Workflow_Instance", "WM_ID", intWM_ID, "Status", "Started", "IsCancelled", False)
+        Dim envs As workQEnvironment() = {TestEnvironment.SignedIn(), TestEnvironment.SignedIn()}
+        Dim svc As DataService = SignedInService()
+
+        Dim dsWorkflows As DataSet = Util.GetProcessMonitorWorkflows(CStr(intWM_ID), envs)
+        Dim dsActivities As DataSet = Util.GetProcessMonitorActivities(CStr(intAM_ID), envs)
+        Dim dsMonitor As DataSet = svc.GetProcessMonitorWorkflows(intWM_ID & "," & intOtherWM_ID)
+
+        ' Both environments read the same database here: each gives the same rows.
+        Assert.NotEmpty(dsWorkflows.Tables(0).Rows)
+        Assert.All(dsWorkflows.Tables(0).Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal({CObj("M" & u), 1}, {r("WorkflowName"), r("ActiveInstances")}))
+        Assert.NotEmpty(dsActivities.Tables(0).Rows)
+        Assert.All(dsActivities.Tables(0).Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal("M" & u, r("ActivityDescription")))
+        Assert.NotEqual(dsWorkflows.Tables(0).TableName, dsActivities.Tables(0).TableName)
+        Assert.Equal({intWM_ID, intOtherWM_ID}, Column(dsMonitor.Tables(0), "WM_ID").OrderBy(Function(i) i))
     End Sub
 
     <Fact>
