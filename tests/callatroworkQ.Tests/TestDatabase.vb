@@ -27,4 +27,15 @@ Friend Module TestDatabase
         ds.Tables(strTable).Rows.Add(row)
         Return GenericDBProvider.ApplyNamedTablesToDB(ds, Env())
     End Function
+
+    ''' <summary>The name/value pairs given, then 0, False or now for each other column the typed table requires.</summary>
+    Function Required(dt As DataTable, ParamArray values() As Object) As Object()
+        Dim lstValues As New List(Of Object)(values)
+        For Each col As DataColumn In dt.Columns
+            If Not col.AllowDBNull AndAlso Not col.AutoIncrement AndAlso Not lstValues.Contains(col.ColumnName) Then
+                lstValues.AddRange({col.ColumnName, If(col.DataType Is GetType(Boolean), CObj(False), If(col.DataType Is GetType(Date), CObj(Now), CObj(0)))})
+            End If
+        Next
+        Return lstValues.ToArray()
+    End Function
 End Module

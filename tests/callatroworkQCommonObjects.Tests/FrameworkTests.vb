@@ -31,16 +31,6 @@ Public Class FrameworkTests
         Next
     End Sub
 
-    ''' <summary>Test data: a row of the typed table's columns, saved with the given values and FillRequired's; its key.</summary>
-    Private Shared Function InsertRow(dt As DataTable, ParamArray values() As Object) As Integer
-        Dim row As DataRow = dt.NewRow()
-        For i As Integer = 0 To values.Length - 1 Step 2
-            row(CStr(values(i))) = values(i + 1)
-        Next
-        FillRequired(row)
-        Return TestDatabase.Insert(dt.TableName, dt.Columns.Cast(Of DataColumn)().Where(Function(c) Not dt.PrimaryKey.Contains(c) AndAlso Not row.IsNull(c)).SelectMany(Function(c) {c.ColumnName, row(c)}).ToArray())
-    End Function
-
     <Fact>
     Public Sub BusinessIsSavedThenLoadedSearchedAndViewed()
         Dim env As workQEnvironment = TestEnvironment.SignedIn()
@@ -110,10 +100,10 @@ Public Class FrameworkTests
     Public Sub RelatedAttachmentsAndNotesComeBackAsObjects()
         Dim env As workQEnvironment = TestEnvironment.SignedIn()
         Dim intTask As Integer = TestDatabase.Insert("Task_Master", "TaskSubject", Unique("Task"))
-        Dim intATM_ID As Integer = InsertRow(New AttachmentSTDS().Attachment_Master, "TaskMast_ID", intTask, "Filename", Unique("A"), "Extension", ".txt", "Attachment", New Byte() {1, 2})
+        Dim intATM_ID As Integer = TestDatabase.Insert("Attachment_Master", Required(New AttachmentSTDS().Attachment_Master, "TaskMast_ID", intTask, "Filename", Unique("A"), "Extension", ".txt", "Attachment", New Byte() {1, 2}))
         Dim intBusiness As Integer = TestDatabase.Insert("Business_Master", "BusinessName", Unique("Business"))
-        Dim intNotes As Integer() = {InsertRow(New NoteSTDS().Note_Master, "Business_ID", intBusiness, "NoteText", "First"),
-                                     InsertRow(New NoteSTDS().Note_Master, "Business_ID", intBusiness, "NoteText", "Second")}
+        Dim intNotes As Integer() = {TestDatabase.Insert("Note_Master", Required(New NoteSTDS().Note_Master, "Business_ID", intBusiness, "NoteText", "First")),
+                                     TestDatabase.Insert("Note_Master", Required(New NoteSTDS().Note_Master, "Business_ID", intBusiness, "NoteText", "Second"))}
 
         Assert.Equal({intATM_ID}, TaskAG.GetAttachmentsObject(intTask, env).Tables.Attachment_Master.Select(Function(r) r.ATM_ID))
         Assert.Equal(intNotes, BusinessAG.GetNotesObject(intBusiness, env).Tables.Note_Master.Select(Function(r) r.NM_ID).OrderBy(Function(i) i))

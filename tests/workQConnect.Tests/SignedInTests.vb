@@ -53,17 +53,6 @@ Public Class SignedInTests
         TestDatabase.Insert("Task_Detail", Required(New TaskSTDS().Task_Detail, "TaskMast_ID", intTaskMast_ID, "AssignedTo_ID", intAssignedTo_ID))
     End Sub
 
-    ''' <summary>The name/value pairs given, then 0, False or now for each other column the typed table requires.</summary>
-    Private Shared Function Required(dt As DataTable, ParamArray values() As Object) As Object()
-        Dim lstValues As New List(Of Object)(values)
-        For Each col As DataColumn In dt.Columns
-            If Not col.AllowDBNull AndAlso Not col.AutoIncrement AndAlso Not lstValues.Contains(col.ColumnName) Then
-                lstValues.AddRange({col.ColumnName, If(col.DataType Is GetType(Boolean), CObj(False), If(col.DataType Is GetType(Date), CObj(Now), CObj(0)))})
-            End If
-        Next
-        Return lstValues.ToArray()
-    End Function
-
     <Fact>
     Public Sub SignIn_IsRefusedByTheLicenceService_SignOut_EndsTheSession()
         ' Signed in as Login.aspx does, on the running site: the licence service knows no user.
