@@ -161,7 +161,7 @@ Imports System.Runtime.Serialization
     End Function
 
     ''' <summary>
-    ''' env is used only when tracing a failure, because the Address object loads without it.
+    ''' Loads the business's addresses as an Address object.
     ''' </summary>
     Public Overridable Function GetAddresssObject(ByVal intBusiness_ID As Integer, ByVal env As workQEnvironment) As Address
         Try
