@@ -5,10 +5,6 @@ Imports System.ServiceModel
 ' and the workQ database behind the SQL Server stand-in, as a signed-in user.
 Public Class FrameworkTests
 
-    Private Shared Function Unique(strPrefix As String) As String
-        Return strPrefix & Guid.NewGuid().ToString("N").Substring(0, 10)
-    End Function
-
     ''' <summary>Test data: a business category, written with its insert procedure.</summary>
     Private Shared Function NewBusinessCategory(strCode As String) As Integer
         Using con As New SqlConnection(TestEnvironment.SignedIn().DatabaseConnection)
@@ -24,10 +20,11 @@ Public Class FrameworkTests
         End Using
     End Function
 
-    ''' <summary>Gives each column that takes no null and has no value yet a zero, False or now.</summary>
+    ''' <summary>Gives each column that the typed table requires and that has no value yet its value from Required.</summary>
     Private Shared Sub FillRequired(row As DataRow)
-        For Each col As DataColumn In row.Table.Columns
-            If Not col.AllowDBNull AndAlso row.IsNull(col) Then row(col) = If(col.DataType Is GetType(Boolean), CObj(False), If(col.DataType Is GetType(Date), CObj(Now), CObj(0)))
+        Dim values As Object() = Required(row.Table)
+        For i As Integer = 0 To values.Length - 1 Step 2
+            If row.IsNull(CStr(values(i))) Then row(CStr(values(i))) = values(i + 1)
         Next
     End Sub
 
