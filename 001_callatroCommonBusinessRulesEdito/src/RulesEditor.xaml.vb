@@ -205,12 +205,12 @@ Partial Class RulesEditor
                 ' initialise code editor".
                 codeSourceTop.Text = codeSourceTop.Text & vbTab & vbTab & "Private " & item.Key & " As " & item.Value.FullName & Environment.NewLine
             Next
-            ' Only the last name is emitted. For {"A","B"} the skeleton gets "Public Function B()
-            ' As Boolean" and nothing for "A".
-            If Me.ValidationFunctionNames.Count > 0 Then
-                codeSourceTop.Text = codeSourceTop.Text & vbTab & vbTab & "Public Function " & Me.ValidationFunctionNames.Item(Me.ValidationFunctionNames.Count - 1) & "() As Boolean" & Environment.NewLine
+            ' Every name is emitted. For {"A","B"} the skeleton gets "Public Function A()
+            ' As Boolean" and "Public Function B() As Boolean".
+            For Each strFunctionName As String In Me.ValidationFunctionNames
+                codeSourceTop.Text = codeSourceTop.Text & vbTab & vbTab & "Public Function " & strFunctionName & "() As Boolean" & Environment.NewLine
                 codeSourceTop.Text = codeSourceTop.Text & vbTab & vbTab & "End Function" & Environment.NewLine
-            End If
+            Next
             codeSourceTop.Text = codeSourceTop.Text & vbTab & "End Class" & Environment.NewLine
             codeSourceTop.Text = codeSourceTop.Text & "End Namespace" & Environment.NewLine
 
