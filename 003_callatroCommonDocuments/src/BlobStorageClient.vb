@@ -41,7 +41,7 @@ Public Class BlobStorageClient
         Catch exe As UriFormatException
             Throw New UriFormatException
         Catch ex As Exception
-            Throw New Exception(ex.InnerException.Message)
+            Throw New Exception(If(ex.InnerException IsNot Nothing, ex.InnerException.Message, ex.Message))
         End Try
     End Function
 
@@ -104,7 +104,7 @@ Public Class BlobStorageClient
         Catch exe As StorageServerException
             Throw New StorageServerException()
         Catch ex As Exception
-            Throw New Exception(ex.InnerException.Message)
+            Throw New Exception(If(ex.InnerException IsNot Nothing, ex.InnerException.Message, ex.Message))
         End Try
     End Sub
     ''' <summary>
@@ -275,6 +275,7 @@ Public Class BlobStorageClient
         If Not regKey Is Nothing AndAlso Not regKey.GetValue("Content Type") Is Nothing Then
             strMimeType = regKey.GetValue("Content Type").ToString
         End If
+        If regKey IsNot Nothing Then regKey.Close()
 
         'return the mime type
         Return strMimeType
