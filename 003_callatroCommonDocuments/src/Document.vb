@@ -121,9 +121,10 @@ Public Class Document
             HttpRequest.ContentLength = PostData.Length
 
             ' submit the request            
-            Dim RequestStream As System.IO.Stream = HttpRequest.GetRequestStream()
-            RequestStream.Write(PostData, 0, PostData.Length)
-            RequestStream.Close()
+            Using RequestStream As System.IO.Stream = HttpRequest.GetRequestStream()
+                RequestStream.Write(PostData, 0, PostData.Length)
+                RequestStream.Close()
+            End Using
 
 
             Dim HttpResponse As HttpWebResponse = CType(HttpRequest.GetResponse(), HttpWebResponse)
