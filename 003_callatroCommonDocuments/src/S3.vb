@@ -45,6 +45,7 @@ Public Class S3
 
         ' ListBuckets returns only buckets owned by these credentials. A bucket with the same
         ' name owned by another account is not found here, so creation is attempted.
+        Try
         If CreateBucketIfNotExist Then
 
             'First, check if our bucket exists. (If it does, great, no need to create it)
@@ -63,6 +64,10 @@ Public Class S3
             End If
 
         End If
+        Catch
+            mClient.Dispose()
+            Throw
+        End Try
 
     End Sub
 
@@ -95,10 +100,10 @@ Public Class S3
 
         Try
 
-            ' Path.Combine joins with "\" on Windows, so "reports" plus "q1.pdf" becomes
-            ' "reports\q1.pdf" and then "reports/q1.pdf". A key that starts with "/" counts as
-            ' rooted, so Combine returns the key alone and drops the folder.
-            If Not String.IsNullOrEmpty(folderPath) Then key = IO.Path.Combine(folderPath, key).Replace("\", "/")
+            ' The folder and key are joined with a "/" separator, so "reports" plus "q1.pdf"
+            ' becomes "reports/q1.pdf". A key that starts with "/" counts as rooted, so the
+            ' key alone is used and the folder is dropped.
+            If Not String.IsNullOrEmpty(folderPath) Then key = JoinKey(folderPath, key)
 
             fs = New System.IO.MemoryStream(binFile)
 
@@ -251,17 +256,20 @@ Public Class S3
             ' "report.txt".
             request.WithBucketName(mstrBucketName).WithPrefix(key)
 
-            ' Only the first page of a single ListObjects response is read, and S3 returns at
-            ' most 1000 keys per page.
+            ' S3 returns at most 1000 keys per page, so pages are read until a response is
+            ' no longer truncated.
+            Dim _objectsDetailsToSpeciallyHandledByUser = New List(Of String)
+            Do
             Using rs As ListObjectsResponse = mClient.ListObjects(request)
-                Dim _objectsDetailsToSpeciallyHandledByUser = New List(Of String)
 
                 For Each o As S3Object In rs.S3Objects
                     _objectsDetailsToSpeciallyHandledByUser.Add(o.Key)
                 Next
 
-                Return _objectsDetailsToSpeciallyHandledByUser
+                If Not rs.IsTruncated OrElse rs.S3Objects.Count = 0 Then Return _objectsDetailsToSpeciallyHandledByUser
+                request.Marker = rs.S3Objects(rs.S3Objects.Count - 1).Key
             End Using
+            Loop
 
         Catch nre As NullReferenceException
             Throw New NullReferenceException("Problems connecting to web server.")
@@ -270,6 +278,12 @@ Public Class S3
         End Try
     End Function
 
+
+    Private Shared Function JoinKey(ByVal folderPath As String, ByVal key As String) As String
+        If key.StartsWith("/") OrElse key.StartsWith("\") OrElse (key.Length >= 2 AndAlso key(1) = ":"c) Then Return key.Replace("\", "/")
+        If folderPath.EndsWith("/") OrElse folderPath.EndsWith("\") OrElse folderPath.EndsWith(":") Then Return (folderPath & key).Replace("\", "/")
+        Return (folderPath & "/" & key).Replace("\", "/")
+    End Function
 
     Private disposedValue As Boolean
 

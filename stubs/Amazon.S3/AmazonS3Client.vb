@@ -94,9 +94,16 @@ Public Class AmazonS3Client
                    End Function)
     End Function
 
-    ''' <summary>The first page (up to 1000) of the keys that start with the prefix.</summary>
+    ''' <summary>One page (up to 1000) of the keys that start with the prefix, after the marker.</summary>
     Public Function ListObjects(ByVal request As ListObjectsRequest) As ListObjectsResponse
-        Return Run(Function() New ListObjectsResponse(Client.ListObjects(request.BucketName, request.Prefix).S3Objects.Select(Function(o) New S3Object(o.Key)).ToList()))
+        Return Run(Function()
+                       Dim servedRequest As Object = Activator.CreateInstance(GetType(IAmazonS3).Assembly.GetType("Amazon.S3.Model.ListObjectsRequest"))
+                       servedRequest.BucketName = request.BucketName
+                       servedRequest.Prefix = request.Prefix
+                       servedRequest.Marker = request.Marker
+                       Dim page As Object = CObj(Client).ListObjects(servedRequest)
+                       Return New ListObjectsResponse(CType(page.S3Objects, IEnumerable(Of Object)).Select(Function(o) New S3Object(o.Key)).ToList(), CBool(page.IsTruncated))
+                   End Function)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

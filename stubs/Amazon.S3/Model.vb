@@ -66,6 +66,7 @@ Namespace Model
     Public Class ListObjectsRequest
         Inherits S3Request(Of ListObjectsRequest)
         Friend Prefix As String
+        Public Property Marker As String
 
         Public Function WithPrefix(ByVal prefix As String) As ListObjectsRequest
             Me.Prefix = prefix
@@ -146,9 +147,11 @@ Namespace Model
     Public Class ListObjectsResponse
         Inherits S3Response
         Public ReadOnly Property S3Objects As List(Of S3Object)
+        Public ReadOnly Property IsTruncated As Boolean
 
-        Friend Sub New(ByVal s3Objects As List(Of S3Object))
+        Friend Sub New(ByVal s3Objects As List(Of S3Object), ByVal isTruncated As Boolean)
             Me.S3Objects = s3Objects
+            Me.IsTruncated = isTruncated
         End Sub
     End Class
 
