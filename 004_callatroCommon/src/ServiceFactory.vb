@@ -21,7 +21,7 @@ Public Class ServiceFactory
             If (String.IsNullOrEmpty(URL)) Then
                 Throw New ArgumentException("URL cannot be empty", "URL")
             End If
-            If (GetType(TService).FullName = "System.ServiceModel.ClientBase") Then
+            If (IsClientBaseType(GetType(TService))) Then
                 If (URL.StartsWith("http:", StringComparison.OrdinalIgnoreCase)) Then
                     Return Activator.CreateInstance(GetType(TService), New workQHTTPBinding(30), New workQHTTPEndpoint(URL))
                 ElseIf (URL.StartsWith("net.tcp:", StringComparison.OrdinalIgnoreCase)) Then
@@ -40,6 +40,14 @@ Public Class ServiceFactory
             Throw New Exception("Could not create service." & Environment.NewLine & ex.Message, ex)
         End Try
         Return Nothing
+    End Function
+
+    Private Shared Function IsClientBaseType(ByVal t As Type) As Boolean
+        While t IsNot Nothing
+            If t.IsGenericType AndAlso t.GetGenericTypeDefinition() Is GetType(ClientBase(Of )) Then Return True
+            t = t.BaseType
+        End While
+        Return False
     End Function
 
 
@@ -160,21 +168,22 @@ Class workQWsProxy
 
         ' ServicePointManager is process-wide, so this check then applies to every HTTPS request
         ' in the process. A certificate passes only with no policy errors, a subject containing
-        ' the URL's host, and the current time within its effective and expiration dates.
+        ' the request's host, and the current time within its effective and expiration dates.
         System.Net.ServicePointManager.ServerCertificateValidationCallback = Function(sender As Object, certificate As System.Security.Cryptography.X509Certificates.X509Certificate, chain As System.Security.Cryptography.X509Certificates.X509Chain, policyErrors As System.Net.Security.SslPolicyErrors)
-                                                                                 If policyErrors <> System.Net.Security.SslPolicyErrors.None OrElse Not certificate.Subject.Contains(ExtractDomainNameFromURL(webServiceAsmxUrl)) OrElse Date.Compare(Date.Parse(certificate.GetEffectiveDateString()), Now) > 0 OrElse Date.Compare(Date.Parse(certificate.GetExpirationDateString()), Now) < 0 Then
+                                                                                 Dim request As System.Net.WebRequest = TryCast(sender, System.Net.WebRequest)
+                                                                                 If request Is Nothing Then Return policyErrors = System.Net.Security.SslPolicyErrors.None
+                                                                                 If policyErrors <> System.Net.Security.SslPolicyErrors.None OrElse Not certificate.Subject.Contains(request.RequestUri.Host) OrElse Date.Compare(Date.Parse(certificate.GetEffectiveDateString()), Now) > 0 OrElse Date.Compare(Date.Parse(certificate.GetExpirationDateString()), Now) < 0 Then
                                                                                      Return False
                                                                                  Else
                                                                                      Return True
                                                                                  End If
                                                                              End Function
-        Dim client As System.Net.WebClient = New System.Net.WebClient()
-
+        Dim description As System.Web.Services.Description.ServiceDescription
         ' Connect To the web service
-        Dim stream As System.IO.Stream = client.OpenRead(webServiceAsmxUrl & "?wsdl")
-
-        ' Now read the WSDL file describing a service.
-        Dim description As System.Web.Services.Description.ServiceDescription = System.Web.Services.Description.ServiceDescription.Read(stream)
+        Using client As System.Net.WebClient = New System.Net.WebClient(), stream As System.IO.Stream = client.OpenRead(webServiceAsmxUrl & "?wsdl")
+            ' Now read the WSDL file describing a service.
+            description = System.Web.Services.Description.ServiceDescription.Read(stream)
+        End Using
 
         ''' LOAD THE DOM '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         ' Initialize a service description importer.
