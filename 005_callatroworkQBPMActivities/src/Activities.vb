@@ -469,9 +469,9 @@ End Class
             ' The base value is stored before TriggerFilter.ID reads GlobalBinding back, so
             ' the filter gets whatever the base property keeps.
             MyBase.GlobalBinding = value
-            ' This needs TriggerFilter to exist. Only the parameterised constructor creates
-            ' it, so setting GlobalBinding on an instance built with New() throws
-            ' NullReferenceException.
+            ' This needs TriggerFilter to exist. An instance built with New() has none yet,
+            ' so one is created here first.
+            If TriggerFilter Is Nothing Then TriggerFilter = New Filter
             TriggerFilter.ID = GlobalBinding
             If Not TriggerObject Is Nothing AndAlso Not TriggerObject.AvailableGroupingsTable Is Nothing AndAlso Not String.IsNullOrEmpty(TriggerObject.Grouping) Then
                 ' This builds a DataTable.Select filter of the form "ValueMember = Grouping"
