@@ -118,17 +118,19 @@ Friend Class Util
             _SendEmail = GetHTTPService(Of ISendEmail)(workQEnvironment.FrameworkURL + Constants.SENDEMAIL_SERVICE)
 
             If Not String.IsNullOrEmpty(emailRecipient.To) Then
-                ' Split runs once before the loop, so replacing text in the field does not change
-                ' which entries are visited.
-                For Each _Email As String In emailRecipient.To.Split(";"c)
+                ' Split runs once before the loop; each entry is resolved on its own and the
+                ' field is rebuilt from the entries afterwards.
+                Dim _Entries() As String = emailRecipient.To.Split(";"c)
+                For i As Integer = 0 To _Entries.Length - 1
+                    Dim _Email As String = _Entries(i)
                     If Not String.IsNullOrEmpty(_Email.Replace(" ", "")) Then
                         ' The entry is sent with any surrounding spaces still attached. The
-                        ' Replace call then swaps every occurrence of that exact text in the
-                        ' field.
+                        ' returned value then takes the place of that entry alone.
                         strEmail = _SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _Email, workQEnvironment)
-                        emailRecipient.To = emailRecipient.To.Replace(_Email, strEmail, StringComparison.OrdinalIgnoreCase)
+                        _Entries(i) = strEmail
                     End If
                 Next
+                emailRecipient.To = String.Join(";", _Entries)
             End If
 
             If Not String.IsNullOrEmpty(emailRecipient.CC) Then
@@ -193,10 +195,10 @@ Friend Class Util
                 End If
             End If
 
-            ' A response is used only if it is a DataSet with more than one table, and its first
-            ' table has at least one row and an Email column. For example, a DataSet with a single
-            ' table falls back to the default address.
-            If oResp IsNot Nothing AndAlso TypeOf oResp Is DataSet AndAlso CType(oResp, DataSet).Tables.Count > 1 AndAlso CType(oResp, DataSet).Tables(0).Rows.Count > 0 AndAlso CType(oResp, DataSet).Tables(0).Columns.Contains("Email") Then
+            ' A response is used only if it is a DataSet with at least one table, and its first
+            ' table has at least one row and an Email column. For example, a DataSet with no
+            ' tables falls back to the default address.
+            If oResp IsNot Nothing AndAlso TypeOf oResp Is DataSet AndAlso CType(oResp, DataSet).Tables.Count > 0 AndAlso CType(oResp, DataSet).Tables(0).Rows.Count > 0 AndAlso CType(oResp, DataSet).Tables(0).Columns.Contains("Email") Then
                 dsExternalContact = CType(oResp, DataSet)
                 ' Only the first contact row's Email is taken.
                 EmailAddress = dsExternalContact.Tables(0)(0)("Email")
