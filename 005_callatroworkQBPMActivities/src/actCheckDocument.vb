@@ -28,6 +28,7 @@ Imports callatro.workQ.CommonObjects
     End Sub
 
     Public Sub InitDiagSurface(diagSurfaceHolder As DiagSurfaceHolder) Implements IDiagramSurfaceConsumer.InitDiagSurface
+        If DocumentActivityToCheck Is Nothing Then DocumentActivityToCheck = New ChosenActivity With {.CreatorActivityType = NameOf(actGenerateDocument)}
         DocumentActivityToCheck.DiagramSurfaceHolder = diagSurfaceHolder
         ' The lookup needs a chosen activity. If no node matches its unique name, or that node
         ' produced no document IDs, ATM_IDToCheck keeps its previous value.
