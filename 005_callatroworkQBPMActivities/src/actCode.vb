@@ -244,10 +244,12 @@ Public Class actCode
             If (Not AppDomainActivityCollection Is Nothing AndAlso AppDomainActivityCollection.Count > 0) AndAlso _
                    AppDomainActivityCollection.Keys.Contains(strActivityName) Then
                 If AppDomainActivityCollection.Item(strActivityName).GetType = objActivity.GetType Then
-                    For Each propInfo As PropertyInfo In AppDomainActivityCollection.Item(strActivityName).GetType().GetProperties(BindingFlags.Instance)
+                    For Each propInfo As PropertyInfo In AppDomainActivityCollection.Item(strActivityName).GetType().GetProperties(BindingFlags.Instance Or BindingFlags.Public)
                         Dim tmpGenDoc As New actGenerateDocument
                         tmpGenDoc.NamedRanges = New List(Of XLNamedRange)
-                        propInfo.SetValue(AppDomainActivityCollection.Item(strActivityName), propInfo.GetValue(objActivity, Nothing), Nothing)
+                        If propInfo.CanWrite Then
+                            propInfo.SetValue(AppDomainActivityCollection.Item(strActivityName), propInfo.GetValue(objActivity, Nothing), Nothing)
+                        End If
                     Next
                 End If
             Else
