@@ -262,7 +262,7 @@ Public Class actProcessEmailTask
 
             lstDynamicSectionData = New List(Of Dictionary(Of String, String))
            
-            Dim ConnectWebURL As String = If(RoleEnvironment.IsAvailable, ConfigurationLoader.ConfigurationLoader.GetConfigurationSettingValue("ConnectWebURL"), "http://localhost/External/TaskAction.aspx")
+            Dim ConnectWebURL As String = If(RoleEnvironment.IsAvailable, ConfigurationLoader.ConfigurationLoader.GetConfigurationSettingValue("ConnectWebURL"), "http://localhost")
 
             Dim ConnectWebEncryptionPassword As String = If(RoleEnvironment.IsAvailable, ConfigurationLoader.ConfigurationLoader.GetConfigurationSettingValue("ConnectWebEncryptionPassword"), "<encryption-password>")
             Dim ConnectWebEncryptionIV As String = If(RoleEnvironment.IsAvailable, ConfigurationLoader.ConfigurationLoader.GetConfigurationSettingValue("ConnectWebEncryptionIV"), "1234567812345678")
