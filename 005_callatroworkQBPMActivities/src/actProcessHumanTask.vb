@@ -694,7 +694,7 @@ Public Class actProcessHumanTask
             Throw ex
         Finally
             ' Closes through the extension only when the channel is not already closed.
-            If oIBPM IsNot Nothing And oIBPM.GetState <> ServiceModel.CommunicationState.Closed Then
+            If oIBPM IsNot Nothing AndAlso oIBPM.GetState <> ServiceModel.CommunicationState.Closed Then
                 CommonObjects.Extensions.Close(oIBPM)
             End If
         End Try
