@@ -106,7 +106,7 @@ Public MustInherit Class workQBaseActivity
         Finally
             ' On the error path the channel may still be open, so it is closed here. On success it
             ' was already closed, so this is skipped.
-            If client.GetState <> ServiceModel.CommunicationState.Closed Then client.Close()
+            If client IsNot Nothing AndAlso client.GetState <> ServiceModel.CommunicationState.Closed Then client.Close()
         End Try
     End Sub
 #End Region
