@@ -146,7 +146,14 @@ Public Class AddressAG
 			Dim dtTempCountry As DataTable = Tables.Country.Copy
 			Tables.Country.Clear
 
-			Dim _address As Address = service.UpdateAddress(Me, Me.workQEnvironment)
+			Dim _address As Address = Nothing
+			Try
+				_address = service.UpdateAddress(Me, Me.workQEnvironment)
+			Catch
+				Tables.Address_Type.Merge(dtTempAddress_Type)
+				Tables.Country.Merge(dtTempCountry)
+				Throw
+			End Try
 			Tables = _address.Tables
 			' The returned DataSet has replaced the local one, so the saved lookup copies are
 			' merged into it only after the assignment.
