@@ -51,12 +51,12 @@ Public Class AttachmentAGView
 			mlstIDFilter = Value
 			Dim strFilter As String = ""
 			' Assumes the first column holds the ID. IDs 3 and 7 give "Col = 3 OR Col = 7 OR ",
-			' and Remove then cuts the last four characters, the trailing " OR ". The list must
-			' hold at least one ID.
+			' and Remove then cuts the last four characters, the trailing " OR ". An empty list
+			' shows no rows.
 			For Each i As Integer In mlstIDFilter
 				strFilter &= DataCache.Tables(0).Columns(0).ColumnName & " = " & i & " OR "
 			Next
-			strFilter = strFilter.Remove(strFilter.Length - 4)
+			If strFilter.Length > 0 Then strFilter = strFilter.Remove(strFilter.Length - 4) Else strFilter = "1 = 0"
 			' This replaces any text filter set through SearchString, so the two filters never
 			' combine.
 			mdvDataView.RowFilter = strFilter
@@ -76,7 +76,7 @@ Public Class AttachmentAGView
 				' Only String and Integer columns whose names lack "_ID" are searched. At least
 				' one such column must exist for the trailing " OR " removal below.
 				If (dc.DataType Is GetType(String) Or dc.DataType Is GetType(Integer)) And Not dc.ColumnName.Contains("_ID") Then
-					strFilter &= "[" & dc.ColumnName & "] LIKE '%" & strSafeSearch & "%' OR "
+					strFilter &= "Convert([" & dc.ColumnName & "], 'System.String') LIKE '%" & strSafeSearch & "%' OR "
 				End If
 			Next
 			strFilter = strFilter.Remove(strFilter.Length - 4)
@@ -145,6 +145,7 @@ Public Class AttachmentAG
 			Dim _Attachment As Attachment = service.GetAttachments(filter, Me.workQEnvironment)
 			service.Close
 			Tables = _Attachment.Tables
+			Return True
 		Catch ex As Exception
 			If Not service Is Nothing Then service.Close
             Throw New TraceableException(ex, workQEnvironment, Me, "GetAttachments")
@@ -166,8 +167,11 @@ Public Class AttachmentAG
 				    filter.ReturnAllResults = True
 				    ' ReturnAllResults is set on the caller's filter for this call only and
 				    ' cleared afterwards, so later searches keep the server limit.
-				    GetView.DataCache.Merge(service.GetAttachmentsView(filter, env).DataCache)
-				    filter.ReturnAllResults = False
+				    Try
+				        GetView.DataCache.Merge(service.GetAttachmentsView(filter, env).DataCache)
+				    Finally
+				        filter.ReturnAllResults = False
+				    End Try
 				End If
 			End If
 			GetView.DataCache.Merge(GetView.DataCache)
@@ -188,6 +192,7 @@ Public Class AttachmentAG
 			Tables = _attachment.Tables
 			Tables.AcceptChanges
 			service.Close
+			Return True
 		Catch ex As Exception
 			' Close is skipped once the channel has already reached Closed.
 			If Not service Is Nothing AndAlso service.GetState <> System.ServiceModel.CommunicationState.Closed Then service.Close
