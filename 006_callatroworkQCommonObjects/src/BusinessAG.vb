@@ -119,12 +119,15 @@ Imports System.Runtime.Serialization
                 If ans = MsgBoxResult.Yes Then
                     ' The caller's filter returns everything only for the second request and
                     ' is set back afterwards, so later searches with the same filter stay
-                    ' capped. If the second request throws, the flag stays True.
+                    ' capped. The flag is set back even if the second request throws.
                     filter.ReturnAllResults = True
-                    ' Merge matches rows by primary key where the cached tables define one, so
-                    ' rows already returned are updated rather than added twice.
-                    cvtnOriginal.DataCache.Merge(objService.GetBusinesssView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        ' Merge matches rows by primary key where the cached tables define one, so
+                        ' rows already returned are updated rather than added twice.
+                        cvtnOriginal.DataCache.Merge(objService.GetBusinesssView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
 
             End If
@@ -256,7 +259,14 @@ Imports System.Runtime.Serialization
             Tables.Business_Category.Clear()
             Dim oTableCacheG As System.Data.DataTable = Tables.Group_Master.Copy
             Tables.Group_Master.Clear()
-            Dim retValue = objService.UpdateBusiness(Me, workQEnvironment)
+            Dim retValue As Business = Nothing
+            Try
+                retValue = objService.UpdateBusiness(Me, workQEnvironment)
+            Catch
+                Tables.Business_Category.Merge(oTableCache)
+                Tables.Group_Master.Merge(oTableCacheG)
+                Throw
+            End Try
 
             ' The returned data set replaces Tables, so the two held-back tables are merged
             ' into the new one afterwards, never before.
@@ -264,7 +274,7 @@ Imports System.Runtime.Serialization
             Me.Tables.Business_Category.Merge(oTableCache)
             Me.Tables.Group_Master.Merge(oTableCacheG)
             ' Every row is marked unchanged, so the next Save sends only later edits. If
-            ' UpdateBusiness throws, the two tables stay empty in Tables.
+            ' UpdateBusiness throws, the two tables are refilled from the copies.
             Me.Tables.AcceptChanges()
 
             objService.Close()
