@@ -46,12 +46,16 @@ Public Class BusinessAGView
 		Set
 			mlstIDFilter = Value
 			Dim strFilter As String = ""
-			' Assumes the first column holds the ID. The list must be non-empty for Remove to cut
-			' the trailing " OR ".
+			' Assumes the first column holds the ID. An empty list shows no rows; otherwise Remove
+			' cuts the trailing " OR ".
 			For Each i As Integer In mlstIDFilter
 				strFilter &= DataCache.Tables(0).Columns(0).ColumnName & " = " & i & " OR "
 			Next
-			strFilter = strFilter.Remove(strFilter.Length - 4)
+			If strFilter.Length = 0 Then
+				strFilter = "1 = 0"
+			Else
+				strFilter = strFilter.Remove(strFilter.Length - 4)
+			End If
 			mdvDataView.RowFilter = strFilter
 		End Set
 	End Property
@@ -63,12 +67,12 @@ Public Class BusinessAGView
 		Set
 			mstrSearchString = Value
 			Dim strFilter As String = ""
-			Dim strSafeSearch As String = Replace(mstrSearchString, "'", "''")
+			Dim strSafeSearch As String = EscapeLikeValue(mstrSearchString)
 			For Each dc As DataColumn In DataCache.Tables(0).Columns
 				' Columns whose names contain "_ID" are skipped, and at least one String or
 				' Integer column must remain.
 				If (dc.DataType Is GetType(String) Or dc.DataType Is GetType(Integer)) And Not dc.ColumnName.Contains("_ID") Then
-					strFilter &= "[" & dc.ColumnName & "] LIKE '%" & strSafeSearch & "%' OR "
+					strFilter &= "Convert([" & dc.ColumnName & "], 'System.String') LIKE '%" & strSafeSearch & "%' OR "
 				End If
 			Next
 			strFilter = strFilter.Remove(strFilter.Length - 4)
@@ -88,5 +92,21 @@ Public Class BusinessAGView
 			Throw New TraceableException(ex, env, Me, "Search")
 		End Try
 	End Sub
+
+	Private Shared Function EscapeLikeValue(value As String) As String
+		If value Is Nothing Then Return ""
+		Dim sb As New System.Text.StringBuilder
+		For Each c As Char In value
+			Select Case c
+				Case "*"c, "%"c, "["c, "]"c
+					sb.Append("[").Append(c).Append("]")
+				Case "'"c
+					sb.Append("''")
+				Case Else
+					sb.Append(c)
+			End Select
+		Next
+		Return sb.ToString
+	End Function
 
 End Class
