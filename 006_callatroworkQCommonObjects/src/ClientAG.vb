@@ -96,9 +96,9 @@ Imports System.Runtime.Serialization
                 strRowFilter &= DataCache.Tables(0).Columns(0).ColumnName & " = " & item & " OR "
             Next
 
-            ' This strips the trailing " OR " (4 characters). The list must hold at least one
-            ' id, because an empty list leaves an empty string and Remove then throws.
-            strRowFilter = strRowFilter.Remove(strRowFilter.Length - 4)
+            ' This strips the trailing " OR " (4 characters). An empty list gives a filter
+            ' that matches no rows.
+            strRowFilter = If(strRowFilter.Length = 0, "1 = 0", strRowFilter.Remove(strRowFilter.Length - 4))
             mdvDataView.RowFilter = strRowFilter
         End Set
     End Property
@@ -120,7 +120,7 @@ Imports System.Runtime.Serialization
                 ' searched. At least one must qualify, or the Remove below throws on an empty
                 ' string.
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
-                    strRowFilter &= "[" & oColumn.ColumnName & "] LIKE '%" & strSafeSearch & "%' OR "
+                    strRowFilter &= "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & strSafeSearch & "%' OR "
                 End If
             Next
 
@@ -248,13 +248,16 @@ End Class
                                           "Do you want to get the remaining " & cvtnOriginal.QtyResultsYielded - cvtnOriginal.QtyResultsReturned & " from the server?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Search limit exceeded threshold")
 
                 If ans = MsgBoxResult.Yes Then
-                    ' The caller's filter is uncapped only for the second request. If that
-                    ' request throws, ReturnAllResults stays True.
+                    ' The caller's filter is uncapped only for the second request, even if that
+                    ' request throws.
                     filter.ReturnAllResults = True
-                    ' Merge matches rows by primary key where the tables define one, instead
-                    ' of adding them twice.
-                    cvtnOriginal.DataCache.Merge(objService.GetClientsView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        ' Merge matches rows by primary key where the tables define one, instead
+                        ' of adding them twice.
+                        cvtnOriginal.DataCache.Merge(objService.GetClientsView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
 
             End If
@@ -379,7 +382,14 @@ End Class
             Tables.Client_Category.Clear()
             Dim oTableCacheG As System.Data.DataTable = Tables.Group_Master.Copy
             Tables.Group_Master.Clear()
-            Dim retValue = objService.UpdateClient(Me, workQEnvironment)
+            Dim retValue As Client = Nothing
+            Try
+                retValue = objService.UpdateClient(Me, workQEnvironment)
+            Catch
+                Tables.Client_Category.Merge(oTableCache)
+                Tables.Group_Master.Merge(oTableCacheG)
+                Throw
+            End Try
 
             ' Merging the held-back tables has to follow this replacement, or they would be
             ' discarded with the old Tables.
@@ -387,7 +397,7 @@ End Class
             Me.Tables.Client_Category.Merge(oTableCache)
             Me.Tables.Group_Master.Merge(oTableCacheG)
             ' The next Save then sends only later edits. If UpdateClient throws, both tables
-            ' stay empty.
+            ' are restored.
             Me.Tables.AcceptChanges()
 
             objService.Close()
