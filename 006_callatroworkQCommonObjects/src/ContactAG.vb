@@ -92,6 +92,7 @@ Public Class ContactAG : Inherits ObjectBase
             objService.Close()
             'Replace the current Contact object with the dataset returned by the service
             Me.Tables = dsReturned.Tables
+            Return True
         Catch ex As Exception
             ' Close on the failure path too, so a failed call does not leave the channel open.
             If Not objService Is Nothing Then objService.Close()
@@ -122,8 +123,11 @@ Public Class ContactAG : Inherits ObjectBase
                     ' The full result is merged into the partial cache. Whether overlapping
                     ' rows collapse or duplicate depends on the primary keys defined on the
                     ' view tables.
-                    dvReturnedView.DataCache.Merge(objService.GetContactsView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        dvReturnedView.DataCache.Merge(objService.GetContactsView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
 
@@ -297,7 +301,23 @@ Public Class ContactAG : Inherits ObjectBase
 
             'Pass the current Contact object to the Service and have the service return a dataset that is 
             'updated with the new or existing Contact
-            Dim dsReturned As Contact = objService.UpdateContact(Me, Me.workQEnvironment)
+            Dim dsReturned As Contact = Nothing
+            Try
+                dsReturned = objService.UpdateContact(Me, Me.workQEnvironment)
+            Catch
+                'Put the Ancillary tables back so the object keeps its lookup data
+                Me.Tables.Business_Category.Merge(dtBusiness_Cat)
+                Me.Tables.Client_Category.Merge(dtClient_Cat)
+                Me.Tables.User_Master.Merge(dtUser_Master)
+                Me.Tables.Contact_Methods.Merge(dtContact_Methods)
+                Me.Tables.Gender.Merge(dtGender)
+                Me.Tables.Title.Merge(dtTitle)
+                Me.Tables.Source.Merge(dtSource)
+                Me.Tables.Business_Master.Merge(dtBusiness)
+                Me.Tables.Group_Master.Merge(dtGroup_Master)
+                Me.Tables.Role_Master.Merge(dtRole_Master)
+                Throw
+            End Try
             'Replace the current Contact object with the dataset returned by the service
             Me.Tables = dsReturned.Tables
 
