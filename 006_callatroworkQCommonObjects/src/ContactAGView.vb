@@ -89,8 +89,8 @@ Imports System.Runtime.Serialization
                 strRowFilter &= DataCache.Tables(0).Columns(0).ColumnName & " = " & item & " OR "
             Next
 
-            ' An empty list leaves an empty string, and Remove then throws.
-            strRowFilter = strRowFilter.Remove(strRowFilter.Length - 4)
+            ' An empty list gives a filter that matches no rows.
+            If strRowFilter.Length = 0 Then strRowFilter = "1 = 0" Else strRowFilter = strRowFilter.Remove(strRowFilter.Length - 4)
             mdvDataView.RowFilter = strRowFilter
         End Set
     End Property
@@ -111,7 +111,7 @@ Imports System.Runtime.Serialization
                 ' At least one String or Integer column without "_ID" in its name must exist,
                 ' or Remove throws.
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
-                    strRowFilter &= "[" & oColumn.ColumnName & "] LIKE '%" & strSafeSearch & "%' OR "
+                    strRowFilter &= "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & strSafeSearch & "%' OR "
                 End If
             Next
 
