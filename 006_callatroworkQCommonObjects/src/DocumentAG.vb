@@ -152,6 +152,7 @@ Public Class DocumentAG : Inherits ObjectBase
             objService.Close()
             'Replace the current Document object with the dataset returned by the service
             Me.Tables = dsReturned.Tables
+            Return True
         Catch ex As Exception
             ' Close on the failure path too, so a failed call does not leave the channel open.
             If Not objService Is Nothing Then objService.Close()
@@ -179,8 +180,11 @@ Public Class DocumentAG : Inherits ObjectBase
                     ' Set only for the second request and reset afterwards, because the filter
                     ' belongs to the caller.
                     filter.ReturnAllResults = True
-                    dvReturnedView.DataCache.Merge(objService.GetDocumentsView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        dvReturnedView.DataCache.Merge(objService.GetDocumentsView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
 
@@ -232,6 +236,7 @@ Public Class DocumentAG : Inherits ObjectBase
             Me.Tables.AcceptChanges()
 
             objService.Close()
+            Return True
         Catch ex As Exception
             If Not objService Is Nothing Then
                 ' The state check avoids closing a channel that is already closed.
