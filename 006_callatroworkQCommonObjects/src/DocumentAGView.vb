@@ -80,8 +80,9 @@ Public Class DocumentAGView : Inherits ResultsView
                 ' and 7, the filter becomes "ID = 3 OR ID = 7".
                 strBuildView = strBuildView & Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & recID & " OR "
             Next
-            ' Strips the trailing " OR " left by the loop.
-            strBuildView = strBuildView.Remove(strBuildView.Length - 4)
+            ' Strips the trailing " OR " left by the loop; an empty list gives a filter that
+            ' matches no rows.
+            If strBuildView.Length = 0 Then strBuildView = "1 = 0" Else strBuildView = strBuildView.Remove(strBuildView.Length - 4)
             Me.mdvDataView.RowFilter = strBuildView
         End Set
     End Property
@@ -100,7 +101,7 @@ Public Class DocumentAGView : Inherits ResultsView
                 ' Only string and integer columns whose names lack "_ID" are searched, so key
                 ' columns never match the term.
                 If (col.DataType Is GetType(String) Or col.DataType Is GetType(Integer)) And col.ColumnName.Contains("_ID") = False Then
-                    strBuildView = strBuildView & "[" & col.ColumnName & "] LIKE '%" & strEscapedSearch & "%' OR "
+                    strBuildView = strBuildView & "Convert([" & col.ColumnName & "], 'System.String') LIKE '%" & strEscapedSearch & "%' OR "
                 End If
             Next
             strBuildView = strBuildView.Remove(strBuildView.Length - 4)
