@@ -54,9 +54,9 @@ Public Class DocumentSearchResult
                      Me.DataCache.Tables(0).Columns.Item(0).ColumnName +
                      " = " + CType(nID, String) + " OR "
             Next
-            ' This removes the trailing " OR ". An empty list leaves an empty string, so
-            ' Remove(-4) throws. A Nothing list fails in the loop above.
-            strFilter = strFilter.Remove(strFilter.Length - 4)
+            ' This removes the trailing " OR ". An empty list gives a filter that matches no
+            ' rows. A Nothing list fails in the loop above.
+            If strFilter.Length > 0 Then strFilter = strFilter.Remove(strFilter.Length - 4) Else strFilter = "1 = 0"
             mdvDataView.RowFilter = (strFilter)
         End Set
     End Property
@@ -74,8 +74,8 @@ Public Class DocumentSearchResult
                 ' If no column qualifies, the Remove below throws.
                 If (col.DataType Is GetType(String) Or col.DataType Is GetType(Integer)) _
                   And Not col.ColumnName.Contains("_ID") Then
-                    strFilter += "[" + col.ColumnName +
-                    "] LIKE '%" + strEscaped + "%' OR "
+                    strFilter += "Convert([" + col.ColumnName +
+                    "], 'System.String') LIKE '%" + strEscaped + "%' OR "
                 End If
             Next
             strFilter = strFilter.Remove(strFilter.Length - 4)
