@@ -56,7 +56,7 @@ Public Class DynamicOutcomeProviderEditor
             FrmEditor.ShowDialog()
             FrmEditor.Dispose()
             'Determine and return result.
-            If ParamCollection.Count = 1 AndAlso String.IsNullOrEmpty(ParamCollection(0).Key) And String.IsNullOrEmpty(ParamCollection(0).ParamValue) Then
+            If ParamCollection.Count = 1 AndAlso String.IsNullOrEmpty(ParamCollection(0).Key) AndAlso String.IsNullOrEmpty(ParamCollection(0).ParamValue) Then
                 ParamCollection.Clear()
                 Exit Sub
             End If
