@@ -10,7 +10,7 @@ Imports System.Xml.Serialization
 <Serializable()> _
 <workQTypeEditorAttribute(GetType(EmailAttachmentsTypeEditor))> _
 <workQExpandableProperty(True)> _
-<DataContract()> _
+<CollectionDataContract()> _
 Public Class EmailAttachments
     Inherits ObservableCollection(Of String)
 
