@@ -121,18 +121,18 @@ Public Module Extensions
 
 
     ''' <summary>
-    ''' ASCII encoding turns any character above 127 into "?", so such text does not survive a
-    ''' round trip through FromBase64.
+    ''' UTF-8 encoding keeps every character, so the text survives a round trip through
+    ''' FromBase64.
     ''' </summary>
     Private Function ToBase64(ByVal strInput As String) As String
-        Dim ascii As New System.Text.ASCIIEncoding()
+        Dim ascii As New System.Text.UTF8Encoding()
         Dim bytBuffer As Byte() = ascii.GetBytes(strInput)
         Dim base64 As String = Convert.ToBase64String(bytBuffer, 0, bytBuffer.Length)
         Return base64
     End Function
     Private Function FromBase64(ByVal strInput As String) As String
         Dim bytBuffer As Byte() = Convert.FromBase64String(strInput)
-        Dim ascii As New System.Text.ASCIIEncoding()
+        Dim ascii As New System.Text.UTF8Encoding()
         Dim strDecoded As String = ascii.GetString(bytBuffer, 0, bytBuffer.Length)
         Return strDecoded
     End Function
@@ -193,7 +193,7 @@ Public Module Extensions
         Try
             If Not String.IsNullOrEmpty(strEscapedXmlString) Then
 
-                Dim unescapedXml As String = strEscapedXmlString.Replace("&amp;", "&").Replace("&apos;", "'").Replace("&quot;", """").Replace("&gt;", ">").Replace("&lt;", "<")
+                Dim unescapedXml As String = strEscapedXmlString.Replace("&apos;", "'").Replace("&quot;", """").Replace("&gt;", ">").Replace("&lt;", "<").Replace("&amp;", "&")
 
                 dsDataSet.ReadXml(New StringReader(unescapedXml), XmlReadMode.ReadSchema)
 
