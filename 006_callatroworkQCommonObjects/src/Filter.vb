@@ -35,7 +35,7 @@ Public Class FilterEditor
             ' Both the full type name and the short name are accepted, except CustomObject,
             ' which matches only its full name. ManualParameterMapping is handled separately,
             ' and anything else throws.
-            Select Case DirectCast(EditObject, Filter).AppliesToType
+            Select Case theFilter.AppliesToType
                 Case "callatro.workQ.CommonObjects.Business", "Business"
                     theObj = New business(Environment)
                     ' The lookup object is loaded with a fresh filter for the current user,
@@ -55,7 +55,7 @@ Public Class FilterEditor
                     Dim newCustObjCriteria As New Filter
                     ' Only the ObjectName of the edited filter is copied, so the custom object
                     ' is looked up by name alone.
-                    newCustObjCriteria.ObjectName = DirectCast(EditObject, Filter).ObjectName
+                    newCustObjCriteria.ObjectName = theFilter.ObjectName
                     theObj = New CustomObject(Environment)
                     CType(theObj, CustomObject).GetCustomObject(newCustObjCriteria)
                 Case "ManualParameterMapping"
@@ -77,7 +77,7 @@ Public Class FilterEditor
 
 
             ' Create and default properties on the filter form
-            retFrm = GetFormByName("frmFilter", Environment, New Object() {theObj, EditObject, Environment, Environment.User_ID})
+            retFrm = GetFormByName("frmFilter", Environment, New Object() {theObj, theFilter, Environment, Environment.User_ID})
             retFrm.Title = "Workflow Trigger Filter"
             retFrm.WindowStartupLocation = WindowStartupLocation.CenterScreen
             retFrm.Topmost = True
