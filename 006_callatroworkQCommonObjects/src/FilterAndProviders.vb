@@ -56,14 +56,17 @@ Public Class Filter
         Set(value As String)
             ' The format has no escaping, so a key or value containing "-" or ":" is split
             ' wrongly. A Nothing value fails here, and an empty string gives an empty list.
-            Dim tParams = value.Split("-".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
+            ' A bound flag stored as -1, whose "-" is also the separator, is joined back onto
+            ' its entry as "1:" before the split.
+            Dim tParams = value.Replace("-1:", "1:").Split("-".ToCharArray, StringSplitOptions.RemoveEmptyEntries)
             Dim tList As New KeyOpValueList
             For i = 0 To tParams.Length - 1
                 Dim tStr = tParams(i).Split(":"c)
                 ' The operator is read as exactly one character, the second-last before ":". Every
                 ' entry comes back typed as Text, whatever type it had before.
                 tList.Add(tStr(0).Substring(0, tStr(0).Length - 2), CType(CStr(tStr(0)(tStr(0).Length - 2)), KeyOpValuePair.Operators), tStr(1), KeyOpValuePair.AvailableDataTypes.Text)
-                ' The last character before ":" is the bound flag. "0" parses back as False.
+                ' The last character before ":" is the bound flag. "0" parses back as False, "1"
+                ' as True.
                 tList(tList.Count - 1).IsGlobalParameterBound = CBool(CStr(tStr(0)(tStr(0).Length - 1)))
             Next
             ' Assigning to the WithEvents field rebinds ListChanged to the new list. The
