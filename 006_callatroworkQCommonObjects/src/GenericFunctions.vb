@@ -192,7 +192,7 @@ Public Class GenericFunctions
             Dim xmlSerializer As New XmlSerializer(type, "")
             Dim memoryStream As New MemoryStream
             Dim [object] As Object = New Object
-            Dim sw As New StreamWriter(memoryStream, System.Text.Encoding.Default)
+            Dim sw As New StreamWriter(memoryStream, System.Text.Encoding.UTF8)
             sw.Write(strXML)
             sw.Flush()
             memoryStream.Position = 0
@@ -202,12 +202,29 @@ Public Class GenericFunctions
             Throw New TraceableException(ex, "GenericFunctions", "DeSerialiseObjectFromXML")
         End Try
     End Function
+    Private Shared ReadOnly _dicXmlSerialisers As New Dictionary(Of String, XmlSerializer)
+    Private Shared Function GetXmlSerialiser(ByVal typSerialise As Type, ByVal arrExtraTypes() As Type) As XmlSerializer
+        Dim strKey As String = typSerialise.AssemblyQualifiedName
+        If arrExtraTypes IsNot Nothing Then
+            For Each typExtra In arrExtraTypes
+                strKey &= "|" & typExtra.AssemblyQualifiedName
+            Next
+        End If
+        SyncLock _dicXmlSerialisers
+            Dim objSerialiser As XmlSerializer = Nothing
+            If Not _dicXmlSerialisers.TryGetValue(strKey, objSerialiser) Then
+                objSerialiser = New XmlSerializer(typSerialise, arrExtraTypes)
+                _dicXmlSerialisers.Add(strKey, objSerialiser)
+            End If
+            Return objSerialiser
+        End SyncLock
+    End Function
     Public Shared Function DeSerialiseObjectFromXML(ByVal strXML As String, ByVal type As Type, ByVal extraTypes() As Type) As Object
         Try
-            Dim xmlSerializer As New XmlSerializer(type, extraTypes)
+            Dim xmlSerializer As XmlSerializer = GetXmlSerialiser(type, extraTypes)
             Dim memoryStream As New MemoryStream
             Dim [object] As Object = New Object
-            Dim sw As New StreamWriter(memoryStream, System.Text.Encoding.Default)
+            Dim sw As New StreamWriter(memoryStream, System.Text.Encoding.UTF8)
             sw.Write(strXML)
             sw.Flush()
             memoryStream.Position = 0
@@ -331,7 +348,7 @@ Public Class GenericFunctions
                                             typOldArrayItem Is GetType(Boolean) Or typOldArrayItem Is GetType(System.Delegate) Then
                                             arrNewValue(intNewArray) = arrOldValue(intNewArray)
                                         Else
-                                            arrNewValue(intNewArray) = System.Reflection.Assembly.GetExecutingAssembly.CreateInstance(typOldArrayItem.FullName)
+                                            arrNewValue(intNewArray) = Activator.CreateInstance(typNewArrayItem)
                                             arrNewValue(intNewArray) = QCast(arrOldValue(intNewArray), arrNewValue(intNewArray), IncludeBaseTypeProps)
                                         End If
                                     End If
@@ -339,8 +356,9 @@ Public Class GenericFunctions
                                 ReturnObject.GetType().GetProperties()(intEnd).SetValue(ReturnObject, arrNewValue, Nothing)
                             ElseIf TypeOf InitialObject.GetType().GetProperties()(intInit).GetValue(InitialObject, Nothing) Is DataSet Then
                                 dsCurrent = CType(InitialObject.GetType().GetProperties()(intInit).GetValue(InitialObject, Nothing), DataSet)
-                                dsNew = New DataSet 'dsNew is dataset in loop
-                                For Each itype In dsCurrent.GetType.GetProperties
+                                dsNew = CType(Activator.CreateInstance(typEnd_Prop), DataSet) 'dsNew is dataset in loop
+                                If dsNew.GetType Is GetType(DataSet) Then dsNew.Merge(dsCurrent)
+                                For Each itype In If(dsNew.GetType Is GetType(DataSet), New PropertyInfo() {}, dsCurrent.GetType.GetProperties)
                                     If TypeOf itype.GetValue(dsCurrent, Nothing) Is DataTable Then
                                         dtCurrent = CType(itype.GetValue(dsCurrent, Nothing), DataTable) 'dtCurrent is datatable in loop
                                         dtNew = CType(dsNew.GetType.GetProperty(itype.Name).GetValue(dsNew, Nothing), DataTable)
@@ -437,8 +455,12 @@ Public Class GenericFunctions
                                                 newDict.Add(QCast(oldDictEntry.Key, Activator.CreateInstance(newDictKeyType), IncludeBaseTypeProps), QCast(oldDictEntry.Value, Activator.CreateInstance(newDictValueType), IncludeBaseTypeProps))
                                             End If
                                         Next
+                                    Case "Nullable"
+                                        If typIni_Prop Is typEnd_Prop Then newValue = oldValue
                                 End Select
                                 ReturnObject.GetType().GetProperties()(intEnd).SetValue(ReturnObject, newValue, Nothing)
+                            ElseIf InitialObject.GetType.GetProperties()(intInit).GetValue(InitialObject, Nothing) Is Nothing Then
+                                ReturnObject.GetType().GetProperties()(intEnd).SetValue(ReturnObject, Nothing, Nothing)
                             Else
                                 'Custom Type
                                 ReturnObject.GetType().GetProperties()(intEnd).SetValue(ReturnObject, _
@@ -506,15 +528,20 @@ Public Class GenericFunctions
             encoder.Frames.Add(System.Windows.Media.Imaging.BitmapFrame.Create(renderTargetBitmap))
             Dim ms = New MemoryStream
             encoder.Save(ms)
-            Dim colorBitmap As Bitmap = New Bitmap(ms)
+            Dim streamBitmap As Bitmap = New Bitmap(ms)
+            Dim colorBitmap As Bitmap = New Bitmap(streamBitmap)
+            streamBitmap.Dispose()
             ms.Close()
             ms.Dispose()
             If useRectangle <> Nothing Then
+                Dim fullBitmap As Bitmap = colorBitmap
                 colorBitmap = colorBitmap.Clone(useRectangle, colorBitmap.PixelFormat)
+                fullBitmap.Dispose()
             End If
             Dim gdiBitmap As Bitmap = New Bitmap(((colorBitmap.Width * 2) + 5), ((colorBitmap.Height * 2) + 5), colorBitmap.PixelFormat)
             Dim gdiCanvas = Graphics.FromImage(colorBitmap)
             gdiCanvas.DrawRectangle(Pens.Black, 0, 0, colorBitmap.Width - 3, colorBitmap.Height - 3)
+            gdiCanvas.Dispose()
             Dim gdiDrawing As Graphics = Graphics.FromImage(gdiBitmap)
             gdiDrawing.DrawImage(colorBitmap, CSng(gdiBitmap.Width / 2 + 5), CSng(gdiBitmap.Height / 2 + 5), colorBitmap.Width, colorBitmap.Height)
             If effect <> Windows.DragDropEffects.None Then
@@ -522,6 +549,7 @@ Public Class GenericFunctions
             Else
                 Cursors.No.Draw(gdiDrawing, New Rectangle(gdiBitmap.Width / 2 - 15, gdiBitmap.Height / 2 - 15, 6, 6))
             End If
+            gdiDrawing.Dispose()
             Dim wpfCursor As System.Windows.Input.Cursor = CreateWPFCursor(gdiBitmap)
             colorBitmap.Dispose()
             gdiBitmap.Dispose()
@@ -536,7 +564,9 @@ Public Class GenericFunctions
             encoder.Frames.Add(System.Windows.Media.Imaging.BitmapFrame.Create(WPFBitmap))
             Dim ms = New MemoryStream
             encoder.Save(ms)
-            Dim colorBitmap As Bitmap = New Bitmap(ms)
+            Dim streamBitmap As Bitmap = New Bitmap(ms)
+            Dim colorBitmap As Bitmap = New Bitmap(streamBitmap)
+            streamBitmap.Dispose()
             ms.Close()
             ms.Dispose()
             Dim wpfCursor = CreateWPFCursor(colorBitmap)
@@ -592,6 +622,7 @@ Public Class GenericFunctions
             Throw New callatro.workQ.CommonObjects.TraceableException(ex, "callatro.workQ.CommonObjects.Generics", "CreateDrawingBitmapFromImage")
         Finally
             enc = Nothing
+            If bm IsNot Nothing Then bm.Dispose()
             bm = Nothing
         End Try
     End Function
@@ -602,10 +633,11 @@ Public Class GenericFunctions
         Dim Ds As IO.Stream = Nothing
         Try
             Ds = New IO.MemoryStream()
-            Using cds As New System.IO.Compression.DeflateStream(Ds, IO.Compression.CompressionMode.Compress)
+            Using cds As New System.IO.Compression.DeflateStream(Ds, IO.Compression.CompressionMode.Compress, True)
                 stream.CopyTo(cds) 'write cds to output
                 cds.Flush()
             End Using
+            Ds.Position = 0
         Catch ex As Exception
             Throw New TraceableException(ex, "callatro.workQ.CommonObjects.Generics", "DeflateStreram")
         End Try
@@ -627,7 +659,7 @@ Public Class GenericFunctions
     Public Shared Function DeflateString(ByVal strString As String) As Byte()
         Dim bytDeflatedString() As Byte = Nothing
         Try
-            Using ms As IO.MemoryStream = New IO.MemoryStream(System.Text.Encoding.ASCII.GetBytes(strString))
+            Using ms As IO.MemoryStream = New IO.MemoryStream(System.Text.Encoding.UTF8.GetBytes(strString))
                 Using msDeflated As IO.MemoryStream = DeflateStreram(ms)
                     bytDeflatedString = msDeflated.ToArray
                 End Using
@@ -648,7 +680,7 @@ Public Class GenericFunctions
         Try
             Using ms As IO.MemoryStream = New IO.MemoryStream(bytDeflatedString)
                 Using msInflated As IO.MemoryStream = InflateStream(ms)
-                    strInflatedString = System.Text.Encoding.ASCII.GetChars(msInflated.ToArray)
+                    strInflatedString = System.Text.Encoding.UTF8.GetChars(msInflated.ToArray)
                 End Using
             End Using
         Catch ex As Exception
