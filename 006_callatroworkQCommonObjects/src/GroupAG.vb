@@ -141,6 +141,7 @@ Public Class GroupAG : Inherits ObjectBase
             objService.Close()
             'Replace the current Group object with the dataset returned by the service
             Me.Tables = dsReturned.Tables
+            Return True
         Catch ex As Exception
             ' Close on the failure path too, so a failed call does not leave the channel open.
             If Not objService Is Nothing Then objService.Close()
@@ -199,6 +200,7 @@ Public Class GroupAG : Inherits ObjectBase
             Me.Tables.AcceptChanges()
             'Clean up
             objService.Close()
+            Return True
         Catch ex As Exception
             If Not objService Is Nothing Then
                 ' The state check avoids closing a channel that is already closed.
