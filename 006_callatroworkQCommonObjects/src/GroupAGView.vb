@@ -69,7 +69,11 @@ Public Class GroupAGView : Inherits ResultsView
                 strBuildView = strBuildView & Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & recID & " OR "
             Next
             ' Strips the trailing " OR " left by the loop.
-            strBuildView = strBuildView.Remove(strBuildView.Length - 4)
+            If strBuildView.Length > 0 Then
+                strBuildView = strBuildView.Remove(strBuildView.Length - 4)
+            Else
+                strBuildView = "1 = 0"
+            End If
             Me.mdvDataView.RowFilter = strBuildView
         End Set
     End Property
@@ -81,13 +85,14 @@ Public Class GroupAGView : Inherits ResultsView
         Set(ByVal Value As String)
             Me.mstrSearchString = Value
             Dim strBuildView As String = ""
-            ' Doubling single quotes keeps the term inside the quoted LIKE literal.
-            Dim strEscapedSearch As String = Replace(mstrSearchString, "'", "''")
+            ' Doubling single quotes keeps the term inside the quoted LIKE literal, and bracketing
+            ' the LIKE wildcards and brackets makes them match as plain text.
+            Dim strEscapedSearch As String = EscapeLikeValue(mstrSearchString)
             For Each col As DataColumn In Me.DataCache.Tables(0).Columns
                 ' Only string and integer columns whose names lack "_ID" are searched, so key
                 ' columns are excluded.
                 If (col.DataType Is GetType(String) Or col.DataType Is GetType(Integer)) And col.ColumnName.Contains("_ID") = False Then
-                    strBuildView = strBuildView & "[" & col.ColumnName & "] LIKE '%" & strEscapedSearch & "%' OR "
+                    strBuildView = strBuildView & "Convert([" & col.ColumnName & "], 'System.String') LIKE '%" & strEscapedSearch & "%' OR "
                 End If
             Next
             strBuildView = strBuildView.Remove(strBuildView.Length - 4)
@@ -99,6 +104,22 @@ Public Class GroupAGView : Inherits ResultsView
 #End Region 'Property(ies)
 
 #Region "Method(s)"
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     ''' <summary>
     ''' The service returns only matching IDs. Rows not already in DataCache cannot appear in
