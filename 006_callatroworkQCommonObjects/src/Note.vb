@@ -59,10 +59,9 @@ Imports System.ComponentModel
                 ' column named X, this builds "X = 5 OR X = 9 OR ".
                 strFilter = strFilter & DataCache.Tables(0).Columns(0).ColumnName & " = " & intID & " OR "
             Next
-            ' This strips the trailing " OR " (4 characters). The list must hold at least one
-            ' ID. An empty list leaves the string empty, so Remove gets -4 and throws
-            ' ArgumentOutOfRangeException.
-            strFilter = strFilter.Remove(strFilter.Length - 4)
+            ' This strips the trailing " OR " (4 characters). An empty list gets a filter
+            ' that matches no row, so the view shows nothing.
+            If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = strFilter
         End Set
     End Property
@@ -81,7 +80,7 @@ Imports System.ComponentModel
                     ' Quotes are doubled so a quote in the text stays literal in the
                     ' expression. An empty search text yields '%%', which matches any non-null
                     ' value.
-                    strFilter = strFilter & "[" & dataColumn.ColumnName & "] LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter = strFilter & "Convert([" & dataColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
                 End If
             Next
             ' If no column qualifies, the string is empty and Remove throws.
@@ -177,10 +176,13 @@ End Class
                     ' The filter belongs to the caller and would otherwise keep fetching every
                     ' row on later searches.
                     filter.ReturnAllResults = True
-                    ' The full result set is merged into the first cache. Where the table has
-                    ' a primary key, rows already present are updated rather than duplicated.
-                    objNoteView.DataCache.Merge(objNotes.GetNotesView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        ' The full result set is merged into the first cache. Where the table has
+                        ' a primary key, rows already present are updated rather than duplicated.
+                        objNoteView.DataCache.Merge(objNotes.GetNotesView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
             objNoteView.DataCache.Merge(objNoteView.DataCache)
