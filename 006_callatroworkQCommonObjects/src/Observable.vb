@@ -184,7 +184,12 @@ Public Class ObservableDictionary(Of Key, Val)
         MyBase.Add(key, value)
         ' Item Added Event 
         RaiseEvent ItemAdded(Me, New DictionaryItemAddedEventArgs(key, value, Count - 1))
-        RaiseEvent DictionaryChanged(Me, New NotifyCollectionChangedEventArgs(NotifyCollectionChangedAction.Add, key, Count - 1))
+        Dim index As Integer = 0
+        For Each k As Key In Me.Keys
+            If Me.Comparer.Equals(k, key) Then Exit For
+            index += 1
+        Next
+        RaiseEvent DictionaryChanged(Me, New NotifyCollectionChangedEventArgs(NotifyCollectionChangedAction.Add, New KeyValuePair(Of Key, Val)(key, value), index))
     End Sub
 
     ''' <summary>
