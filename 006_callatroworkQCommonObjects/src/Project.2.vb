@@ -37,6 +37,9 @@ Imports callatro.workQ.ServiceInterfaces
             dstData = objService.GetProjectRoles(intPMID, workQEnvironment)
         Catch ex As Exception
             Throw New TraceableException(ex, workQEnvironment, Me, "GetProjectRoles")
+        Finally
+            ' Close is the channel extension: it skips Nothing and aborts a channel that fails to close.
+            objService.Close()
         End Try
         Return dstData
 
