@@ -59,8 +59,8 @@ Imports System.ComponentModel
                 strFilter = strFilter & DataCache.Tables(0).Columns(0).ColumnName & " = " & intID & " OR "
             Next
             ' This removes the trailing " OR ". An empty ID list leaves nothing to remove, so
-            ' Remove(-4) throws ArgumentOutOfRangeException.
-            strFilter = strFilter.Remove(strFilter.Length - 4)
+            ' a filter that matches no rows is used instead.
+            If strFilter.Length > 0 Then strFilter = strFilter.Remove(strFilter.Length - 4) Else strFilter = "1 = 0"
             mdvDataView.RowFilter = strFilter
         End Set
     End Property
@@ -76,7 +76,7 @@ Imports System.ComponentModel
                 ' Only String and Integer columns whose names lack "_ID" are searched. Quotes
                 ' in the text are doubled so the expression stays valid.
                 If (dataColumn.DataType Is GetType(String) Or dataColumn.DataType Is GetType(Integer)) And Not dataColumn.ColumnName.Contains("_ID") Then
-                    strFilter = strFilter & "[" & dataColumn.ColumnName & "] LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter = strFilter & "Convert([" & dataColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
                 End If
             Next
             ' This throws when no column qualifies, for the same reason as the ID filter.
@@ -256,7 +256,14 @@ End Class
             Dim objTempPC As DataTable = Me.Tables.Project_Category.Copy
             Me.Tables.Project_Category.Clear()
 
-            Dim objActiveProject As Project = objProjects.UpdateProject(Me, Me.workQEnvironment)
+            Dim objActiveProject As Project = Nothing
+            Try
+                objActiveProject = objProjects.UpdateProject(Me, Me.workQEnvironment)
+            Catch
+                ' Puts the set-aside category rows back when the update does not complete.
+                Me.Tables.Project_Category.Merge(objTempPC)
+                Throw
+            End Try
 
             Me.Tables = objActiveProject.Tables
 
