@@ -79,13 +79,16 @@ Public Class RoleAG
                 "Do you want to get the remaining " & View.QtyResultsYielded - View.QtyResultsReturned & " from the server?", _
                 MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Search limit exceeded threshold") = MsgBoxResult.Yes Then
                     ' The flag is raised only for the follow-up call and lowered after it, because
-                    ' the filter belongs to the caller; if that call throws, the lowering is
-                    ' skipped and the filter keeps ReturnAllResults = True.
+                    ' the filter belongs to the caller; the Finally block lowers it even if that
+                    ' call throws.
                     filter.ReturnAllResults = True
-                    ' DataSet.Merge matches rows on primary keys where the tables define them, so
-                    ' rows already held are updated rather than added twice.
-                    View.DataCache.Merge(obj.GetRolesView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        ' DataSet.Merge matches rows on primary keys where the tables define them, so
+                        ' rows already held are updated rather than added twice.
+                        View.DataCache.Merge(obj.GetRolesView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
             View.DataCache.Merge(View.DataCache)
@@ -107,6 +110,7 @@ Public Class RoleAG
             Me.Tables = oRole.Tables
             Me.Tables.AcceptChanges()
             Extensions.Close(obj)
+            Return True
         Catch ex As Exception
             ' The state check skips closing a client that the success path already closed.
             If Not obj Is Nothing Then If obj.GetState <> ServiceModel.CommunicationState.Closed Then Extensions.Close(obj)
