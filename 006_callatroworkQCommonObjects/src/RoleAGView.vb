@@ -56,8 +56,12 @@ Imports System.ComponentModel
                 ' = 2 OR X = 7" once the trailing " OR " is removed.
                 strFilter = strFilter & DataCache.Tables(0).Columns(0).ColumnName & " = " & intID & " OR "
             Next
-            ' An empty ID list leaves the string empty, so Remove(-4) throws.
-            strFilter = strFilter.Remove(strFilter.Length - 4)
+            ' An empty ID list leaves the string empty, so a filter that matches no rows is used.
+            If strFilter.Length = 0 Then
+                strFilter = "1 = 0"
+            Else
+                strFilter = strFilter.Remove(strFilter.Length - 4)
+            End If
             mdvDataView.RowFilter = strFilter
         End Set
     End Property
@@ -73,7 +77,7 @@ Imports System.ComponentModel
                 ' Columns with "_ID" in the name are not searched, nor are types other than
                 ' String and Integer.
                 If (dataColumn.DataType Is GetType(String) Or dataColumn.DataType Is GetType(Integer)) And Not dataColumn.ColumnName.Contains("_ID") Then
-                    strFilter = strFilter & "[" & dataColumn.ColumnName & "] LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter = strFilter & "[" & dataColumn.ColumnName & "] LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
                 End If
             Next
             strFilter = strFilter.Remove(strFilter.Length - 4)
@@ -93,5 +97,21 @@ Imports System.ComponentModel
             Throw New TraceableException(ex, env, Me, "Search")
         End Try
     End Sub
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 End Class
