@@ -254,6 +254,7 @@ Public Class DocumentOutputEditor
             objEditor.ShowDialog()
             If Not String.IsNullOrEmpty(objEditor.mstrIDs) Then
                 mstrSelection = objEditor.mstrDescriptions
+                Me.EditObject = mstrSelection
             End If
 
         Catch ex As Exception
