@@ -76,9 +76,9 @@ Public Class TagAGView
                 strFilter &= Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & intVal & " OR "
             Next
             ' Removes the trailing " OR " (4 characters). An empty list leaves strFilter empty, so
-            ' Remove gets -4 and throws ArgumentOutOfRangeException; a Nothing list throws
+            ' a filter that matches no row is used instead; a Nothing list throws
             ' earlier, in the loop.
-            strFilter = strFilter.Remove(strFilter.Length - 4)
+            If strFilter.Length > 0 Then strFilter = strFilter.Remove(strFilter.Length - 4) Else strFilter = "1 = 0"
             mdvDataView.RowFilter = strFilter
         End Set
     End Property
@@ -96,7 +96,7 @@ Public Class TagAGView
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
                     ' Single quotes are doubled so the text stays inside one LIKE literal: O'Brien
                     ' becomes O''Brien.
-                    strFilter = strFilter & "[" & oColumn.ColumnName & "] LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
                 End If
             Next
             ' If no column qualifies, strFilter is empty and Remove throws. This RowFilter
