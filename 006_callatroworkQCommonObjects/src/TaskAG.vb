@@ -74,9 +74,12 @@ Public Class TaskAGView
                 ' and 40 become "Task_ID = 12 OR Task_ID = 40" after the trim below.
                 strFilter &= Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & intVal & " OR "
             Next
-            ' At least one ID is required: with none, Remove(-4) throws
-            ' ArgumentOutOfRangeException.
-            strFilter = strFilter.Remove(strFilter.Length - 4)
+            ' With no IDs the filter matches no rows.
+            If strFilter.Length = 0 Then
+                strFilter = "1 = 0"
+            Else
+                strFilter = strFilter.Remove(strFilter.Length - 4)
+            End If
             mdvDataView.RowFilter = strFilter
         End Set
     End Property
@@ -92,7 +95,7 @@ Public Class TaskAGView
                 ' Columns whose names contain "_ID" are left out of the text search.
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
                     ' Doubling single quotes keeps the search text a single LIKE literal.
-                    strFilter = strFilter & "[" & oColumn.ColumnName & "] LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
                 End If
             Next
             ' Needs at least one qualifying column, or Remove throws; this RowFilter replaces any
@@ -279,9 +282,23 @@ Public Class TaskAG
             Me.Tables.Activity_Master.Clear()
             Dim dtContact As DataTable = Me.Tables.Contact_Master.Copy
             Me.Tables.Contact_Master.Clear()
-            ' Only the task rows go to the service. If UpdateTask throws, Me.Tables keeps these
-            ' tables empty and the copies are lost with the exception.
-            Dim oTask As Task = obj.UpdateTask(Me, Me.workQEnvironment)
+            ' Only the task rows go to the service. If UpdateTask throws, the copies are merged
+            ' back into the cleared tables before the exception propagates.
+            Dim oTask As Task = Nothing
+            Try
+                oTask = obj.UpdateTask(Me, Me.workQEnvironment)
+            Catch
+                Me.Tables.Client_Master.Merge(dtClient)
+                Me.Tables.Outcome_Master.Merge(dtOutcome)
+                Me.Tables.Task_Reasons.Merge(dtReasons)
+                Me.Tables.Global_Bindings.Merge(dtGlobalBindings)
+                Me.Tables.Priority.Merge(dtPriority)
+                Me.Tables.Business_Master.Merge(dtBusiness)
+                Me.Tables.User_Master.Merge(dtUsers)
+                Me.Tables.Activity_Master.Merge(dtStatus)
+                Me.Tables.Contact_Master.Merge(dtContact)
+                Throw
+            End Try
             ' The merges below go into the tables of the returned object, not the ones cleared
             ' above.
             Me.Tables = oTask.Tables
