@@ -108,10 +108,13 @@ Public Class UserAG
                 If MsgBox("Current User search has yielded " & objView.QtyResultsYielded & " results." & Environment.NewLine & objView.QtyResultsReturned & " were returned." & Environment.NewLine & "Do you want to get the remaining " & objView.QtyResultsYielded - objView.QtyResultsReturned & " from the server?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Search limit exceeded threshold") = MsgBoxResult.Yes Then
                     ' ReturnAllResults is set only for this second request.
                     filter.ReturnAllResults = True
-                    objView.DataCache.Merge(svcUsers.GetUsersView(filter, env).DataCache)
-                    ' Resetting the flag stops the caller's filter from carrying ReturnAllResults
-                    ' into later searches.
-                    filter.ReturnAllResults = False
+                    Try
+                        objView.DataCache.Merge(svcUsers.GetUsersView(filter, env).DataCache)
+                    Finally
+                        ' Resetting the flag stops the caller's filter from carrying ReturnAllResults
+                        ' into later searches.
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
             objView.DataCache.Merge(objView.DataCache)
@@ -206,7 +209,14 @@ Public Class UserAG
 
             Me.Tables.User_Location.Clear()
 
-            Dim objNewUser As User = svcUser.UpdateUser(Me, Me.workQEnvironment)
+            Dim objNewUser As User = Nothing
+            Try
+                objNewUser = svcUser.UpdateUser(Me, Me.workQEnvironment)
+            Catch
+                ' Puts the set-aside location rows back when the update does not complete.
+                Me.Tables.User_Location.Merge(dtUser_Location)
+                Throw
+            End Try
 
             Me.Tables = objNewUser.Tables
 
