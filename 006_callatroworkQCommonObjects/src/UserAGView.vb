@@ -70,9 +70,8 @@ Public Class UserAGView
             For Each intVal As Integer In mlstIDFilter
                 strFilter &= Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & intVal & " OR "
             Next
-            ' Trims the last " OR "; an empty ID list makes Remove throw
-            ' ArgumentOutOfRangeException.
-            strFilter = strFilter.Remove(strFilter.Length - 4)
+            ' Trims the last " OR "; an empty ID list yields a filter that matches no rows.
+            If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = strFilter
         End Set
     End Property
@@ -88,7 +87,7 @@ Public Class UserAGView
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
                     ' Quotes are doubled to keep the LIKE literal intact; "_ID" columns are
                     ' skipped.
-                    strFilter = strFilter & "[" & oColumn.ColumnName & "] LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
                 End If
             Next
             ' With no qualifying column this throws; whichever of IDFilter and SearchString is set
