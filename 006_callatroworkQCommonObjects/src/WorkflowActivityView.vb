@@ -58,9 +58,9 @@ Public Class WorkflowActivityView
                 strFilterString &= Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & OrgID & " OR "
             Next
 
-            ' Cuts the trailing " OR " (4 characters). An empty list leaves an empty string, and
-            ' Remove then throws ArgumentOutOfRangeException.
-            strFilterString = strFilterString.Remove(strFilterString.Length - 4)
+            ' Cuts the trailing " OR " (4 characters). An empty list gets a filter that matches
+            ' no row, so the view shows nothing.
+            If strFilterString.Length > 0 Then strFilterString = strFilterString.Remove(strFilterString.Length - 4) Else strFilterString = "1 = 0"
             Me.mdvDataView.RowFilter = strFilterString
         End Set
     End Property
