@@ -17,11 +17,10 @@ Public Class GenericFilterSearch
             DS = ExecProcGetCustomFieldsByBinding(strOwnerObject, workQEnvironment)
 
             ' Only the first binding row is read. Nothing is returned when there is no row or
-            ' CustomFields is empty. A NULL value makes CStr throw, which surfaces as a
-            ' TraceableException.
+            ' CustomFields is empty or NULL.
             If DS.Tables(0).Rows.Count > 0 Then
                 'If these are not empty
-                If Not String.IsNullOrEmpty(CStr(DS.Tables(0).Rows(0)("CustomFields"))) Then
+                If DS.Tables(0).Rows(0)("CustomFields") IsNot DBNull.Value AndAlso Not String.IsNullOrEmpty(CStr(DS.Tables(0).Rows(0)("CustomFields"))) Then
                     arrCustomFields = callatro.workQ.CommonObjects.KeyOpValueList.LoadFromXmlForMultipleGroups(CStr(DS.Tables(0).Rows(0)("CustomFields")))
                 End If
 
@@ -1213,6 +1212,9 @@ Public Class GenericFilterSearch
                 Con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                Con.Close()
+            End If
             Throw ex
         End Try
 
