@@ -55,6 +55,8 @@ Partial Public Class TableHandlers
 
 		Catch ex As Exception
 			Throw ex
+		Finally
+			If conTemp Is Nothing Then conThisNewConnection.Close()
 		End Try
 		Return dsThis
 	End Function
@@ -344,6 +346,8 @@ Partial Public Class TableHandlers
 
 		Catch ex As Exception
 			Throw ex
+		Finally
+			If conTemp Is Nothing Then conThisNewConnection.Close()
 		End Try
 		Return dsThis
 	End Function
@@ -946,6 +950,8 @@ Partial Public Class TableHandlers
 
 		Catch ex As Exception
 			Throw ex
+		Finally
+			If conTemp Is Nothing Then conThisNewConnection.Close()
 		End Try
 		Return dsThis
 	End Function
