@@ -200,6 +200,10 @@ Partial Public Class TableHandlers
 
         Catch e As Exception
              Throw e
+        Finally
+            If conTemp Is Nothing Then
+                conTemp2.Close()
+            End If
         End Try
 
         Return Ds
@@ -517,6 +521,10 @@ Partial Public Class TableHandlers
             End If
         Catch e As Exception
              Throw e
+        Finally
+            If conTemp Is Nothing Then
+                conTemp2.Close()
+            End If
         End Try
 
         Return Ds
