@@ -43,7 +43,9 @@ Partial Public Class TableHandlers
         Catch e As Exception
             Throw e
         Finally
-
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         ' An unknown key gives an empty "Document" table, not Nothing.
@@ -204,7 +206,9 @@ Partial Public Class TableHandlers
         Catch e As Exception
             Throw e
         Finally
-
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         Return ds
@@ -318,7 +322,9 @@ Partial Public Class TableHandlers
         Catch e As Exception
             Throw e
         Finally
-
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         Return ds
@@ -430,7 +436,9 @@ Partial Public Class TableHandlers
         Catch e As Exception
             Throw e
         Finally
-
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         Return ds
