@@ -142,6 +142,9 @@ Partial Public Class TableHandlers
                 conMain.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conMain.Close()
+            End If
             Throw ex
         End Try
 
@@ -288,6 +291,9 @@ Partial Public Class TableHandlers
                 conMain.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conMain.Close()
+            End If
             Throw ex
         End Try
 
@@ -332,6 +338,9 @@ Partial Public Class TableHandlers
                 conMain.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conMain.Close()
+            End If
             Throw ex
         End Try
 
@@ -379,6 +388,9 @@ Partial Public Class TableHandlers
                 conMain.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conMain.Close()
+            End If
             Throw ex
         End Try
 
