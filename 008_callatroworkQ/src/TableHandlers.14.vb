@@ -63,11 +63,12 @@ Partial Public Class TableHandlers
             ' ApplyDsToGender looks up the table by the name "Gender", so the two names must
             ' match.
             da.Fill(ds, "Gender")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
 
@@ -153,7 +154,7 @@ Partial Public Class TableHandlers
           False, 0, 0, "GenderDesc", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter( _
          "@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, _
-           False, 0, 0, "Gender_ID", DataRowVersion.Current, 0))
+           False, 0, 0, "Gender_ID", DataRowVersion.Original, 0))
         ' The description as it was loaded goes in @OGenderDesc, next to the new one in
         ' @GenderDesc, so the procedure receives both.
         da.UpdateCommand.Parameters.Add(New SqlParameter( _
