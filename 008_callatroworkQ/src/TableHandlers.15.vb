@@ -60,6 +60,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -117,6 +120,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -168,6 +174,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -220,6 +229,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -270,6 +282,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -319,6 +334,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -369,6 +387,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -418,6 +439,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -468,6 +492,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -516,6 +543,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -566,6 +596,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -615,6 +648,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -665,6 +701,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -714,6 +753,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
@@ -763,6 +805,9 @@ Partial Public Class TableHandlers
                 conNew.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                conNew.Close()
+            End If
             'LEAVE THIS:
             Throw ex
         End Try
