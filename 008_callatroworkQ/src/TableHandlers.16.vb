@@ -261,6 +261,9 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
             Throw ex
         End Try
 
@@ -445,6 +448,9 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
             Throw ex
         End Try
 
@@ -661,6 +667,9 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
             Throw ex
         End Try
 
