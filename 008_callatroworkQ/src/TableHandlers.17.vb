@@ -180,6 +180,10 @@ Partial Public Class TableHandlers
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         Return ds
@@ -346,6 +350,10 @@ Partial Public Class TableHandlers
 
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         Return ds
