@@ -134,11 +134,12 @@ Partial Public Class TableHandlers
             ' matches, and the caller gets zero rows rather than a missing table.
             adapter.FillSchema(ds, SchemaType.Source, "Outcome_Master")
             adapter.Fill(ds, "Outcome_Master")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conLocal.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
         Return ds
@@ -251,11 +252,12 @@ Partial Public Class TableHandlers
             ' matches.
             adapter.FillSchema(ds, SchemaType.Source, "Permission_Level")
             adapter.Fill(ds, "Permission_Level")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conLocal.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
         Return ds
@@ -366,11 +368,12 @@ Partial Public Class TableHandlers
             ' matches.
             adapter.FillSchema(ds, SchemaType.Source, "Priority")
             adapter.Fill(ds, "Priority")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conLocal.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
         Return ds
@@ -481,11 +484,12 @@ Partial Public Class TableHandlers
             ' matches.
             adapter.FillSchema(ds, SchemaType.Source, "ProcessMonitorActivities")
             adapter.Fill(ds, "ProcessMonitorActivities")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conLocal.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
         Return ds
