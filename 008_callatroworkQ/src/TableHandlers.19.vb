@@ -32,11 +32,12 @@ Partial Class TableHandlers
             ' duplicates.
             ad.FillSchema(ds, SchemaType.Source, "ProcessMonitorActivities")
             ad.Fill(ds, "ProcessMonitorActivities")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -64,11 +65,12 @@ Partial Class TableHandlers
             ' source's primary key.
             ad.FillSchema(ds, SchemaType.Source, "ProcessMonitorActivityInstances")
             ad.Fill(ds, "ProcessMonitorActivityInstances")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -94,11 +96,12 @@ Partial Class TableHandlers
             End If
             ad.FillSchema(ds, SchemaType.Source, "ProcessMonitorActivityInstances")
             ad.Fill(ds, "ProcessMonitorActivityInstances")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -124,11 +127,12 @@ Partial Class TableHandlers
             End If
             ad.FillSchema(ds, SchemaType.Source, "ProcessMonitorWorkflowInstances")
             ad.Fill(ds, "ProcessMonitorWorkflowInstances")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -153,11 +157,12 @@ Partial Class TableHandlers
             End If
             ad.FillSchema(ds, SchemaType.Source, "ProcessMonitorWorkflowInstances")
             ad.Fill(ds, "ProcessMonitorWorkflowInstances")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -182,11 +187,12 @@ Partial Class TableHandlers
             End If
             ad.FillSchema(ds, SchemaType.Source, "ProcessMonitorWorkflows")
             ad.Fill(ds, "ProcessMonitorWorkflows")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -211,11 +217,12 @@ Partial Class TableHandlers
             End If
             ad.FillSchema(ds, SchemaType.Source, "ProcessMonitorWorkflows")
             ad.Fill(ds, "ProcessMonitorWorkflows")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -241,11 +248,12 @@ Partial Class TableHandlers
             End If
             ad.FillSchema(ds, SchemaType.Source, "Project_Category")
             ad.Fill(ds, "Project_Category")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -356,11 +364,12 @@ Partial Class TableHandlers
             End If
             ad.FillSchema(ds, SchemaType.Source, "Project_Master")
             ad.Fill(ds, "Project_Master")
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
         Return ds
     End Function
