@@ -36,6 +36,9 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
             Throw ex
         End Try
 
@@ -82,7 +85,7 @@ Partial Public Class TableHandlers
         SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@MethodDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "MethodDesc", DataRowVersion.Current, 0))
         ' The O-prefixed values are the originals. MethodCode is declared at 20 characters and
         ' MethodDesc at 50, and longer strings are cut to those sizes when sent.
-        SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PrefContact_ID", DataRowVersion.Current, 0))
+        SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PrefContact_ID", DataRowVersion.Original, 0))
         SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@OMethodCode", SqlDbType.NVarChar, 20, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "MethodCode", DataRowVersion.Original, 0))
         SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@OMethodDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "MethodDesc", DataRowVersion.Original, 0))
         SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@PrefContact_ID", SqlDbType.Int, 16, ParameterDirection.Output, False, CType(0, Byte), CType(0, Byte), "PrefContact_ID", DataRowVersion.Current, 0))
