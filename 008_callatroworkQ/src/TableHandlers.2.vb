@@ -236,6 +236,9 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
             Throw ex
         End Try
 
@@ -409,6 +412,9 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
             Throw ex
         End Try
 
