@@ -42,10 +42,11 @@ Partial Public Class TableHandlers
             ' ApplyDsToRightClickManager_Master looks up, or that lookup returns Nothing.
             adpLocal.FillSchema(dsLocal, SchemaType.Source, "RightClickManager_Master")
             adpLocal.Fill(dsLocal, "RightClickManager_Master")
-            If conTemp Is Nothing Then conLocal.Close()
 
         Catch excError As Exception
             Throw excError
+        Finally
+            If conTemp Is Nothing Then conLocal.Close()
         End Try
 
         Return dsLocal
@@ -166,10 +167,11 @@ Partial Public Class TableHandlers
             ' "Role_Contact" is the name the save method expects.
             adpLocal.FillSchema(dsLocal, SchemaType.Source, "Role_Contact")
             adpLocal.Fill(dsLocal, "Role_Contact")
-            If conTemp Is Nothing Then conLocal.Close()
 
         Catch excError As Exception
             Throw excError
+        Finally
+            If conTemp Is Nothing Then conLocal.Close()
         End Try
 
         Return dsLocal
@@ -269,10 +271,11 @@ Partial Public Class TableHandlers
             ' save method looks the table up by this same name.
             adpLocal.FillSchema(dsLocal, SchemaType.Source, "Role_Master")
             adpLocal.Fill(dsLocal, "Role_Master")
-            If conTemp Is Nothing Then conLocal.Close()
 
         Catch excError As Exception
             Throw excError
+        Finally
+            If conTemp Is Nothing Then conLocal.Close()
         End Try
 
         Return dsLocal
@@ -388,10 +391,11 @@ Partial Public Class TableHandlers
             ' "Role_Project" is the name later code must use to find it.
             adpLocal.FillSchema(dsLocal, SchemaType.Source, "Role_Project")
             adpLocal.Fill(dsLocal, "Role_Project")
-            If conTemp Is Nothing Then conLocal.Close()
 
         Catch excError As Exception
             Throw excError
+        Finally
+            If conTemp Is Nothing Then conLocal.Close()
         End Try
 
         Return dsLocal
