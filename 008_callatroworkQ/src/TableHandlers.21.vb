@@ -136,11 +136,12 @@ Partial Public Class TableHandlers
             daLocal.FillSchema(dsLocal, SchemaType.Source, "Role_User")
             daLocal.Fill(dsLocal, "Role_User")
 
+        Catch e As Exception
+            Throw e
+        Finally
             If conTemp Is Nothing Then
                 conLocal.Close()
             End If
-        Catch e As Exception
-            Throw e
         End Try
 
         Return dsLocal
@@ -254,11 +255,12 @@ Partial Public Class TableHandlers
             daLocal.FillSchema(dsLocal, SchemaType.Source, "Source")
             daLocal.Fill(dsLocal, "Source")
 
+        Catch e As Exception
+            Throw e
+        Finally
             If conTemp Is Nothing Then
                 conLocal.Close()
             End If
-        Catch e As Exception
-            Throw e
         End Try
 
         Return dsLocal
@@ -373,11 +375,12 @@ Partial Public Class TableHandlers
             daLocal.FillSchema(dsLocal, SchemaType.Source, "Studio_Tool_Category")
             daLocal.Fill(dsLocal, "Studio_Tool_Category")
 
+        Catch e As Exception
+            Throw e
+        Finally
             If conTemp Is Nothing Then
                 conLocal.Close()
             End If
-        Catch e As Exception
-            Throw e
         End Try
 
         Return dsLocal
