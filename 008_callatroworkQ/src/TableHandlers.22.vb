@@ -149,13 +149,14 @@ Partial Public Class TableHandlers
             ' edits are checked against those limits.
             Da.FillSchema(Ds, SchemaType.Source, "Studio_Toolbox_Detail")
             Da.Fill(Ds, "Studio_Toolbox_Detail")
+        Catch ex As Exception
+            Throw (ex)
+        Finally
             ' Only a connection opened here is closed. A connection passed in is left as the
             ' caller had it.
             If conTemp Is Nothing Then
                 Con.Close()
             End If
-        Catch ex As Exception
-            Throw (ex)
         End Try
 
 
@@ -311,11 +312,12 @@ Partial Public Class TableHandlers
             ' column limits.
             Da.FillSchema(Ds, SchemaType.Source, "Studio_Toolbox_GBinding_XRef")
             Da.Fill(Ds, "Studio_Toolbox_GBinding_XRef")
+        Catch ex As Exception
+            Throw (ex)
+        Finally
             If conTemp Is Nothing Then
                 Con.Close()
             End If
-        Catch ex As Exception
-            Throw (ex)
         End Try
 
 
