@@ -58,12 +58,12 @@ Partial Public Class TableHandlers
             ' The table name must stay "Studio_Toolbox_Group" because
             ' ApplyDsToStudio_Toolbox_Group looks the table up by this exact name.
             daTemp.Fill(dsTemp, "Studio_Toolbox_Group")
-
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conThis.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
 
@@ -238,12 +238,12 @@ Partial Public Class TableHandlers
             ' ApplyDsToStudio_Toolbox_Tools looks up.
             daTemp.FillSchema(dsTemp, SchemaType.Source, "Studio_Toolbox_Tools")
             daTemp.Fill(dsTemp, "Studio_Toolbox_Tools")
-
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conThis.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
 
@@ -425,12 +425,12 @@ Partial Public Class TableHandlers
             ' ApplyDsToStudio_Toolbox_Type looks up.
             daTemp.FillSchema(dsTemp, SchemaType.Source, "Studio_Toolbox_Type")
             daTemp.Fill(dsTemp, "Studio_Toolbox_Type")
-
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conThis.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
 
@@ -587,12 +587,12 @@ Partial Public Class TableHandlers
             ' types; callers find the table by the name "Tag".
             daTemp.FillSchema(dsTemp, SchemaType.Source, "Tag")
             daTemp.Fill(dsTemp, "Tag")
-
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conThis.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
 
