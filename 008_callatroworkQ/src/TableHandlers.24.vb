@@ -141,12 +141,12 @@ Partial Public Class TableHandlers
             daTag_Weight.FillSchema(dsPlaceBinding, SchemaType.Source, "Tag_Weight")
             daTag_Weight.Fill(dsPlaceBinding, "Tag_Weight")
 
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conPlaceBinding.Close()
             End If
-
-        Catch ex As Exception
-            Throw ex
         End Try
 
         Return dsPlaceBinding
@@ -287,12 +287,12 @@ Partial Public Class TableHandlers
             daTask_Detail.FillSchema(dsPlaceBinding, SchemaType.Source, "Task_Detail")
             daTask_Detail.Fill(dsPlaceBinding, "Task_Detail")
 
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 conPlaceBinding.Close()
             End If
-
-        Catch ex As Exception
-            Throw ex
         End Try
 
         Return dsPlaceBinding
