@@ -226,13 +226,14 @@ Partial Public Class TableHandlers
 			' no table.
 			adapt.FillSchema(ds, SchemaType.Source, "Task_Master")
 			adapt.Fill(ds, "Task_Master")
+		Catch ex As Exception
+			Throw ex
+		Finally
 			' Only a connection opened here is closed; a caller's connection stays as it was
 			' passed.
 			If conTemp Is Nothing Then
 				con.Close()
 			End If
-		Catch ex As Exception
-			Throw ex
 		End Try
 		Return ds
 	End Function
