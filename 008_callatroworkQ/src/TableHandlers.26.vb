@@ -89,7 +89,7 @@ Partial Public Class TableHandlers
         ' From here on, each column's Original value is sent next to its current value, so the
         ' procedure gets the row both as loaded and as edited. The @O names must stay paired with
         ' the same source columns as the current-value parameters.
-        oDA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "TaskMast_ID", DataRowVersion.Current, 0))
+        oDA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "TaskMast_ID", DataRowVersion.Original, 0))
         oDA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OTaskSubject", SqlDbType.NVarChar, 200, ParameterDirection.Input, False, 0, 0, "TaskSubject", DataRowVersion.Original, 0))
         oDA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OGBinding_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "GBinding_ID", DataRowVersion.Original, 0))
         oDA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OAM_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "AM_ID", DataRowVersion.Original, 0))
