@@ -40,11 +40,12 @@ Partial Public Class TableHandlers
             ' ApplyDsToTask_Reasons reads, so this result can be edited and passed back to it.
             da.FillSchema(ds, SchemaType.Source, "Task_Reasons")
             da.Fill(ds, "Task_Reasons")
+        Catch ex As System.Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As System.Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -164,11 +165,12 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "TaskHighPriorityCount_View")
             da.Fill(ds, "TaskHighPriorityCount_View")
+        Catch ex As System.Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As System.Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -199,11 +201,12 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "TaskHighPriorityCount_View")
             da.Fill(ds, "TaskHighPriorityCount_View")
+        Catch ex As System.Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As System.Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -235,11 +238,12 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "TaskLowPriorityCount_View")
             da.Fill(ds, "TaskLowPriorityCount_View")
+        Catch ex As System.Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As System.Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -269,11 +273,12 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "TaskLowPriorityCount_View")
             da.Fill(ds, "TaskLowPriorityCount_View")
+        Catch ex As System.Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As System.Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -304,11 +309,12 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "TaskMediumPriorityCount_View")
             da.Fill(ds, "TaskMediumPriorityCount_View")
+        Catch ex As System.Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As System.Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -338,11 +344,12 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "TaskMediumPriorityCount_View")
             da.Fill(ds, "TaskMediumPriorityCount_View")
+        Catch ex As System.Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As System.Exception
-            Throw ex
         End Try
         Return ds
     End Function
@@ -373,11 +380,12 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "Template_Master")
             da.Fill(ds, "Template_Master")
+        Catch ex As System.Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As System.Exception
-            Throw ex
         End Try
         Return ds
     End Function
