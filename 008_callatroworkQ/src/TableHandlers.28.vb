@@ -200,11 +200,12 @@ Partial Public Class TableHandlers
             ' The table name must stay TimeSheet_Master, because ApplyDsToTimeSheet_Master finds
             ' the table by that exact name.
             daReturn.Fill(dsReturn, "TimeSheet_Master")
-            If conTemp Is Nothing Then conProcess.Close()
 
         Catch ex As Exception
             Throw (ex)  '  we will jump to the funtion exit point and pass the exception back to the caller.
 
+        Finally
+            If conTemp Is Nothing Then conProcess.Close()
         End Try
 
         Return dsReturn
@@ -341,11 +342,12 @@ Partial Public Class TableHandlers
             ' and comes back empty when no record has intTSR_ID.
             daReturn.FillSchema(dsReturn, SchemaType.Source, "TimeSheet_Record")
             daReturn.Fill(dsReturn, "TimeSheet_Record")
-            If conTemp Is Nothing Then conProcess.Close()
 
         Catch ex As Exception
             Throw (ex)  '  we will jump to the funtion exit point and pass the exception back to the caller.
 
+        Finally
+            If conTemp Is Nothing Then conProcess.Close()
         End Try
 
         Return dsReturn
