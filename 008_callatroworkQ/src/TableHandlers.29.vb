@@ -210,12 +210,12 @@ Partial Public Class TableHandlers
             ' Rows.Count.
             objDA.FillSchema(objDS, SchemaType.Source, "TimeSheet_Record_Type")
             objDA.Fill(objDS, "TimeSheet_Record_Type")
-
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
 
@@ -393,12 +393,12 @@ Partial Public Class TableHandlers
             ' Title table is empty but present.
             objDA.FillSchema(objDS, SchemaType.Source, "Title")
             objDA.Fill(objDS, "Title")
-
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
         ' return the dataset
@@ -558,12 +558,12 @@ Partial Public Class TableHandlers
             ' User_Activity table is empty but present.
             objDA.FillSchema(objDS, SchemaType.Source, "User_Activity")
             objDA.Fill(objDS, "User_Activity")
-
+        Catch ex As Exception
+            Throw ex
+        Finally
             If conTemp Is Nothing Then
                 con.Close()
             End If
-        Catch ex As Exception
-            Throw ex
         End Try
 
 
