@@ -182,11 +182,11 @@ Partial Public Class TableHandlers
             objDatAdapter.FillSchema(dts, SchemaType.Source, "User_Docking_Controls")
             ' An unknown key gives a table with its schema and zero rows, not an error.
             objDatAdapter.Fill(dts, "User_Docking_Controls")
-
-            ' A caller-supplied connection is left open, because its owner may still need it.
-            If conTemp Is Nothing Then objConnection.Close()
         Catch exp As Exception
             Throw exp
+        Finally
+            ' A caller-supplied connection is left open, because its owner may still need it.
+            If conTemp Is Nothing Then objConnection.Close()
         End Try
 
         Return dts
@@ -326,10 +326,10 @@ Partial Public Class TableHandlers
             objDatAdapter.FillSchema(dts, SchemaType.Source, "User_Filter")
             ' An unknown key returns an empty User_Filter table, not an error.
             objDatAdapter.Fill(dts, "User_Filter")
-
-            If conTemp Is Nothing Then objConnection.Close()
         Catch exp As Exception
             Throw exp
+        Finally
+            If conTemp Is Nothing Then objConnection.Close()
         End Try
 
         Return dts
@@ -490,10 +490,10 @@ Partial Public Class TableHandlers
             objDatAdapter.FillSchema(dts, SchemaType.Source, "User_Location")
             ' An unknown key returns an empty User_Location table, not an error.
             objDatAdapter.Fill(dts, "User_Location")
-
-            If conTemp Is Nothing Then objConnection.Close()
         Catch exp As Exception
             Throw exp
+        Finally
+            If conTemp Is Nothing Then objConnection.Close()
         End Try
 
         Return dts
