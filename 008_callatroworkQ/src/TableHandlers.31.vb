@@ -148,9 +148,10 @@ Partial Public Class TableHandlers
             ' checked against the schema.
             da.FillSchema(ds, SchemaType.Source, "User_Master")
             da.Fill(ds, "User_Master")
-            If conTemp Is Nothing Then conTestHarnass.Close()
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then conTestHarnass.Close()
         End Try
 
         ExecProcSelectUser_MasterByID = ds
@@ -302,9 +303,10 @@ Partial Public Class TableHandlers
             ' Schema before data, for the same key-merge reason as in the User_Master load.
             da.FillSchema(ds, SchemaType.Source, "User_Preferences")
             da.Fill(ds, "User_Preferences")
-            If conTemp Is Nothing Then conTestHarnass.Close()
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then conTestHarnass.Close()
         End Try
 
         ExecProcSelectUser_PreferencesByID = ds
