@@ -37,9 +37,10 @@ Partial Public Class TableHandlers
             da.FillSchema(ds, SchemaType.Source, "Workflow_Event_Trigger")
             ' This is the second run of the procedure, and the one that brings back the rows.
             da.Fill(ds, "Workflow_Event_Trigger")
-            If conTemp Is Nothing Then con.Close()
         Catch ex As Exception
             Throw (ex)
+        Finally
+            If conTemp Is Nothing Then con.Close()
         End Try
 
         Return ds
@@ -185,9 +186,10 @@ Partial Public Class TableHandlers
             ' procedures.
             da.FillSchema(ds, SchemaType.Source, "Workflow_Event_Type")
             da.Fill(ds, "Workflow_Event_Type")
-            If conTemp Is Nothing Then con.Close()
         Catch ex As Exception
             Throw (ex)
+        Finally
+            If conTemp Is Nothing Then con.Close()
         End Try
 
         Return ds
@@ -307,9 +309,10 @@ Partial Public Class TableHandlers
             ' keyed table.
             da.FillSchema(ds, SchemaType.Source, "Workflow_Instance")
             da.Fill(ds, "Workflow_Instance")
-            If conTemp Is Nothing Then con.Close()
         Catch ex As Exception
             Throw (ex)
+        Finally
+            If conTemp Is Nothing Then con.Close()
         End Try
 
         Return ds
@@ -487,9 +490,10 @@ Partial Public Class TableHandlers
             ' rows.
             da.FillSchema(ds, SchemaType.Source, "Workflow_Master")
             da.Fill(ds, "Workflow_Master")
-            If conTemp Is Nothing Then con.Close()
         Catch ex As Exception
             Throw (ex)
+        Finally
+            If conTemp Is Nothing Then con.Close()
         End Try
 
         Return ds
