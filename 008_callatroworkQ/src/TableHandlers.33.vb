@@ -142,9 +142,10 @@ Partial Public Class TableHandlers
             ' columns.
             dap.FillSchema(ds, SchemaType.Source, "Workflow_Queue")
             dap.Fill(ds, "Workflow_Queue")
-            If conTemp Is Nothing Then con.Close()
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then con.Close()
         End Try
         Return ds
     End Function
