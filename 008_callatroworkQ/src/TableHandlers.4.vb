@@ -34,9 +34,10 @@ Partial Public Class TableHandlers
             da.FillSchema(ds, SchemaType.Source, "Address_Type")
             da.Fill(ds, "Address_Type")
 
-            If conTemp Is Nothing Then con.Close()
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then con.Close()
         End Try
         Return ds
     End Function
@@ -156,9 +157,10 @@ Partial Public Class TableHandlers
             da.FillSchema(ds, SchemaType.Source, "Application")
             da.Fill(ds, "Application")
 
-            If conTemp Is Nothing Then con.Close()
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then con.Close()
         End Try
         Return ds
     End Function
@@ -291,9 +293,10 @@ Partial Public Class TableHandlers
             da.FillSchema(ds, SchemaType.Source, "Application_Setting")
             da.Fill(ds, "Application_Setting")
 
-            If conTemp Is Nothing Then con.Close()
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then con.Close()
         End Try
         Return ds
     End Function
