@@ -36,6 +36,7 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then con.Close()
             Throw ex
         End Try
         Return ds
@@ -192,6 +193,7 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then con.Close()
             Throw ex
         End Try
         Return ds
@@ -293,6 +295,7 @@ Partial Public Class TableHandlers
                 con.Close()
             End If
         Catch ex As Exception
+            If conTemp Is Nothing Then con.Close()
             Throw ex
         End Try
         Return ds
