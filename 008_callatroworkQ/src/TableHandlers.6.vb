@@ -194,13 +194,13 @@ Partial Public Class TableHandlers
             ' duplicates.
             dapTemp.Fill(dsTemp, "Binding_Group")
 
-            If conTemp Is Nothing Then
-                conTemp1.Close()
-            End If
-
         Catch exc As Exception
             Throw exc
 
+        Finally
+            If conTemp Is Nothing Then
+                conTemp1.Close()
+            End If
         End Try
 
         ' The table is named "Binding_Group", the name ApplyDsToBinding_Group reads, so an edited
@@ -396,13 +396,13 @@ Partial Public Class TableHandlers
             dapTemp.FillSchema(dsTemp, SchemaType.Source, "Business_Category")
             dapTemp.Fill(dsTemp, "Business_Category")
 
-            If conTemp Is Nothing Then
-                conTemp1.Close()
-            End If
-
         Catch exc As Exception
             Throw exc
 
+        Finally
+            If conTemp Is Nothing Then
+                conTemp1.Close()
+            End If
         End Try
 
         ' The table name "Business_Category" is the one ApplyDsToBusiness_Category expects.
@@ -573,13 +573,13 @@ Partial Public Class TableHandlers
             dapTemp.FillSchema(dsTemp, SchemaType.Source, "Business_Master")
             dapTemp.Fill(dsTemp, "Business_Master")
 
-            If conTemp Is Nothing Then
-                conTemp1.Close()
-            End If
-
         Catch exc As Exception
             Throw exc
 
+        Finally
+            If conTemp Is Nothing Then
+                conTemp1.Close()
+            End If
         End Try
 
         Return dsTemp
