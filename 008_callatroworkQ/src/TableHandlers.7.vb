@@ -260,6 +260,10 @@ Partial Public Class TableHandlers
 
         Catch exp As Exception
             Throw exp
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         Return ds
@@ -450,6 +454,10 @@ Partial Public Class TableHandlers
 
         Catch exp As Exception
             Throw exp
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         Return ds
@@ -636,6 +644,10 @@ Partial Public Class TableHandlers
 
         Catch exp As Exception
             Throw exp
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
 
         Return ds
