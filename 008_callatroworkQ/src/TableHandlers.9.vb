@@ -74,7 +74,7 @@ Partial Public Class TableHandlers
         SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@ManagerUser_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ManagerUser_ID", DataRowVersion.Current, 0))
         SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@User_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "User_ID", DataRowVersion.Current, 0))
         SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CreateDate", DataRowVersion.Current, 0))
-        SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Contact_ID", DataRowVersion.Current, 0))
+        SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Contact_ID", DataRowVersion.Original, 0))
         ' These O-prefixed parameters carry the Original version, the values as they were loaded,
         ' so the procedure receives old and new values side by side.
         SqlDa.UpdateCommand.Parameters.Add(New SqlParameter("@OClient_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Client_ID", DataRowVersion.Original, 0))
