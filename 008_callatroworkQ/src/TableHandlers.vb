@@ -58,6 +58,10 @@ Partial Public Class TableHandlers
             End If
         Catch Ex As Exception
             Throw Ex
+        Finally
+            If conTemp Is Nothing Then
+                conTempProc.Close()
+            End If
         End Try
 
 
@@ -200,6 +204,10 @@ Partial Public Class TableHandlers
             End If
         Catch Ex As Exception
             Throw Ex
+        Finally
+            If conTemp Is Nothing Then
+                conTempProc.Close()
+            End If
         End Try
 
 
@@ -326,6 +334,10 @@ Partial Public Class TableHandlers
             End If
         Catch Ex As Exception
             Throw Ex
+        Finally
+            If conTemp Is Nothing Then
+                conTempProc.Close()
+            End If
         End Try
 
 
@@ -459,6 +471,10 @@ Partial Public Class TableHandlers
             End If
         Catch Ex As Exception
             Throw Ex
+        Finally
+            If conTemp Is Nothing Then
+                conTempProc.Close()
+            End If
         End Try
 
 
