@@ -155,7 +155,7 @@ Public Class S3
 
         Try
 
-            If Not String.IsNullOrEmpty(folderPath) Then key = IO.Path.Combine(folderPath, key).Replace("\", "/")
+            If Not String.IsNullOrEmpty(folderPath) Then key = JoinKey(folderPath, key)
             Dim request As GetObjectRequest = New GetObjectRequest().WithBucketName(mstrBucketName).WithKey(key)
             rs = mClient.GetObject(request)
 
@@ -212,7 +212,7 @@ Public Class S3
         Dim rs As DeleteObjectResponse = Nothing
 
         Try
-            If Not String.IsNullOrEmpty(folderPath) Then key = IO.Path.Combine(folderPath, key).Replace("\", "/")
+            If Not String.IsNullOrEmpty(folderPath) Then key = JoinKey(folderPath, key)
             Dim request As New DeleteObjectRequest
             request.WithBucketName(mstrBucketName).WithKey(key)
 
@@ -249,7 +249,7 @@ Public Class S3
 
         Try
 
-            If Not String.IsNullOrEmpty(folderPath) Then key = IO.Path.Combine(folderPath, key).Replace("\", "/")
+            If Not String.IsNullOrEmpty(folderPath) Then key = JoinKey(folderPath, key)
 
             Dim request As New ListObjectsRequest
             ' This is a plain prefix match. "rep" matches both "reports/q1.pdf" and
