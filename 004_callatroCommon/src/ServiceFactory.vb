@@ -60,7 +60,7 @@ Public Class ServiceFactory
             If (String.IsNullOrEmpty(URL)) Then
                 Throw New ArgumentException("URL cannot be empty", "URL")
             End If
-            If (GetType(TService).FullName = "System.ServiceModel.ClientBase") Then
+            If (IsClientBaseType(GetType(TService))) Then
                 If (URL.StartsWith("http:", StringComparison.OrdinalIgnoreCase)) Then
                     Return Activator.CreateInstance(GetType(TService), callbackInstance, New workQDualHTTPBinding(30), New workQHTTPEndpoint(URL))
                 ElseIf (URL.StartsWith("net.tcp:", StringComparison.OrdinalIgnoreCase)) Then
