@@ -43,6 +43,28 @@ Public Class EchoCallback
     End Sub
 End Class
 
+Public Class CalcClient
+    Inherits ClientBase(Of ICalc)
+    Implements ICalc
+    Public Sub New(binding As Channels.Binding, address As EndpointAddress)
+        MyBase.New(binding, address)
+    End Sub
+    Public Function Add(a As Integer, b As Integer) As Integer Implements ICalc.Add
+        Return Channel.Add(a, b)
+    End Function
+End Class
+
+Public Class EchoClient
+    Inherits DuplexClientBase(Of IEcho)
+    Implements IEcho
+    Public Sub New(callback As InstanceContext, binding As Channels.Binding, address As EndpointAddress)
+        MyBase.New(callback, binding, address)
+    End Sub
+    Public Sub Ping(text As String) Implements IEcho.Ping
+        Channel.Ping(text)
+    End Sub
+End Class
+
 Public Class ServiceFactoryTests
 
     Private Shared Function FreePort() As Integer
@@ -93,6 +115,24 @@ Public Class ServiceFactoryTests
             Assert.Equal("HELLO", callback.Text)
         Finally
             h.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub GeneratedClientClassesAreBuiltOnTheSchemesBinding()
+        Dim httpUrl As String = "http://127.0.0.1:" & FreePort() & "/Calc"
+        Dim tcpUrl As String = "net.tcp://127.0.0.1:" & FreePort() & "/Echo"
+        Dim calcHost As ServiceHost = Host(Of Calc, ICalc)(New callatro.Common.workQHTTPBinding(30), httpUrl)
+        Dim echoHost As ServiceHost = Host(Of Echo, IEcho)(New callatro.Common.workQDualTCPBinding(30), tcpUrl)
+        Try
+            Assert.Equal(5, ServiceFactory.GetHTTPService(Of CalcClient)(httpUrl).Add(2, 3))
+            Dim callback As New EchoCallback()
+            ServiceFactory.GetDuplexHTTPService(Of EchoClient)(tcpUrl, New InstanceContext(callback)).Ping("hello")
+            Assert.True(callback.Received.Wait(TimeSpan.FromSeconds(20)))
+            Assert.Equal("HELLO", callback.Text)
+        Finally
+            calcHost.Close()
+            echoHost.Close()
         End Try
     End Sub
 
