@@ -99,6 +99,20 @@ Public Class S3Tests
     End Sub
 
     <Fact>
+    Public Sub ListsKeysBeyondTheFirstThousand()
+        Using store As New S3("test", "test", Bucket)
+            For i As Integer = 0 To 1000
+                store.UploadFile({1}, "p" & i.ToString("0000") & ".pdf", "pages")
+            Next
+
+            Dim keys As List(Of String) = store.ListFiles("p", "pages")
+
+            Assert.Equal(1001, keys.Count)
+            Assert.Equal("pages/p1000.pdf", keys.Last())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ErrorPaths()
         Using store As New S3("test", "test", Bucket)
             Assert.Throws(Of ArgumentException)(Function() store.UploadFile(Nothing, "a.txt"))
