@@ -261,8 +261,10 @@ Public Class actCode
 
                         If CType(objNode.Data, workQBaseActivity).UniqueName = strActivityName AndAlso CType(objNode.Data, workQBaseActivity).GetType = objActivity.GetType Then
 
-                            For Each propInfo As PropertyInfo In CType(objNode.Data, workQBaseActivity).GetType().GetProperties(BindingFlags.Instance)
-                                propInfo.SetValue(CType(objNode.Data, workQBaseActivity), propInfo.GetValue(objActivity, Nothing), Nothing)
+                            For Each propInfo As PropertyInfo In CType(objNode.Data, workQBaseActivity).GetType().GetProperties(BindingFlags.Instance Or BindingFlags.Public)
+                                If propInfo.CanWrite Then
+                                    propInfo.SetValue(CType(objNode.Data, workQBaseActivity), propInfo.GetValue(objActivity, Nothing), Nothing)
+                                End If
                             Next
                             Exit For
                         End If
