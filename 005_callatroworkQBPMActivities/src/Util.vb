@@ -134,21 +134,23 @@ Friend Class Util
             End If
 
             If Not String.IsNullOrEmpty(emailRecipient.CC) Then
-                For Each _Email As String In emailRecipient.CC.Split(";"c)
-                    If Not String.IsNullOrEmpty(_Email.Replace(" ", "")) Then
-                        strEmail = _SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _Email, workQEnvironment)
-                        emailRecipient.CC = emailRecipient.CC.Replace(_Email, strEmail, StringComparison.OrdinalIgnoreCase)
+                Dim _CCEntries() As String = emailRecipient.CC.Split(";"c)
+                For i As Integer = 0 To _CCEntries.Length - 1
+                    If Not String.IsNullOrEmpty(_CCEntries(i).Replace(" ", "")) Then
+                        _CCEntries(i) = _SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _CCEntries(i), workQEnvironment)
                     End If
                 Next
+                emailRecipient.CC = String.Join(";", _CCEntries)
             End If
 
             If Not String.IsNullOrEmpty(emailRecipient.BCC) Then
-                For Each _Email As String In emailRecipient.BCC.Split(";"c)
-                    If Not String.IsNullOrEmpty(_Email.Replace(" ", "")) Then
-                        strEmail = _SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _Email, workQEnvironment)
-                        emailRecipient.BCC = emailRecipient.BCC.Replace(_Email, strEmail, StringComparison.OrdinalIgnoreCase)
+                Dim _BCCEntries() As String = emailRecipient.BCC.Split(";"c)
+                For i As Integer = 0 To _BCCEntries.Length - 1
+                    If Not String.IsNullOrEmpty(_BCCEntries(i).Replace(" ", "")) Then
+                        _BCCEntries(i) = _SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _BCCEntries(i), workQEnvironment)
                     End If
                 Next
+                emailRecipient.BCC = String.Join(";", _BCCEntries)
             End If
 
         Catch ex As Exception
