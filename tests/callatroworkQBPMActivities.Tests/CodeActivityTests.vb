@@ -50,6 +50,25 @@ Public Class CodeActivityTests
     End Sub
 
     <Fact>
+    Public Sub SyncCopiesAnActivitysPropertiesOntoTheOneOfThatNameInTheDiagram()
+        Dim title As actTitle = NewTitle()
+        Dim code As New actCode("Code", "Code", "1", Nothing)
+        code.DecisionRule.Code = "Title1.SubTitle = ""Draft"""
+        code.InitDiagSurface(DiagramNode.HolderFor(title, code))
+        Dim edited As actTitle = NewTitle()
+        edited.Title = "Approved"
+
+        ' Before a run the activity is found on the diagram; during and after one, in the run's cache.
+        code.SyncActivityByUniqueName("Title1", edited)
+        Assert.Equal("Approved", title.Title)
+        code.Execute(Nothing)
+        edited.Title = "Declined"
+        code.SyncActivityByUniqueName("Title1", edited)
+
+        Assert.Equal("Declined", title.Title)
+    End Sub
+
+    <Fact>
     Public Sub ActivityLookupByUnknownNameFails()
         Dim code As New actCode("Code", "Code", "1", Nothing)
         code.InitDiagSurface(DiagramNode.HolderFor(code))

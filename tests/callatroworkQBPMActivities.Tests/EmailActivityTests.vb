@@ -71,6 +71,31 @@ Public Class EmailActivityTests
     End Sub
 
     <Fact>
+    Public Sub RoleIsResolvedWithoutChangingALaterAddressThatHoldsItsID()
+        Dim env As workQEnvironment = TestEnvironment.SignedIn()
+        Dim intContact_ID As Integer = Workflow.NewContact("Ada")
+        Dim intAccountant As Integer = Workflow.NewUser("Grace")
+        TestDatabase.Insert("Address", "OwnerUser_ID", intAccountant, "Email", "grace@staff.example")
+        Dim intRole_ID As Integer = TestDatabase.Insert("Role_Master", "RoleCode", TestDatabase.Unique("Accounts"))
+        TestDatabase.Insert("Role_User", "Role_ID", intRole_ID, "User_ID", intAccountant)
+        TestDatabase.Insert("Binding_Group", "GBinding_ID", CInt(Enums.WorkflowGlobalBinding.Contact), "Owner_ID", intContact_ID, "Staff_User_ID", intAccountant)
+        Dim strDesk As String = "desk" & intRole_ID & "@customer.example"
+        Dim email As New actSendEmail("Notify", "Email", "1", env) With {.GlobalBinding = Enums.WorkflowGlobalBinding.Contact, .Contact_ID = {intContact_ID},
+                                                                         .EmailFrom = "workflow@workq.example", .EmailSubject = "Invoice ready"}
+        email.EmailRecipients.To = intRole_ID & ";" & strDesk
+        email.EmailRecipients.CC = intRole_ID & ";" & strDesk
+        email.EmailRecipients.ToRole = True
+        email.EmailMessage.PlainText = "Your invoice is ready."
+        Workflow.Diagram(New actStart("Start", "Start", env), email)
+
+        email.Execute(env)
+
+        Dim mail As SmtpMessage = mSmtp.ReceivedEmail.Single()
+        Assert.Equal({"grace@staff.example", strDesk}, mail.ToAddresses.Select(Function(a) a.Address))
+        Assert.Equal({"grace@staff.example", strDesk}, mail.Headers("Cc").Split(","c).Select(Function(a) a.Trim()))
+    End Sub
+
+    <Fact>
     Public Sub EmailTaskIsRefusedAtItsLicenceCheckAndSendsNothing()
         Dim env As workQEnvironment = TestEnvironment.SignedIn()
         Dim intAM_ID As Integer = Workflow.NewActivity("", "Approve", "Decline")

@@ -38,4 +38,15 @@ Public Class FlowActivityTests
         Assert.All(New workQBaseActivity() {start, title, comment, split, join, finish}, Sub(activity) Assert.True(activity.HasExecuted))
     End Sub
 
+    <Fact>
+    Public Sub ActivitiesBuiltWithoutArgumentsTakeABindingAndADiagram()
+        Dim start As New actStart() With {.GlobalBinding = Enums.WorkflowGlobalBinding.Contact}
+        Dim check As New actCheckDocument()
+
+        Workflow.Diagram(start, check)
+
+        Assert.Equal(CInt(Enums.WorkflowGlobalBinding.Contact), start.TriggerFilter.ID)
+        Assert.Equal(0, check.ATM_IDToCheck)
+    End Sub
+
 End Class
