@@ -168,8 +168,11 @@ Public Class GroupAG : Inherits ObjectBase
                     ' Set only for the second request and reset afterwards, because the filter
                     ' belongs to the caller.
                     filter.ReturnAllResults = True
-                    dvReturnedView.DataCache.Merge(objService.GetGroupsView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        dvReturnedView.DataCache.Merge(objService.GetGroupsView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
 
