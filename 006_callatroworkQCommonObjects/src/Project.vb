@@ -176,11 +176,14 @@ End Class
                     ' The caller's filter is switched to all results only for this call and
                     ' then restored, so later searches with it keep the server limit.
                     filter.ReturnAllResults = True
-                    ' Rows from the full fetch are merged into the first cache. Where the
-                    ' table has a primary key, rows already present are updated instead of
-                    ' duplicated.
-                    objProjectView.DataCache.Merge(objProjects.GetProjectsView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        ' Rows from the full fetch are merged into the first cache. Where the
+                        ' table has a primary key, rows already present are updated instead of
+                        ' duplicated.
+                        objProjectView.DataCache.Merge(objProjects.GetProjectsView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
             objProjectView.DataCache.Merge(objProjectView.DataCache)
