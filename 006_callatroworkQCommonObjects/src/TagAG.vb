@@ -180,8 +180,11 @@ Public Class TagAG
                     ' ReturnAllResults is turned on only for the follow-up call and turned off
                     ' again, since the caller owns the filter.
                     filter.ReturnAllResults = True
-                    View.DataCache.Merge(obj.GetTagsView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        View.DataCache.Merge(obj.GetTagsView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
             View.DataCache.Merge(View.DataCache)
