@@ -190,12 +190,15 @@ Public Class TaskAG
                 "Do you want to get the remaining " & View.QtyResultsYielded - View.QtyResultsReturned & " from the server?", _
                 MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Search limit exceeded threshold") = MsgBoxResult.Yes Then
                     ' ReturnAllResults is raised for the follow-up call only and lowered after,
-                    ' leaving the caller's filter as it was unless that call throws.
+                    ' even if that call throws, leaving the caller's filter as it was.
                     filter.ReturnAllResults = True
-                    ' Merge updates rows with matching primary keys where the tables define them,
-                    ' instead of adding them a second time.
-                    View.DataCache.Merge(obj.GetTasksView(filter, env).DataCache)
-                    filter.ReturnAllResults = False
+                    Try
+                        ' Merge updates rows with matching primary keys where the tables define them,
+                        ' instead of adding them a second time.
+                        View.DataCache.Merge(obj.GetTasksView(filter, env).DataCache)
+                    Finally
+                        filter.ReturnAllResults = False
+                    End Try
                 End If
             End If
             View.DataCache.Merge(View.DataCache)
