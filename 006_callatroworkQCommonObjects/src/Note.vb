@@ -155,6 +155,7 @@ End Class
             objNotes.Close()
 
             Me.Tables = objActiveNote.Tables
+            Return True
         Catch ex As Exception
             If Not objNotes Is Nothing Then objNotes.Close()
             Throw New TraceableException(ex, Me.workQEnvironment, Me, "GetNotes")
@@ -234,6 +235,7 @@ End Class
             Me.Tables.AcceptChanges()
 
             objNotes.Close()
+            Return True
         Catch ex As Exception
             ' Close is skipped when the channel already reports Closed.
             If Not objNotes Is Nothing Then _
