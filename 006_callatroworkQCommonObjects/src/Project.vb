@@ -157,6 +157,7 @@ End Class
             objProjects.Close()
 
             Me.Tables = objActiveProject.Tables
+            Return True
         Catch ex As Exception
             If Not objProjects Is Nothing Then objProjects.Close()
             Throw New TraceableException(ex, Me.workQEnvironment, Me, "GetProjects")
@@ -278,6 +279,7 @@ End Class
             Me.Tables.AcceptChanges()
 
             objProjects.Close()
+            Return True
         Catch ex As Exception
             If Not objProjects Is Nothing Then _
                 If objProjects.GetState() <> CommunicationState.Closed Then objProjects.Close()
