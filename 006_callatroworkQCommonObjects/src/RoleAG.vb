@@ -59,6 +59,7 @@ Public Class RoleAG
             Dim MastObj As Role = obj.GetRoles(filter, Me.workQEnvironment)
             obj.Close()
             Me.Tables = MastObj.Tables
+            Return True
         Catch ex As Exception
             If Not obj Is Nothing Then Extensions.Close(obj)
             Throw New TraceableException(ex, Me.workQEnvironment, Me, "GetRoles")
