@@ -159,6 +159,7 @@ Public Class TagAG
             Dim MastObj As Tag = obj.GetTags(filter, Me.workQEnvironment)
             obj.Close()
             Me.Tables = MastObj.Tables
+            Return True
         Catch ex As Exception
             If Not obj Is Nothing Then Extensions.Close(obj)
             Throw New TraceableException(ex, Me.workQEnvironment, Me, "GetTags")
@@ -206,6 +207,7 @@ Public Class TagAG
             ' are not sent again.
             Me.Tables.AcceptChanges()
             Extensions.Close(obj)
+            Return True
         Catch ex As Exception
             ' Closing is skipped when the client already reached Closed on the success path.
             If Not obj Is Nothing Then If obj.GetState <> ServiceModel.CommunicationState.Closed Then Extensions.Close(obj)
