@@ -171,6 +171,7 @@ Public Class TaskAG
             Dim MastObj As Task = obj.GetTasks(filter, Me.workQEnvironment)
             obj.Close()
             Me.Tables = MastObj.Tables
+            Return True
         Catch ex As Exception
             If Not obj Is Nothing Then Extensions.Close(obj)
             Throw New TraceableException(ex, Me.workQEnvironment, Me, "GetTasks")
@@ -320,6 +321,7 @@ Public Class TaskAG
             ' are either sent or lost.
             Me.Tables.AcceptChanges()
             Extensions.Close(obj)
+            Return True
         Catch ex As Exception
             ' The state check avoids closing a client the success path already closed.
             If Not obj Is Nothing Then If obj.GetState <> ServiceModel.CommunicationState.Closed Then Extensions.Close(obj)
