@@ -85,6 +85,7 @@ Public Class UserAG
             svcUser.Close()
 
             Me.Tables = result.Tables
+            Return True
 
         Catch ex As Exception
             ' Closes the channel before wrapping the error, so a failed call does not leave the
@@ -228,6 +229,7 @@ Public Class UserAG
             Me.Tables.AcceptChanges()
 
             svcUser.Close()
+            Return True
 
         Catch ex As Exception
 
