@@ -77,10 +77,10 @@ Imports System.ComponentModel
                 ' Only String and Integer columns are searched, and any column whose name
                 ' contains "_ID" is left out.
                 If (dataColumn.DataType Is GetType(String) Or dataColumn.DataType Is GetType(Integer)) And Not dataColumn.ColumnName.Contains("_ID") Then
-                    ' Quotes are doubled so a quote in the text stays literal in the
+                    ' Quotes are doubled and * % [ ] bracketed so the text stays literal in the
                     ' expression. An empty search text yields '%%', which matches any non-null
                     ' value.
-                    strFilter = strFilter & "Convert([" & dataColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter = strFilter & "Convert([" & dataColumn.ColumnName & "], 'System.String') LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
                 End If
             Next
             ' If no column qualifies, the string is empty and Remove throws.
@@ -102,6 +102,22 @@ Imports System.ComponentModel
             Throw New TraceableException(ex, env, Me, "Search")
         End Try
     End Sub
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 End Class
 
