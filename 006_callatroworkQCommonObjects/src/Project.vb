@@ -74,9 +74,9 @@ Imports System.ComponentModel
             Dim strFilter As String = ""
             For Each dataColumn As DataColumn In DataCache.Tables(0).Columns
                 ' Only String and Integer columns whose names lack "_ID" are searched. Quotes
-                ' in the text are doubled so the expression stays valid.
+                ' in the text are doubled and * % [ ] bracketed so the text matches as written.
                 If (dataColumn.DataType Is GetType(String) Or dataColumn.DataType Is GetType(Integer)) And Not dataColumn.ColumnName.Contains("_ID") Then
-                    strFilter = strFilter & "Convert([" & dataColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter = strFilter & "Convert([" & dataColumn.ColumnName & "], 'System.String') LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
                 End If
             Next
             ' This throws when no column qualifies, for the same reason as the ID filter.
@@ -97,6 +97,22 @@ Imports System.ComponentModel
             Throw New TraceableException(ex, env, Me, "Search")
         End Try
     End Sub
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 End Class
 
