@@ -95,8 +95,8 @@ Public Class TagAGView
                 ' the text search.
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
                     ' Single quotes are doubled so the text stays inside one LIKE literal: O'Brien
-                    ' becomes O''Brien.
-                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    ' becomes O''Brien. * % [ ] are bracketed so they match as plain text.
+                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
                 End If
             Next
             ' If no column qualifies, strFilter is empty and Remove throws. This RowFilter
@@ -107,6 +107,22 @@ Public Class TagAGView
         End Set
     End Property
 #End Region
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 End Class
 '------------------------------------------------------------
 <CLSCompliant(True)> _
