@@ -94,8 +94,9 @@ Public Class TaskAGView
             For Each oColumn As DataColumn In Me.DataCache.Tables(0).Columns
                 ' Columns whose names contain "_ID" are left out of the text search.
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
-                    ' Doubling single quotes keeps the search text a single LIKE literal.
-                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    ' Doubling single quotes keeps the search text a single LIKE literal; * % [ ]
+                    ' are bracketed so they match as plain text.
+                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
                 End If
             Next
             ' Needs at least one qualifying column, or Remove throws; this RowFilter replaces any
@@ -105,6 +106,22 @@ Public Class TaskAGView
         End Set
     End Property
 #End Region
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 End Class
 '------------------------------------------------------------
 <Serializable()> _
