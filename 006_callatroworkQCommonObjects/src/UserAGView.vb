@@ -85,9 +85,9 @@ Public Class UserAGView
             Dim strFilter As String = ""
             For Each oColumn As DataColumn In Me.DataCache.Tables(0).Columns
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
-                    ' Quotes are doubled to keep the LIKE literal intact; "_ID" columns are
-                    ' skipped.
-                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    ' Quotes are doubled and * % [ ] bracketed to keep the LIKE literal intact;
+                    ' "_ID" columns are skipped.
+                    strFilter = strFilter & "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
                 End If
             Next
             ' With no qualifying column this throws; whichever of IDFilter and SearchString is set
@@ -97,5 +97,21 @@ Public Class UserAGView
         End Set
     End Property
 #End Region
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 End Class
 '------------------------------------------------------------
