@@ -77,7 +77,7 @@ Imports System.ComponentModel
                 ' Columns with "_ID" in the name are not searched, nor are types other than
                 ' String and Integer.
                 If (dataColumn.DataType Is GetType(String) Or dataColumn.DataType Is GetType(Integer)) And Not dataColumn.ColumnName.Contains("_ID") Then
-                    strFilter = strFilter & "[" & dataColumn.ColumnName & "] LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
+                    strFilter = strFilter & "Convert([" & dataColumn.ColumnName & "], 'System.String') LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
                 End If
             Next
             strFilter = strFilter.Remove(strFilter.Length - 4)
