@@ -93,6 +93,35 @@ Public Class FrameworkTests
         Assert.Equal(strSubject, TaskAG.GetView(filter, env).DataCache.Tables(0).Rows.Cast(Of DataRow)().Single()("TaskSubject"))
     End Sub
 
+    ''' <summary>Adds one row, with what the typed table requires, to a table that Save sets aside while it calls the service.</summary>
+    Private Shared Sub AddLookupRow(dt As DataTable)
+        Dim row As DataRow = dt.NewRow()
+        FillRequired(row)
+        dt.Rows.Add(row)
+    End Sub
+
+    <Fact>
+    Public Sub ASaveThatFailsKeepsTheLookupRows()
+        ' Nothing listens on port 1, so each update call fails.
+        Dim env As workQEnvironment = TestEnvironment.Create("http://127.0.0.1:1")
+        Dim oTask As New Task(env)
+        AddLookupRow(oTask.Tables.User_Master)
+        AddLookupRow(oTask.Tables.Priority)
+        Assert.ThrowsAny(Of Exception)(Function() oTask.Save())
+        Assert.Equal(1, oTask.Tables.User_Master.Count)
+        Assert.Equal(1, oTask.Tables.Priority.Count)
+
+        Dim oUser As New User(env)
+        AddLookupRow(oUser.Tables.User_Location)
+        Assert.ThrowsAny(Of Exception)(Function() oUser.Save())
+        Assert.Equal(1, oUser.Tables.User_Location.Count)
+
+        Dim oProject As New Project(env)
+        AddLookupRow(oProject.Tables.Project_Category)
+        Assert.ThrowsAny(Of Exception)(Function() oProject.Save())
+        Assert.Equal(1, oProject.Tables.Project_Category.Count)
+    End Sub
+
     <Fact>
     Public Sub RelatedAttachmentsAndNotesComeBackAsObjects()
         Dim env As workQEnvironment = TestEnvironment.SignedIn()
