@@ -35,6 +35,26 @@ Public Class FilterAndKeyOpValueListTests
     End Sub
 
     <Fact>
+    Public Sub FilterReadsParamsBoundToGlobalParameters()
+        Dim flt As New Filter
+        flt.Params.Add("Status", KeyOpValuePair.Operators.Equals, "Open", KeyOpValuePair.AvailableDataTypes.Text)
+        flt.Params(0).IsGlobalParameterBound = True
+        flt.Params.Add("AM_ID", KeyOpValuePair.Operators.GreaterThan, "12", KeyOpValuePair.AvailableDataTypes.Number)
+
+        Dim back As Filter = Filter.Deserialise(flt.SerialiseToXml())
+        ' The same params as stored where the bound flag was written as -1.
+        Dim stored As New Filter With {.SerialisableParams = "Status1-1:Open-AM_ID30:12"}
+
+        For Each copy As Filter In {back, stored}
+            Assert.Equal(2, copy.Params.Count)
+            Assert.True(copy.Params.GetParamByName("Status").IsGlobalParameterBound)
+            Assert.Equal("Open", copy.Params.GetParamByName("Status").ParamValue)
+            Assert.False(copy.Params.GetParamByName("AM_ID").IsGlobalParameterBound)
+            Assert.Equal("12", copy.Params.GetParamByName("AM_ID").ParamValue)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub CustomFieldsGoThroughXmlPerConnectorAndThroughADataSet()
         Dim lst As New KeyOpValueList
         lst.Add(NewField("Budget", "", KeyOpValuePair.AvailableDataTypes.Currency, "Finance"))
