@@ -31,6 +31,20 @@ Public Class ExtensionsTests
     End Sub
 
     <Fact>
+    Public Sub AccentedTextAndAMarkedUpCaptionSurviveTheEscapedStringForm()
+        Dim strName As String = "Zo" & ChrW(&HEB) & " M" & ChrW(&HFC) & "ller"
+        Dim ds As New DataSet("Data")
+        Dim tbl As DataTable = ds.Tables.Add("Contact_Master")
+        tbl.Columns.Add("Name", GetType(String)).Caption = "Name <full>"
+        tbl.Rows.Add(strName)
+
+        Dim back As New DataSet
+        back.LoadFromEscapedString(ds.ToEscapedString(XmlWriteMode.WriteSchema))
+        Assert.Equal(strName, back.Tables("Contact_Master").Rows(0)("Name"))
+        Assert.Equal("Name <full>", back.Tables("Contact_Master").Columns("Name").Caption)
+    End Sub
+
+    <Fact>
     Public Sub UniqueIDsComeFromAColumnOrFromTheCustomFieldsXml()
         Dim tbl As New DataTable
         tbl.Columns.Add("ID", GetType(Integer))
