@@ -53,6 +53,30 @@ Public Class GenericFunctionsTests
     End Sub
 
     <Fact>
+    Public Sub AccentedTextDeflatesAndTheDeflatedStreamReadsBack()
+        Dim strText As String = "Zo" & ChrW(&HEB) & " M" & ChrW(&HFC) & "ller"
+        Assert.Equal(strText, GenericFunctions.InflateString(GenericFunctions.DeflateString(strText)))
+
+        Dim bytPlain As Byte() = System.Text.Encoding.UTF8.GetBytes(strText)
+        Dim msInflated As IO.MemoryStream = GenericFunctions.InflateStream(GenericFunctions.DeflateStreram(New IO.MemoryStream(bytPlain)))
+        Assert.Equal(bytPlain, msInflated.ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub CastCopiesNullablesArraysDataSetsAndEmptyReferences()
+        Dim source As New CastFrom.Order With {.Due = 7, .Lines = {New CastFrom.Line With {.Code = "A1"}}, .Data = New DataSet}
+        source.Data.Tables.Add("Totals").Columns.Add("Sum", GetType(Integer))
+        source.Data.Tables("Totals").Rows.Add(40)
+
+        Dim target As CastTo.Order = GenericFunctions.QCast(source, New CastTo.Order, True)
+
+        Assert.Equal(7, target.Due)
+        Assert.Equal("A1", target.Lines.Single().Code)
+        Assert.Equal(40, target.Data.Tables("Totals").Rows(0)("Sum"))
+        Assert.Null(target.Parent)
+    End Sub
+
+    <Fact>
     Public Sub StrippedStringReplacesPunctuationExceptLegalCharacters()
         Assert.Equal("a_b_c_d", GenericFunctions.StrippedString("a.b,c/d", "_", Nothing))
         Assert.Equal("a.b_c_d", GenericFunctions.StrippedString("a.b,c/d", "_", "."))
@@ -60,3 +84,28 @@ Public Class GenericFunctionsTests
     End Sub
 
 End Class
+
+' Two shapes of the same order, as QCast copies between types whose members share names.
+Namespace CastFrom
+    Public Class Line
+        Public Property Code As String
+    End Class
+    Public Class Order
+        Public Property Due As Integer?
+        Public Property Lines As Line()
+        Public Property Data As DataSet
+        Public Property Parent As Order
+    End Class
+End Namespace
+
+Namespace CastTo
+    Public Class Line
+        Public Property Code As String
+    End Class
+    Public Class Order
+        Public Property Due As Integer?
+        Public Property Lines As Line()
+        Public Property Data As DataSet
+        Public Property Parent As Order
+    End Class
+End Namespace
