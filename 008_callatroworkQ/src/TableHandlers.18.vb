@@ -55,7 +55,7 @@ Partial Public Class TableHandlers
             .UpdateCommand.Parameters.Add(New SqlParameter("@GBinding_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "GBinding_ID", DataRowVersion.Current, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OwnerObject_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OwnerObject_ID", DataRowVersion.Current, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@Tag_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Tag_ID", DataRowVersion.Current, 0))
-            .UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OT_ID", DataRowVersion.Current, 0))
+            .UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OT_ID", DataRowVersion.Original, 0))
             ' Each changed column is sent twice: the value as it is now and, in the @O parameters,
             ' the value as it was loaded.
             .UpdateCommand.Parameters.Add(New SqlParameter("@OGBinding_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "GBinding_ID", DataRowVersion.Original, 0))
@@ -184,7 +184,7 @@ Partial Public Class TableHandlers
             .UpdateCommand.Parameters.Add(New SqlParameter("@KeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OM_ID", DataRowVersion.Current, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OutcomeCode", SqlDbType.VarChar, 20, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OutcomeCode", DataRowVersion.Current, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OutcomeDescription", SqlDbType.VarChar, 100, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OutcomeDescription", DataRowVersion.Current, 0))
-            .UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OM_ID", DataRowVersion.Current, 0))
+            .UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OM_ID", DataRowVersion.Original, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OOutcomeCode", SqlDbType.VarChar, 20, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OutcomeCode", DataRowVersion.Original, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OOutcomeDescription", SqlDbType.VarChar, 100, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "OutcomeDescription", DataRowVersion.Original, 0))
 
@@ -302,7 +302,7 @@ Partial Public Class TableHandlers
             .UpdateCommand.Parameters.Add(New SqlParameter("@KeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PL_ID", DataRowVersion.Current, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@PermCode", SqlDbType.SmallInt, 5, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PermCode", DataRowVersion.Current, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@PermDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PermDesc", DataRowVersion.Current, 0))
-            .UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PL_ID", DataRowVersion.Current, 0))
+            .UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PL_ID", DataRowVersion.Original, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OPermCode", SqlDbType.SmallInt, 5, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PermCode", DataRowVersion.Original, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OPermDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PermDesc", DataRowVersion.Original, 0))
 
@@ -418,7 +418,7 @@ Partial Public Class TableHandlers
             .UpdateCommand.Parameters.Add(New SqlParameter("@KeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Priority_ID", DataRowVersion.Current, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@PriorityCode", SqlDbType.NVarChar, 30, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriorityCode", DataRowVersion.Current, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@PriorityDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriorityDesc", DataRowVersion.Current, 0))
-            .UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Priority_ID", DataRowVersion.Current, 0))
+            .UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Priority_ID", DataRowVersion.Original, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OPriorityCode", SqlDbType.NVarChar, 30, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriorityCode", DataRowVersion.Original, 0))
             .UpdateCommand.Parameters.Add(New SqlParameter("@OPriorityDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PriorityDesc", DataRowVersion.Original, 0))
 
