@@ -299,7 +299,7 @@ Partial Class TableHandlers
         ad.UpdateCommand.Parameters.Add(New SqlParameter("@CategoryDescription", SqlDbType.NVarChar, 80, ParameterDirection.Input, False, 0, 0, "CategoryDescription", DataRowVersion.Current, 0))
 
 
-        ad.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "PC_ID", DataRowVersion.Current, 0))
+        ad.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "PC_ID", DataRowVersion.Original, 0))
         ' The @O parameters carry the row's values as they were when loaded or last accepted, next
         ' to the current values.
         ad.UpdateCommand.Parameters.Add(New SqlParameter("@OCategoryCode", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "CategoryCode", DataRowVersion.Original, 0))
@@ -415,7 +415,7 @@ Partial Class TableHandlers
         ad.UpdateCommand.Parameters.Add(New SqlParameter("@Business_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "Business_ID", DataRowVersion.Current, 0))
         ad.UpdateCommand.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, 0, 0, "CreateDate", DataRowVersion.Current, 0))
         ad.UpdateCommand.Parameters.Add(New SqlParameter("@User_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Current, 0))
-        ad.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "PM_ID", DataRowVersion.Current, 0))
+        ad.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "PM_ID", DataRowVersion.Original, 0))
         ' Original versions of each column are sent next to the current ones, the same pattern as
         ' for categories.
         ad.UpdateCommand.Parameters.Add(New SqlParameter("@OPC_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "PC_ID", DataRowVersion.Original, 0))
