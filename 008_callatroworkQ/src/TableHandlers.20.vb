@@ -92,7 +92,7 @@ Partial Public Class TableHandlers
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@DisplayOrder", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DisplayOrder", DataRowVersion.Current, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@PopupItems", SqlDbType.VarChar, 200, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PopupItems", DataRowVersion.Current, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@TargetObject", SqlDbType.VarChar, 200, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TargetObject", DataRowVersion.Current, 0))
-        adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RightClickManager_ID", DataRowVersion.Current, 0))
+        adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RightClickManager_ID", DataRowVersion.Original, 0))
         ' The Original versions send the values as they were loaded, so the update procedure
         ' receives both the old and the new values of each field.
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OControlName", SqlDbType.VarChar, 200, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ControlName", DataRowVersion.Original, 0))
@@ -215,7 +215,7 @@ Partial Public Class TableHandlers
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@KeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RoleContact_ID", DataRowVersion.Current, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@Role_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Role_ID", DataRowVersion.Current, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@Contact_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Contact_ID", DataRowVersion.Current, 0))
-        adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RoleContact_ID", DataRowVersion.Current, 0))
+        adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RoleContact_ID", DataRowVersion.Original, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@ORole_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Role_ID", DataRowVersion.Original, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OContact_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Contact_ID", DataRowVersion.Original, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@RoleContact_ID", SqlDbType.Int, 16, ParameterDirection.Output, False, CType(0, Byte), CType(0, Byte), "RoleContact_ID", DataRowVersion.Current, 0))
@@ -327,7 +327,7 @@ Partial Public Class TableHandlers
         ' is 999999999999.99.
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@DefaultChargeoutRate", SqlDbType.Decimal, 14, ParameterDirection.Input, False, CType(14, Byte), CType(2, Byte), "DefaultChargeoutRate", DataRowVersion.Current, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@IsActive", SqlDbType.Bit, 1, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "IsActive", DataRowVersion.Current, 0))
-        adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Role_ID", DataRowVersion.Current, 0))
+        adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Role_ID", DataRowVersion.Original, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@ORoleCode", SqlDbType.NVarChar, 30, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RoleCode", DataRowVersion.Original, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@ORoleDesc", SqlDbType.NVarChar, 100, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RoleDesc", DataRowVersion.Original, 0))
         adpLocal.UpdateCommand.Parameters.Add(New SqlParameter("@OIsSecurityRole", SqlDbType.Bit, 1, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "IsSecurityRole", DataRowVersion.Original, 0))
