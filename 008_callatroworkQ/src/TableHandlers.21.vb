@@ -52,7 +52,7 @@ Partial Public Class TableHandlers
         ' Precision 14 and scale 2 allow at most 12 digits before the decimal point and 2 after,
         ' for example 123456789012.34.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ChargeoutRate", SqlDbType.Decimal, 14, ParameterDirection.Input, False, CType(14, Byte), CType(2, Byte), "ChargeoutRate", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RP_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RP_ID", DataRowVersion.Original, 0))
         ' The parameters with the O prefix carry the values as they were loaded, next to the new
         ' ones. This lets the update procedure see both versions of the row.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OPM_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "PM_ID", DataRowVersion.Original, 0))
@@ -189,7 +189,7 @@ Partial Public Class TableHandlers
         ' Scale 0 means only whole percentages are stored, for example 25 or 100. A fractional
         ' part is not carried.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@PercentOfWorkload", SqlDbType.Decimal, 18, ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "PercentOfWorkload", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RU_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "RU_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ORole_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Role_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OUser_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "User_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OPercentOfWorkload", SqlDbType.Decimal, 18, ParameterDirection.Input, False, CType(18, Byte), CType(0, Byte), "PercentOfWorkload", DataRowVersion.Original, 0))
@@ -309,7 +309,7 @@ Partial Public Class TableHandlers
         ' to 50 characters for SourceDesc below.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@SourceCode", SqlDbType.NVarChar, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "SourceCode", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@SourceDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "SourceDesc", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Source_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Source_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OGBinding_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "GBinding_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OSourceCode", SqlDbType.NVarChar, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "SourceCode", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OSourceDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "SourceDesc", DataRowVersion.Original, 0))
