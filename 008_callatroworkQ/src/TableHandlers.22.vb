@@ -58,7 +58,7 @@ Partial Public Class TableHandlers
         ' A size of 2147483647 is Int32.MaxValue, so the icon is sent with no length cap.
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@CategoryIcon", SqlDbType.Image, 2147483647, ParameterDirection.Input, False, 0, 0, "CategoryIcon", DataRowVersion.Current, 0))
 
-        AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ToolCategory_ID", DataRowVersion.Current, 0))
+        AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ToolCategory_ID", DataRowVersion.Original, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OCategoryCode", SqlDbType.NVarChar, 20, ParameterDirection.Input, False, 0, 0, "CategoryCode", DataRowVersion.Original, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OCategoryDescription", SqlDbType.NVarChar, 100, ParameterDirection.Input, False, 0, 0, "CategoryDescription", DataRowVersion.Original, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OCategoryIcon", SqlDbType.Image, 2147483647, ParameterDirection.Input, False, 0, 0, "CategoryIcon", DataRowVersion.Original, 0))
@@ -219,7 +219,7 @@ Partial Public Class TableHandlers
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@CanGroup", SqlDbType.Bit, 1, ParameterDirection.Input, False, 0, 0, "CanGroup", DataRowVersion.Current, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@IsVisible", SqlDbType.Bit, 1, ParameterDirection.Input, False, 0, 0, "IsVisible", DataRowVersion.Current, 0))
 
-        AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Studio_Toolbox_Detail_ID", DataRowVersion.Current, 0))
+        AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Studio_Toolbox_Detail_ID", DataRowVersion.Original, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OToolB_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "ToolB_ID", DataRowVersion.Original, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OToolboxItemName", SqlDbType.NVarChar, 250, ParameterDirection.Input, False, 0, 0, "ToolboxItemName", DataRowVersion.Original, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OToolboxItemDesc", SqlDbType.NVarChar, 200, ParameterDirection.Input, False, 0, 0, "ToolboxItemDesc", DataRowVersion.Original, 0))
@@ -371,7 +371,7 @@ Partial Public Class TableHandlers
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@ToolB_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "ToolB_ID", DataRowVersion.Current, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@GBinding_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "GBinding_ID", DataRowVersion.Current, 0))
 
-        AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Studio_Toolbox_GBinding_XRef_ID", DataRowVersion.Current, 0))
+        AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Studio_Toolbox_GBinding_XRef_ID", DataRowVersion.Original, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OToolB_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "ToolB_ID", DataRowVersion.Original, 0))
         AdoDa.UpdateCommand.Parameters.Add(New SqlParameter("@OGBinding_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "GBinding_ID", DataRowVersion.Original, 0))
 
