@@ -135,7 +135,7 @@ Partial Public Class TableHandlers
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@ToolBGroupDesc", SqlDbType.NVarChar, 100, ParameterDirection.Input, False, 0, 0, "ToolBGroupDesc", DataRowVersion.Current, 0))
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@ConnMast_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "ConnMast_ID", DataRowVersion.Current, 0))
 
-        daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ToolBGroup_ID", DataRowVersion.Current, 0))
+        daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ToolBGroup_ID", DataRowVersion.Original, 0))
         ' From here the Original version is sent, so the procedure gets the pre-edit value beside
         ' each edited one.
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OToolBGroupCode", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, 0, 0, "ToolBGroupCode", DataRowVersion.Original, 0))
@@ -320,7 +320,7 @@ Partial Public Class TableHandlers
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@CanReport", SqlDbType.Bit, 1, ParameterDirection.Input, False, 0, 0, "CanReport", DataRowVersion.Current, 0))
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@GroupMetaData", SqlDbType.VarChar, 200, ParameterDirection.Input, False, 0, 0, "GroupMetaData", DataRowVersion.Current, 0))
 
-        daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ToolB_ID", DataRowVersion.Current, 0))
+        daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ToolB_ID", DataRowVersion.Original, 0))
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OToolBType_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "ToolBType_ID", DataRowVersion.Original, 0))
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OToolCategory_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "ToolCategory_ID", DataRowVersion.Original, 0))
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OToolDescription", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, 0, 0, "ToolDescription", DataRowVersion.Original, 0))
@@ -494,7 +494,7 @@ Partial Public Class TableHandlers
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@ToolboxTypeCode", SqlDbType.NVarChar, 20, ParameterDirection.Input, False, 0, 0, "ToolboxTypeCode", DataRowVersion.Current, 0))
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@TypeDescription", SqlDbType.NVarChar, 100, ParameterDirection.Input, False, 0, 0, "TypeDescription", DataRowVersion.Current, 0))
 
-        daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ToolBType_ID", DataRowVersion.Current, 0))
+        daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ToolBType_ID", DataRowVersion.Original, 0))
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OToolboxTypeCode", SqlDbType.NVarChar, 20, ParameterDirection.Input, False, 0, 0, "ToolboxTypeCode", DataRowVersion.Original, 0))
         daTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OTypeDescription", SqlDbType.NVarChar, 100, ParameterDirection.Input, False, 0, 0, "TypeDescription", DataRowVersion.Original, 0))
 
