@@ -51,7 +51,7 @@ Partial Public Class TableHandlers
         daTable.UpdateCommand.Parameters.Add(New SqlParameter("@KeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Tag_ID", DataRowVersion.Current, 0))
         daTable.UpdateCommand.Parameters.Add(New SqlParameter("@TagText", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TagText", DataRowVersion.Current, 0))
 
-        daTable.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Tag_ID", DataRowVersion.Current, 0))
+        daTable.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Tag_ID", DataRowVersion.Original, 0))
         ' @OTagText carries the text as it was loaded, so the procedure gets the old and new text
         ' in one call.
         daTable.UpdateCommand.Parameters.Add(New SqlParameter("@OTagText", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TagText", DataRowVersion.Original, 0))
@@ -202,7 +202,7 @@ Partial Public Class TableHandlers
         daTable.UpdateCommand.Parameters.Add(New SqlParameter("@Weight", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Weight", DataRowVersion.Current, 0))
 
 
-        daTable.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TW_ID", DataRowVersion.Current, 0))
+        daTable.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TW_ID", DataRowVersion.Original, 0))
         ' These O-prefixed parameters carry the values as loaded, next to the new values above.
         daTable.UpdateCommand.Parameters.Add(New SqlParameter("@OGBinding_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "GBinding_ID", DataRowVersion.Original, 0))
         daTable.UpdateCommand.Parameters.Add(New SqlParameter("@OTag_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Tag_ID", DataRowVersion.Original, 0))
