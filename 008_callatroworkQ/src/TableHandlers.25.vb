@@ -93,7 +93,7 @@ Partial Public Class TableHandlers
 		parameter = adapt.UpdateCommand.Parameters.Add(New SqlParameter("@ReviewDateNotified", SqlDbType.Bit, 1, ParameterDirection.Input, False, 0, 0, "ReviewDateNotified", DataRowVersion.Current, 0))
 
 		' Add Original Where parameters for Task_Detail
-		parameter = adapt.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "TaskDtl_ID", DataRowVersion.Current, 0))
+		parameter = adapt.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "TaskDtl_ID", DataRowVersion.Original, 0))
 		' Original-version values carry each column as it was when loaded or last accepted,
 		' not as edited, so the procedure receives both sets for the same row.
 		parameter = adapt.UpdateCommand.Parameters.Add(New SqlParameter("@OTaskMast_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "TaskMast_ID", DataRowVersion.Original, 0))
