@@ -95,9 +95,9 @@ Partial Public Class TableHandlers
         daEdit.UpdateCommand.Parameters.Add(New SqlParameter("@KeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TaskReason_ID", DataRowVersion.Current, 0))
         daEdit.UpdateCommand.Parameters.Add(New SqlParameter("@ReasonCode", SqlDbType.NVarChar, 30, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ReasonCode", DataRowVersion.Current, 0))
         daEdit.UpdateCommand.Parameters.Add(New SqlParameter("@ReasonDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ReasonDesc", DataRowVersion.Current, 0))
-        ' @OKeyVal takes the current ID, while @OReasonCode and @OReasonDesc take the values the
-        ' row held when loaded. The procedure therefore receives both the old and the new text.
-        daEdit.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TaskReason_ID", DataRowVersion.Current, 0))
+        ' @OKeyVal, @OReasonCode and @OReasonDesc take the values the row held when loaded. The
+        ' procedure therefore receives both the old and the new text.
+        daEdit.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TaskReason_ID", DataRowVersion.Original, 0))
         daEdit.UpdateCommand.Parameters.Add(New SqlParameter("@OReasonCode", SqlDbType.NVarChar, 30, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ReasonCode", DataRowVersion.Original, 0))
         daEdit.UpdateCommand.Parameters.Add(New SqlParameter("@OReasonDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ReasonDesc", DataRowVersion.Original, 0))
         daEdit.UpdateCommand.Parameters.Add(New SqlParameter("@TaskReason_ID", SqlDbType.Int, 16, ParameterDirection.Output, False, CType(0, Byte), CType(0, Byte), "TaskReason_ID", DataRowVersion.Current, 0))
