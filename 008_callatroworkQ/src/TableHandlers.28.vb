@@ -75,10 +75,9 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@GM_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "GM_ID", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@Status", SqlDbType.SmallInt, 5, ParameterDirection.Input, False, 0, 0, "Status", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@App_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "App_ID", DataRowVersion.Current, 0))
-        ' @OKeyVal is bound to the Current key, while the other @O parameters carry Original
-        ' values. The procedure therefore gets the edited row together with its values as first
-        ' loaded.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Template_ID", DataRowVersion.Current, 0))
+        ' @OKeyVal and the other @O parameters carry Original values. The procedure therefore gets
+        ' the edited row together with its values as first loaded.
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Template_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OTemplate_Name", SqlDbType.VarChar, 150, ParameterDirection.Input, False, 0, 0, "Template_Name", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OTemplate_Desc", SqlDbType.VarChar, 100, ParameterDirection.Input, False, 0, 0, "Template_Desc", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OTemplate_Type", SqlDbType.VarChar, 16, ParameterDirection.Input, False, 0, 0, "Template_Type", DataRowVersion.Original, 0))
@@ -255,9 +254,8 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@User_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@SubmittedFromDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, 0, 0, "SubmittedFromDate", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, 0, 0, "CreateDate", DataRowVersion.Current, 0))
-        ' As in the template update, @OKeyVal takes the Current key while the other @O parameters
-        ' take Original values.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "TSM_ID", DataRowVersion.Current, 0))
+        ' As in the template update, @OKeyVal and the other @O parameters take Original values.
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "TSM_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OUser_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OSubmittedFromDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, 0, 0, "SubmittedFromDate", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OCreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, 0, 0, "CreateDate", DataRowVersion.Original, 0))
