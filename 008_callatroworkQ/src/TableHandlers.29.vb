@@ -84,7 +84,7 @@ Partial Public Class TableHandlers
         Myda.UpdateCommand.Parameters.Add(New SqlParameter("@Submitted", SqlDbType.Bit, 1, ParameterDirection.Input, _
             False, 0, 0, "Submitted", DataRowVersion.Current, 0))
         Myda.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input,
-                False, 0, 0, "TSR_ID", DataRowVersion.Current, 0))
+                False, 0, 0, "TSR_ID", DataRowVersion.Original, 0))
         ' From here the parameters pass the row's Original version, the values as loaded or last
         ' accepted, next to the Current values above.
         Myda.UpdateCommand.Parameters.Add(New SqlParameter("@OTaskMast_ID", SqlDbType.Int, 10, ParameterDirection.Input,
@@ -291,7 +291,7 @@ Partial Public Class TableHandlers
             False, 0, 0, "ExpiryDate", DataRowVersion.Current, 0))
         ' Original value to ensure correct record
         Myda.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input,
-                False, 0, 0, "TRT_ID", DataRowVersion.Current, 0))
+                False, 0, 0, "TRT_ID", DataRowVersion.Original, 0))
         ' Original version of each column, sent with the Current values above.
         Myda.UpdateCommand.Parameters.Add(New SqlParameter("@OTypeDescription", SqlDbType.NVarChar, 100, ParameterDirection.Input, _
             False, 0, 0, "TypeDescription", DataRowVersion.Original, 0))
@@ -467,7 +467,7 @@ Partial Public Class TableHandlers
             False, 0, 0, "TitleDesc", DataRowVersion.Current, 0))
         ' Original value to ensure correct record
         Myda.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input,
-                False, 0, 0, "Title_ID", DataRowVersion.Current, 0))
+                False, 0, 0, "Title_ID", DataRowVersion.Original, 0))
         ' Original description, sent with the Current value above.
         Myda.UpdateCommand.Parameters.Add(New SqlParameter("@OTitleDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, _
             False, 0, 0, "TitleDesc", DataRowVersion.Original, 0))
