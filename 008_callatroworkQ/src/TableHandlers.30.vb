@@ -66,7 +66,7 @@ Partial Public Class TableHandlers
 
         da.UpdateCommand.Parameters.Add(New SqlParameter("@TotalOutcome", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "TotalOutcome", DataRowVersion.Current, 0))
 
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UA_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UA_ID", DataRowVersion.Original, 0))
 
         ' The O-prefixed parameters read the Original version, which is the values as loaded or
         ' last accepted. The procedure receives both the edited and the prior values.
@@ -242,7 +242,7 @@ Partial Public Class TableHandlers
 
         da.UpdateCommand.Parameters.Add(New SqlParameter("@Control_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "Control_ID", DataRowVersion.Current, 0))
 
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UC_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UC_ID", DataRowVersion.Original, 0))
 
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ODock_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "Dock_ID", DataRowVersion.Original, 0))
 
@@ -394,7 +394,7 @@ Partial Public Class TableHandlers
         ' DefaultYN is a bit column, so the DataColumn should hold Boolean values or DBNull.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DefaultYN", SqlDbType.Bit, 1, ParameterDirection.Input, False, 0, 0, "DefaultYN", DataRowVersion.Current, 0))
 
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UF_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UF_ID", DataRowVersion.Original, 0))
 
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OUser_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Original, 0))
 
