@@ -57,7 +57,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@Latitude", SqlDbType.Decimal, 9, ParameterDirection.Input, False, 9, 6, "Latitude", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@Longitude", SqlDbType.Decimal, 9, ParameterDirection.Input, False, 9, 6, "Longitude", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@Altitude", SqlDbType.Decimal, 9, ParameterDirection.Input, False, 9, 6, "Altitude", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UserLoc_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UserLoc_ID", DataRowVersion.Original, 0))
         ' The O-prefixed parameters carry the row's values as loaded (Original version). The
         ' unprefixed ones carry the edited values.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OUser_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Original, 0))
@@ -214,7 +214,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@IsStudioLicenced", SqlDbType.Bit, 1, ParameterDirection.Input, False, 0, 0, "IsStudioLicenced", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@IsProcMonitorLicenced", SqlDbType.Bit, 1, ParameterDirection.Input, False, 0, 0, "IsProcMonitorLicenced", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@UserContact_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "UserContact_ID", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OUserCode", SqlDbType.NVarChar, 19, ParameterDirection.Input, False, 0, 0, "UserCode", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OLastName", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, 0, 0, "LastName", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OFirstName", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, 0, 0, "FirstName", DataRowVersion.Original, 0))
@@ -355,7 +355,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@KeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UP_ID", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@User_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DocEdit_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "DocEdit_ID", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UP_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "UP_ID", DataRowVersion.Original, 0))
         ' O-prefixed parameters send the values as loaded, and the others send the edits.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OUser_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ODocEdit_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "DocEdit_ID", DataRowVersion.Original, 0))
