@@ -101,7 +101,7 @@ Partial Public Class TableHandlers
         ''@Description
         daWorkflow_Event_Trigger.UpdateCommand.Parameters.Add(New SqlParameter("@Description", SqlDbType.VarChar, 100, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Description", DataRowVersion.Current, 0))
         ''@OKeyVal
-        daWorkflow_Event_Trigger.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Event_ID", DataRowVersion.Current, 0))
+        daWorkflow_Event_Trigger.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Event_ID", DataRowVersion.Original, 0))
         ''@OEventCode
         daWorkflow_Event_Trigger.UpdateCommand.Parameters.Add(New SqlParameter("@OEventCode", SqlDbType.VarChar, 30, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "EventCode", DataRowVersion.Original, 0))
         ''@OEventKey
@@ -243,7 +243,7 @@ Partial Public Class TableHandlers
         ''@EventDesc
         daWorkflow_Event_Type.UpdateCommand.Parameters.Add(New SqlParameter("@EventDesc", SqlDbType.NVarChar, 32, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "EventDesc", DataRowVersion.Current, 0))
         ''@OKeyVal
-        daWorkflow_Event_Type.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WET_ID", DataRowVersion.Current, 0))
+        daWorkflow_Event_Type.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WET_ID", DataRowVersion.Original, 0))
         ''@OEventDesc
         daWorkflow_Event_Type.UpdateCommand.Parameters.Add(New SqlParameter("@OEventDesc", SqlDbType.NVarChar, 32, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "EventDesc", DataRowVersion.Original, 0))
         ''@WET_ID
@@ -384,7 +384,7 @@ Partial Public Class TableHandlers
         ''@WorkflowBin
         daWorkflow_Instance.UpdateCommand.Parameters.Add(New SqlParameter("@WorkflowBin", SqlDbType.Image, 2147483647, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WorkflowBin", DataRowVersion.Current, 0))
         ''@OKeyVal
-        daWorkflow_Instance.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WI_ID", DataRowVersion.Current, 0))
+        daWorkflow_Instance.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WI_ID", DataRowVersion.Original, 0))
         ''@OWM_ID
         daWorkflow_Instance.UpdateCommand.Parameters.Add(New SqlParameter("@OWM_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WM_ID", DataRowVersion.Original, 0))
         ''@OWorkflowXml
