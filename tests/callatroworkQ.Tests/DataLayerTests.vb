@@ -29,6 +29,23 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub ApplyUpdatesTheRowTheChangedKeyWasReadFrom()
+        Dim intFirst As Integer = TestDatabase.Insert("Gender", "GenderDesc", "B1 first")
+        Dim intSecond As Integer = TestDatabase.Insert("Gender", "GenderDesc", "B1 second")
+        Dim ds As DataSet = TableHandlers.ExecProcSelectGenderByID(intFirst, Nothing, Nothing, TestDatabase.Env())
+        Dim row As DataRow = ds.Tables("Gender").Rows(0)
+        ' The key comes read-only from the schema; a caller may lift that, as 007 does for custom objects.
+        ds.Tables("Gender").Columns("Gender_ID").ReadOnly = False
+        row("Gender_ID") = intSecond
+        row("GenderDesc") = "B1 first changed"
+
+        workQDBProviders.ApplyGender(ds, "", "", TestDatabase.Env())
+
+        Assert.Equal("B1 first changed", GenderDesc(intFirst))
+        Assert.Equal("B1 second", GenderDesc(intSecond))
+    End Sub
+
+    <Fact>
     Public Sub ApplyRollsBackEveryRowWhenAWriteFails()
         Dim ds As DataSet = TableHandlers.ExecProcSelectGenderByID(0, Nothing, Nothing, TestDatabase.Env())
         Dim tbl As DataTable = ds.Tables("Gender")
