@@ -384,6 +384,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                conLicense.Close()
+            End If
         End Try
 
         ' The DataSet is new on each call, and the caller owns it.
@@ -699,6 +703,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                conLicense.Close()
+            End If
         End Try
 
         Return ds
