@@ -267,6 +267,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -320,6 +324,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -371,6 +379,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -424,6 +436,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -475,6 +491,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -528,6 +548,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -579,6 +603,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -632,6 +660,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -683,6 +715,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -736,6 +772,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -787,6 +827,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -840,6 +884,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -891,6 +939,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -944,6 +996,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -995,6 +1051,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
@@ -1048,6 +1108,10 @@ Partial Public Class TableHandlers
             End If
         Catch ex As Exception
             Throw ex
+        Finally
+            If conTemp Is Nothing Then
+                con.Close()
+            End If
         End Try
         Return ds
 
