@@ -1074,9 +1074,9 @@ Public Class GenericFilterSearch
         DA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@Create_Date", SqlDbType.DateTime, 1073741823, ParameterDirection.Input, False, 0, 0, "Create_Date", DataRowVersion.Current, 0))
         DA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@DateLastModified", SqlDbType.DateTime, 1073741823, ParameterDirection.Input, False, 0, 0, "DateLastModified", DataRowVersion.Current, 0))
 
-        DA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ID", DataRowVersion.Current, 0))
+        DA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "ID", DataRowVersion.Original, 0))
         ' The @O parameters send the values as they were first read (Original version) next to the
-        ' new ones. @OKeyVal reads the Current ID.
+        ' new ones. @OKeyVal reads the Original ID, the row the procedure updates.
         DA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OForeignKey_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "ForeignKey_ID", DataRowVersion.Original, 0))
         DA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OCustomFields", SqlDbType.Xml, 1073741823, ParameterDirection.Input, False, 0, 0, "CustomFields", DataRowVersion.Original, 0))
         DA.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OUser_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Original, 0))
