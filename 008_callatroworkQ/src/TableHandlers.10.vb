@@ -171,7 +171,7 @@ Partial Public Class TableHandlers
 			, ParameterDirection.Input _
 			, False, 0, 0 _
 			, "Control_ID" _
-			, DataRowVersion.Current _
+			, DataRowVersion.Original _
 			, 0))
 
 		' The @O parameters carry the Original version, which holds the values as filled or as
@@ -569,7 +569,7 @@ Partial Public Class TableHandlers
 			, ParameterDirection.Input _
 			, False, 0, 0 _
 			, "Country_ID" _
-			, DataRowVersion.Current _
+			, DataRowVersion.Original _
 			, 0))
 
 		paramGen = da.UpdateCommand.Parameters.Add( _
