@@ -76,7 +76,7 @@ Partial Public Class TableHandlers
         adapter.UpdateCommand.Parameters.Add( _
             new SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
             ParameterDirection.Input, false, 0, 0, _
-            "Cul_ID", DataRowVersion.Current, 0))
+            "Cul_ID", DataRowVersion.Original, 0))
         ' The O parameters send the row as it was loaded or last accepted, next to the edited
         ' values above.
         adapter.UpdateCommand.Parameters.Add( _
@@ -319,7 +319,7 @@ Partial Public Class TableHandlers
     adapter.UpdateCommand.Parameters.Add( _
         new SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
             ParameterDirection.Input, false, 0, 0, _
-            "CustomField_ID", DataRowVersion.Current, 0))
+            "CustomField_ID", DataRowVersion.Original, 0))
 
     adapter.UpdateCommand.Parameters.Add( _
             new SqlParameter("@OOwnerObject", SqlDbType.VarChar, 50, _
@@ -600,7 +600,7 @@ Partial Public Class TableHandlers
     adapter.UpdateCommand.Parameters.Add( _
         new SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
             ParameterDirection.Input, false, 0, 0, _
-            "CFAM_ID", DataRowVersion.Current, 0))
+            "CFAM_ID", DataRowVersion.Original, 0))
 
     ' The O parameters carry the link as it was loaded, next to the edited values.
     adapter.UpdateCommand.Parameters.Add( _
