@@ -113,7 +113,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@User_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, Nothing, Nothing, "User_ID", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, Nothing, Nothing, "CreateDate", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DateLastModified", SqlDbType.DateTime, 23, ParameterDirection.Input, False, Nothing, Nothing, "DateLastModified", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, Nothing, Nothing, "Document_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, Nothing, Nothing, "Document_ID", DataRowVersion.Original, 0))
         ' The "O" parameters carry the values the row had when it was loaded or last accepted
         ' (Original version), so the procedure can compare them with what is stored now.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OFilename", SqlDbType.NVarChar, 500, ParameterDirection.Input, False, Nothing, Nothing, "Filename", DataRowVersion.Original, 0))
@@ -259,7 +259,7 @@ Partial Public Class TableHandlers
         ' EditorDesc is cut to 100 characters and EditorCode to 20 before sending.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@EditorDesc", SqlDbType.NVarChar, 100, ParameterDirection.Input, False, Nothing, Nothing, "EditorDesc", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@EditorCode", SqlDbType.NVarChar, 20, ParameterDirection.Input, False, Nothing, Nothing, "EditorCode", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, Nothing, Nothing, "DocEdit_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, Nothing, Nothing, "DocEdit_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OEditorDesc", SqlDbType.NVarChar, 100, ParameterDirection.Input, False, Nothing, Nothing, "EditorDesc", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OEditorCode", SqlDbType.NVarChar, 20, ParameterDirection.Input, False, Nothing, Nothing, "EditorCode", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DocEdit_ID", SqlDbType.Int, 16, ParameterDirection.Output, False, Nothing, Nothing, "DocEdit_ID", DataRowVersion.Current, 0))
@@ -377,7 +377,7 @@ Partial Public Class TableHandlers
         ' character.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@GroupDesc", SqlDbType.VarChar, 200, ParameterDirection.Input, False, Nothing, Nothing, "GroupDesc", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@GroupType", SqlDbType.VarChar, 1, ParameterDirection.Input, False, Nothing, Nothing, "GroupType", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, Nothing, Nothing, "DocGroup_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, Nothing, Nothing, "DocGroup_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OGroupDesc", SqlDbType.VarChar, 200, ParameterDirection.Input, False, Nothing, Nothing, "GroupDesc", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OGroupType", SqlDbType.VarChar, 1, ParameterDirection.Input, False, Nothing, Nothing, "GroupType", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DocGroup_ID", SqlDbType.Int, 16, ParameterDirection.Output, False, Nothing, Nothing, "DocGroup_ID", DataRowVersion.Current, 0))
