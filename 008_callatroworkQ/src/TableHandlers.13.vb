@@ -55,9 +55,9 @@ Partial Public Class TableHandlers
         ' parameters has no effect, because int is fixed-length.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DO_Code", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DO_Code", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DO_Description", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DO_Description", DataRowVersion.Current, 0))
-        ' @OKeyVal reads the Current DO_ID, the same value as @KeyVal. Only the non-key @O
-        ' parameters below carry the values as first loaded.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DO_ID", DataRowVersion.Current, 0))
+        ' @OKeyVal reads the Original DO_ID, the row the procedure updates. The @O parameters
+        ' below also carry the values as first loaded.
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DO_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ODO_Code", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DO_Code", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ODO_Description", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DO_Description", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DO_ID", SqlDbType.Int, 16, ParameterDirection.Output, False, CType(0, Byte), CType(0, Byte), "DO_ID", DataRowVersion.Current, 0))
@@ -203,8 +203,8 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@User_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "User_ID", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CreateDate", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DateLastModified", SqlDbType.DateTime, 23, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DateLastModified", DataRowVersion.Current, 0))
-        ' Like @KeyVal, this reads the Current DocQueue_ID, not the Original one.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DocQueue_ID", DataRowVersion.Current, 0))
+        ' Unlike @KeyVal, this reads the Original DocQueue_ID, the row the procedure updates.
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DocQueue_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OWI_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "WI_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OTemplate_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Template_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OActivityUniqueID", SqlDbType.NVarChar, 200, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ActivityUniqueID", DataRowVersion.Original, 0))
@@ -441,8 +441,8 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ColName", SqlDbType.NVarChar, 256, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ColName", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ColDesc", SqlDbType.NVarChar, 256, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ColDesc", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@DisplayMember", SqlDbType.NVarChar, 256, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DisplayMember", DataRowVersion.Current, 0))
-        ' Like @KeyVal, this sends the Current key. Only the column values below use Original.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FilterColumn_ID", DataRowVersion.Current, 0))
+        ' Unlike @KeyVal, this sends the Original key, like the column values below.
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "FilterColumn_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OColName", SqlDbType.NVarChar, 256, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ColName", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OColDesc", SqlDbType.NVarChar, 256, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ColDesc", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ODisplayMember", SqlDbType.NVarChar, 256, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "DisplayMember", DataRowVersion.Original, 0))
