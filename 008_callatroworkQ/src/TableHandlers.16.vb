@@ -93,13 +93,13 @@ Partial Public Class TableHandlers
                                   ParameterDirection.Input, False, _
                                   CType(0, Byte), CType(0, Byte), _
                                   "IsExternal", DataRowVersion.Current, 0))
-        ' @OKeyVal reads the Current key, while the other O parameters read Original values. If
-        ' the key of a row was edited, both key parameters carry the new value.
+        ' @OKeyVal reads the Original key, like the other O parameters. If the key of a row was
+        ' edited, the procedure still updates the row it was read from.
         adp.UpdateCommand.Parameters.Add( _
                  New SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
                                   ParameterDirection.Input, False, _
                                   CType(0, Byte), CType(0, Byte), _
-                                  "GBinding_ID", DataRowVersion.Current, 0))
+                                  "GBinding_ID", DataRowVersion.Original, 0))
         ' The values the row held when loaded are sent next to its current ones, so the procedure
         ' receives both.
         adp.UpdateCommand.Parameters.Add( _
@@ -334,12 +334,12 @@ Partial Public Class TableHandlers
                                   ParameterDirection.Input, False, _
                                   CType(0, Byte), CType(0, Byte), _
                                   "IsActive", DataRowVersion.Current, 0))
-        ' @OKeyVal reads the Current GM_ID, while the other O parameters read Original values.
+        ' @OKeyVal reads the Original GM_ID, like the other O parameters.
         adp.UpdateCommand.Parameters.Add( _
                  New SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
                                   ParameterDirection.Input, False, _
                                   CType(0, Byte), CType(0, Byte), _
-                                  "GM_ID", DataRowVersion.Current, 0))
+                                  "GM_ID", DataRowVersion.Original, 0))
         adp.UpdateCommand.Parameters.Add( _
                  New SqlParameter("@OGroupDesc", SqlDbType.NVarChar, 100, _
                                   ParameterDirection.Input, False, _
@@ -532,12 +532,12 @@ Partial Public Class TableHandlers
                                   ParameterDirection.Input, False, _
                                   CType(6, Byte), CType(2, Byte), _
                                   "Percentage", DataRowVersion.Current, 0))
-        ' @OKeyVal reads the Current GU_ID, while the other O parameters read Original values.
+        ' @OKeyVal reads the Original GU_ID, like the other O parameters.
         adp.UpdateCommand.Parameters.Add( _
                  New SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
                                   ParameterDirection.Input, False, _
                                   CType(0, Byte), CType(0, Byte), _
-                                  "GU_ID", DataRowVersion.Current, 0))
+                                  "GU_ID", DataRowVersion.Original, 0))
         adp.UpdateCommand.Parameters.Add( _
                  New SqlParameter("@OGM_ID", SqlDbType.Int, 10, _
                                   ParameterDirection.Input, False, _
