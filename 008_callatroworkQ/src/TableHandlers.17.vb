@@ -66,7 +66,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@workQVersion", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, 0, 0, "workQVersion", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, 0, 0, "CreateDate", DataRowVersion.Current, 0))
 
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Log_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Log_ID", DataRowVersion.Original, 0))
         ' The O-prefixed parameters carry the values as they were loaded, next to the new
         ' values above.
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OLogMessage", SqlDbType.NVarChar, 500, ParameterDirection.Input, False, 0, 0, "LogMessage", DataRowVersion.Original, 0))
@@ -244,7 +244,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@User_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "User_ID", DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@CreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, 0, 0, "CreateDate", DataRowVersion.Current, 0))
 
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "NM_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "NM_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@ONoteText", SqlDbType.NVarChar, 500, ParameterDirection.Input, False, 0, 0, "NoteText", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OCul_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "Cul_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OContact_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, 0, 0, "Contact_ID", DataRowVersion.Original, 0))
