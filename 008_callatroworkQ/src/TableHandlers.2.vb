@@ -81,10 +81,10 @@ Partial Public Class TableHandlers
         daActivity_Master.UpdateCommand.Parameters.Add( _
                     New SqlParameter("@Status", SqlDbType.SmallInt, 5, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Status", DataRowVersion.Current, 0))
 
-        ' Both @KeyVal and @OKeyVal read the current AM_ID. The other @O parameters take the
+        ' @KeyVal reads the current AM_ID. @OKeyVal and the other @O parameters take the
         ' Original version, which holds the values from when the row was loaded or last accepted.
         daActivity_Master.UpdateCommand.Parameters.Add( _
-                    New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AM_ID", DataRowVersion.Current, 0))
+                    New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AM_ID", DataRowVersion.Original, 0))
 
         daActivity_Master.UpdateCommand.Parameters.Add( _
                     New SqlParameter("@OAC_Category_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AC_Category_ID", DataRowVersion.Original, 0))
@@ -303,10 +303,10 @@ Partial Public Class TableHandlers
         daActivity_Outcome.UpdateCommand.Parameters.Add( _
                     New SqlParameter("@Weight", SqlDbType.TinyInt, 3, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Weight", DataRowVersion.Current, 0))
 
-        ' As with the master table, @OKeyVal takes the current AO_ID, and the other @O parameters
-        ' take the Original version.
+        ' As with the master table, @OKeyVal and the other @O parameters take the Original
+        ' version.
         daActivity_Outcome.UpdateCommand.Parameters.Add( _
-                    New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AO_ID", DataRowVersion.Current, 0))
+                    New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AO_ID", DataRowVersion.Original, 0))
 
         daActivity_Outcome.UpdateCommand.Parameters.Add( _
                     New SqlParameter("@OAM_ID", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AM_ID", DataRowVersion.Original, 0))
