@@ -110,9 +110,8 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@Date_MovedIn", SqlDbType.DateTime, 23, ParameterDirection.Input, False, 0, 0, "Date_MovedIn", DataRowVersion.Current, 0))
 
 
-        ' @OKeyVal reads the Current version of Address_ID, unlike the other O parameters, which
-        ' read Original.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Address_ID", DataRowVersion.Current, 0))
+        ' @OKeyVal reads the Original version of Address_ID, like the other O parameters.
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "Address_ID", DataRowVersion.Original, 0))
         ' The O parameters carry the values as first loaded, so UpdateAddressByID can match the
         ' row as it was read. If the procedure reports zero rows affected, Update throws
         ' DBConcurrencyException and stops at that row.
