@@ -87,7 +87,7 @@ Partial Public Class TableHandlers
 
         ' The O parameters carry the values as first read, so the procedure can compare them with
         ' what is stored now.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AddType_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AddType_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OAddTypeCode", SqlDbType.NVarChar, 20, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AddTypeCode", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OAddTypeDesc", SqlDbType.NVarChar, 50, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AddTypeDesc", DataRowVersion.Original, 0))
 
@@ -213,7 +213,7 @@ Partial Public Class TableHandlers
 
         ' The O parameters send the values as read, so the procedure can check them against the
         ' stored row.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "App_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "App_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OAppName", SqlDbType.NVarChar, 200, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AppName", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OAppDesc", SqlDbType.NVarChar, 500, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AppDesc", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OStatus", SqlDbType.Int, 10, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Status", DataRowVersion.Original, 0))
@@ -341,7 +341,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlParameter("@AppSettingDesc", SqlDbType.NVarChar, 256, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AppSettingDesc", DataRowVersion.Current, 0))
 
         ' The O parameters hold the values as read, for comparison in the procedure.
-        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AppSetting_ID", DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AppSetting_ID", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OAppSettingCode", SqlDbType.NVarChar, 32, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AppSettingCode", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OAppSettingValue", SqlDbType.NText, 1073741823, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AppSettingValue", DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlParameter("@OAppSettingDesc", SqlDbType.NVarChar, 256, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AppSettingDesc", DataRowVersion.Original, 0))
