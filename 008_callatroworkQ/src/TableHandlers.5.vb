@@ -99,7 +99,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@User_ID", SqlDbType.Int, 10, Global.System.Data.ParameterDirection.Input, False, 0, 0, "User_ID", Global.System.Data.DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@CreateDate", SqlDbType.DateTime, 23, Global.System.Data.ParameterDirection.Input, False, 0, 0, "CreateDate", Global.System.Data.DataRowVersion.Current, 0))
         da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@GM_ID", SqlDbType.Int, 10, Global.System.Data.ParameterDirection.Input, False, 0, 0, "GM_ID", Global.System.Data.DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, Global.System.Data.ParameterDirection.Input, False, 0, 0, "ATM_ID", Global.System.Data.DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, Global.System.Data.ParameterDirection.Input, False, 0, 0, "ATM_ID", Global.System.Data.DataRowVersion.Original, 0))
         ' The O-prefixed parameters carry the values the row had when loaded (Original version).
         ' The unprefixed ones carry the edited values.
         da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OAttachment", SqlDbType.Image, 2147483647, Global.System.Data.ParameterDirection.Input, False, 0, 0, "Attachment", Global.System.Data.DataRowVersion.Original, 0))
@@ -235,7 +235,7 @@ Partial Public Class TableHandlers
         da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@KeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, 0, 0, "AudTab_ID", DataRowVersion.Current, 0))
         ' TableName is sent as NVarChar(64). Longer values are cut to 64 characters when sent.
         da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@TableName", SqlDbType.NVarChar, 64, ParameterDirection.Input, False, 0, 0, "TableName", DataRowVersion.Current, 0))
-        da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, Global.System.Data.ParameterDirection.Input, False, 0, 0, "AudTab_ID", Global.System.Data.DataRowVersion.Current, 0))
+        da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, Global.System.Data.ParameterDirection.Input, False, 0, 0, "AudTab_ID", Global.System.Data.DataRowVersion.Original, 0))
         ' @OTableName carries the name as loaded, and @TableName carries the edited name.
         da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OTableName", SqlDbType.NVarChar, 64, Global.System.Data.ParameterDirection.Input, False, 0, 0, "TableName", Global.System.Data.DataRowVersion.Original, 0))
         da.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@AudTab_ID", SqlDbType.Int, 16, Global.System.Data.ParameterDirection.Output, False, 0, 0, "AudTab_ID", Global.System.Data.DataRowVersion.Current, 0))
