@@ -87,7 +87,7 @@ Partial Public Class TableHandlers
         dapTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
                                                          ParameterDirection.Input, _
                                                          False, 0, 0, _
-                                                         "BPS_ID", DataRowVersion.Current, 0))
+                                                         "BPS_ID", DataRowVersion.Original, 0))
         ' The O-prefixed field parameters carry the values as loaded. The procedure therefore gets
         ' both the old and the new field values for each modified row.
         dapTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OPropertyCode", SqlDbType.VarChar, 50, ParameterDirection.Input, _
@@ -291,7 +291,7 @@ Partial Public Class TableHandlers
         dapTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
                                                          ParameterDirection.Input, _
                                                          False, 0, 0, _
-                                                         "BG_ID", DataRowVersion.Current, 0))
+                                                         "BG_ID", DataRowVersion.Original, 0))
         dapTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OGBinding_ID", SqlDbType.Int, 10, ParameterDirection.Input, _
                                                                 False, 0, 0, "GBinding_ID", DataRowVersion.Original, 0))
         dapTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OOwner_ID", SqlDbType.Int, 10, ParameterDirection.Input, _
@@ -482,7 +482,7 @@ Partial Public Class TableHandlers
         dapTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OKeyVal", SqlDbType.Int, 16, _
                                                          ParameterDirection.Input, _
                                                          False, 0, 0, _
-                                                         "BusinessCat_ID", DataRowVersion.Current, 0))
+                                                         "BusinessCat_ID", DataRowVersion.Original, 0))
         dapTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OCategoryCode", SqlDbType.VarChar, 30, ParameterDirection.Input, _
                                                                 False, 0, 0, "CategoryCode", DataRowVersion.Original, 0))
         dapTemp.UpdateCommand.Parameters.Add(New SqlParameter("@OCategoryDescription", SqlDbType.NVarChar, 50, ParameterDirection.Input, _
