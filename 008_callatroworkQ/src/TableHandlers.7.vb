@@ -95,7 +95,7 @@ Partial Public Class TableHandlers
         daUpdater.UpdateCommand.Parameters.Add( _
             New SqlClient.SqlParameter("@CreateDate", SqlDbType.DateTime, 23, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CreateDate", DataRowVersion.Current, 0))
         daUpdater.UpdateCommand.Parameters.Add( _
-            New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Business_ID", DataRowVersion.Current, 0))
+            New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Business_ID", DataRowVersion.Original, 0))
         ' The O-prefixed parameters read the Original row version, meaning the values as last
         ' loaded or accepted. The unprefixed parameters above carry the edited values.
         daUpdater.UpdateCommand.Parameters.Add( _
@@ -337,7 +337,7 @@ Partial Public Class TableHandlers
         daUpdater.UpdateCommand.Parameters.Add( _
             New SqlClient.SqlParameter("@CategoryDesc", SqlDbType.NVarChar, 150, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CategoryDesc", DataRowVersion.Current, 0))
         daUpdater.UpdateCommand.Parameters.Add( _
-            New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CCat_ID", DataRowVersion.Current, 0))
+            New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CCat_ID", DataRowVersion.Original, 0))
         daUpdater.UpdateCommand.Parameters.Add( _
             New SqlClient.SqlParameter("@OCategoryCode", SqlDbType.NVarChar, 30, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CategoryCode", DataRowVersion.Original, 0))
         daUpdater.UpdateCommand.Parameters.Add( _
@@ -530,7 +530,7 @@ Partial Public Class TableHandlers
         daUpdater.UpdateCommand.Parameters.Add( _
             New SqlClient.SqlParameter("@DefaultFee", SqlDbType.Decimal, 14, ParameterDirection.Input, False, 14, 2, "DefaultFee", DataRowVersion.Current, 0))
         daUpdater.UpdateCommand.Parameters.Add( _
-            New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CF_ID", DataRowVersion.Current, 0))
+            New SqlClient.SqlParameter("@OKeyVal", SqlDbType.Int, 16, ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CF_ID", DataRowVersion.Original, 0))
         daUpdater.UpdateCommand.Parameters.Add( _
             New SqlClient.SqlParameter("@ODefaultFee", SqlDbType.Decimal, 14, ParameterDirection.Input, False, 14, 2, "DefaultFee", DataRowVersion.Original, 0))
 
