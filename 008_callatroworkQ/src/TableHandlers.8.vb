@@ -127,7 +127,7 @@ Partial Public Class TableHandlers
             SqlDbType.Int, 16, _
             ParameterDirection.Input, _
             False, CType(0, Byte), CType(0, Byte), _
-            "Client_ID", DataRowVersion.Current, 0))
+            "Client_ID", DataRowVersion.Original, 0))
 
         'Original Parameters
         dad.UpdateCommand.Parameters.Add( _
@@ -530,7 +530,7 @@ Partial Public Class TableHandlers
             SqlDbType.Int, 16, _
             ParameterDirection.Input, _
             False, CType(0, Byte), CType(0, Byte), _
-            "ConMast_ID", DataRowVersion.Current, 0))
+            "ConMast_ID", DataRowVersion.Original, 0))
 
         'Original Parameters
         dad.UpdateCommand.Parameters.Add( _
