@@ -120,7 +120,7 @@ Partial Public Class TableHandlers
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@TypeCode", System.Data.SqlDbType.NVarChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TypeCode", System.Data.DataRowVersion.Current, 0))
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@AccountType", System.Data.SqlDbType.NVarChar, 50, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AccountType", System.Data.DataRowVersion.Current, 0))
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@IsBankAccount", System.Data.SqlDbType.Bit, 1, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "IsBankAccount", System.Data.DataRowVersion.Current, 0))
-        drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", System.Data.SqlDbType.Int, 16, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AccountType_ID", System.Data.DataRowVersion.Current, 0))
+        drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", System.Data.SqlDbType.Int, 16, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AccountType_ID", System.Data.DataRowVersion.Original, 0))
         ' The O parameters send each column as it was read, next to its new value, so the
         ' procedure gets both.
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OTypeCode", System.Data.SqlDbType.NVarChar, 20, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "TypeCode", System.Data.DataRowVersion.Original, 0))
@@ -261,7 +261,7 @@ Partial Public Class TableHandlers
         ' Size 10 on an Int parameter is ignored.
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@AM_ID", System.Data.SqlDbType.Int, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AM_ID", System.Data.DataRowVersion.Current, 0))
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@GBinding_ID", System.Data.SqlDbType.Int, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "GBinding_ID", System.Data.DataRowVersion.Current, 0))
-        drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", System.Data.SqlDbType.Int, 16, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ActivityBind_ID", System.Data.DataRowVersion.Current, 0))
+        drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", System.Data.SqlDbType.Int, 16, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "ActivityBind_ID", System.Data.DataRowVersion.Original, 0))
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OAM_ID", System.Data.SqlDbType.Int, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AM_ID", System.Data.DataRowVersion.Original, 0))
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OGBinding_ID", System.Data.SqlDbType.Int, 10, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "GBinding_ID", System.Data.DataRowVersion.Original, 0))
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@ActivityBind_ID", System.Data.SqlDbType.Int, 16, System.Data.ParameterDirection.Output, False, CType(0, Byte), CType(0, Byte), "ActivityBind_ID", System.Data.DataRowVersion.Current, 0))
@@ -394,7 +394,7 @@ Partial Public Class TableHandlers
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@CategoryDesc", System.Data.SqlDbType.NVarChar, 150, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CategoryDesc", System.Data.DataRowVersion.Current, 0))
         ' 1073741823 is 2^30 − 1, the largest size a parameter takes, so XML is not cut.
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@Properties", System.Data.SqlDbType.Xml, 1073741823, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "Properties", System.Data.DataRowVersion.Current, 0))
-        drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", System.Data.SqlDbType.Int, 16, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AC_Category_ID", System.Data.DataRowVersion.Current, 0))
+        drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OKeyVal", System.Data.SqlDbType.Int, 16, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "AC_Category_ID", System.Data.DataRowVersion.Original, 0))
         ' The O parameters carry the values as read, next to the new ones.
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OCategoryCode", System.Data.SqlDbType.VarChar, 30, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CategoryCode", System.Data.DataRowVersion.Original, 0))
         drvTemp.UpdateCommand.Parameters.Add(New SqlClient.SqlParameter("@OCategoryDesc", System.Data.SqlDbType.NVarChar, 150, System.Data.ParameterDirection.Input, False, CType(0, Byte), CType(0, Byte), "CategoryDesc", System.Data.DataRowVersion.Original, 0))
