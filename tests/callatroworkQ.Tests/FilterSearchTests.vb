@@ -63,6 +63,14 @@ Public Class FilterSearchTests
     End Sub
 
     <Fact>
+    Public Sub ABindingRowWithoutCustomFieldsReadsBackAsNone()
+        Dim strOwner As String = CStr(New Random().Next(100000, Integer.MaxValue))
+        TestDatabase.Insert("Custom_Fields", "OwnerObject", strOwner)
+
+        Assert.Null(GenericFilterSearch.GetCustomFieldsByBinding(strOwner, TestDatabase.Env()))
+    End Sub
+
+    <Fact>
     Public Sub SavedFilterIsReadBackByItsIdAndAnUnknownIdIsRefused()
         Dim flt As New Filter With {.MasterTableName = "Business_Master"}
         flt.Params.Add("BusinessName", KeyOpValuePair.Operators.Like, "acme", KeyOpValuePair.AvailableDataTypes.Text)
