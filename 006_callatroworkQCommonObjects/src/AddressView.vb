@@ -61,7 +61,7 @@ Public Class AddressView
             For Each intVal As Integer In mlstIDFilter
                 strFilter &= Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & intVal & " OR "
             Next
-            strFilter = strFilter.Remove(strFilter.Length - 4)
+            If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = strFilter
         End Set
     End Property
@@ -75,12 +75,28 @@ Public Class AddressView
             Dim strFilter As String = ""
             For Each oColumn As DataColumn In Me.DataCache.Tables(0).Columns
                 If (oColumn.DataType Is GetType(String) Or oColumn.DataType Is GetType(Integer)) And Not oColumn.ColumnName.Contains("_ID") Then
-                    strFilter &= "[" & oColumn.ColumnName & "] LIKE '%" & Replace(mstrSearchString, "'", "''") & "%' OR "
+                    strFilter &= "Convert([" & oColumn.ColumnName & "], 'System.String') LIKE '%" & EscapeLikeValue(mstrSearchString) & "%' OR "
                 End If
             Next
             strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = strFilter
         End Set
     End Property
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 End Class
