@@ -70,8 +70,9 @@ Public Class AttachmentAGView
 		Set
 			mstrSearchString = Value
 			Dim strFilter As String = ""
-			' Doubling quotes keeps the text inside the literal, so O'Neil becomes '%O''Neil%'.
-			Dim strSafeSearch As String = Replace(mstrSearchString, "'", "''")
+			' Doubling quotes keeps the text inside the literal, so O'Neil becomes '%O''Neil%',
+			' and wildcards and brackets are bracketed so they match literally.
+			Dim strSafeSearch As String = EscapeLikeValue(mstrSearchString)
 			For Each dc As DataColumn In DataCache.Tables(0).Columns
 				' Only String and Integer columns whose names lack "_ID" are searched. At least
 				' one such column must exist for the trailing " OR " removal below.
@@ -96,6 +97,22 @@ Public Class AttachmentAGView
 			Throw New TraceableException(ex, env, Me, "Search")
 		End Try
 	End Sub
+
+	Private Shared Function EscapeLikeValue(ByVal value As String) As String
+		If value Is Nothing Then Return ""
+		Dim sb As New System.Text.StringBuilder()
+		For Each c As Char In value
+			Select Case c
+				Case "["c, "]"c, "*"c, "%"c
+					sb.Append("[").Append(c).Append("]")
+				Case "'"c
+					sb.Append("''")
+				Case Else
+					sb.Append(c)
+			End Select
+		Next
+		Return sb.ToString()
+	End Function
 
 End Class
 
