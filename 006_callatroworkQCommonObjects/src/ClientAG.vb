@@ -111,9 +111,10 @@ Imports System.Runtime.Serialization
             mstrSearchString = value
 
             Dim strRowFilter As String = ""
-            ' Quotes are doubled so the text stays inside the LIKE literal. Nothing counts as
-            ' empty and gives '%%', which matches every non-null value.
-            Dim strSafeSearch As String = If(mstrSearchString, "").Replace("'", "''")
+            ' Quotes are doubled so the text stays inside the LIKE literal, and wildcards and
+            ' brackets are bracketed so they match literally. Nothing counts as empty and gives
+            ' '%%', which matches every non-null value.
+            Dim strSafeSearch As String = EscapeLikeValue(mstrSearchString)
 
             For Each oColumn As System.Data.DataColumn In DataCache.Tables(0).Columns
                 ' Only String and Integer columns whose names do not contain "_ID" are
@@ -129,6 +130,21 @@ Imports System.Runtime.Serialization
         End Set
     End Property
 
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 #End Region
 
