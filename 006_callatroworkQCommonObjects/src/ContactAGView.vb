@@ -103,9 +103,9 @@ Imports System.Runtime.Serialization
             mstrSearchString = value
 
             Dim strRowFilter As String = ""
-            ' Quotes are doubled to keep the text inside the LIKE literal, and Nothing
-            ' searches for '%%'.
-            Dim strSafeSearch As String = If(mstrSearchString, "").Replace("'", "''")
+            ' Quotes are doubled to keep the text inside the LIKE literal, wildcards and
+            ' brackets are bracketed so they match literally, and Nothing searches for '%%'.
+            Dim strSafeSearch As String = EscapeLikeValue(mstrSearchString)
 
             For Each oColumn As System.Data.DataColumn In DataCache.Tables(0).Columns
                 ' At least one String or Integer column without "_ID" in its name must exist,
@@ -120,6 +120,21 @@ Imports System.Runtime.Serialization
         End Set
     End Property
 
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 #End Region
 
