@@ -95,8 +95,8 @@ Public Class DocumentAGView : Inherits ResultsView
             Me.mstrSearchString = Value
             Dim strBuildView As String = ""
             ' Doubling single quotes keeps the term inside the quoted LIKE literal, so O'Brien
-            ' becomes O''Brien.
-            Dim strEscapedSearch As String = Replace(mstrSearchString, "'", "''")
+            ' becomes O''Brien; wildcards and brackets are bracketed so they match literally.
+            Dim strEscapedSearch As String = EscapeLikeValue(mstrSearchString)
             For Each col As DataColumn In Me.DataCache.Tables(0).Columns
                 ' Only string and integer columns whose names lack "_ID" are searched, so key
                 ' columns never match the term.
@@ -131,6 +131,22 @@ Public Class DocumentAGView : Inherits ResultsView
             Throw New TraceableException(ex, env, Me, "Search")
         End Try
     End Sub
+
+    Private Shared Function EscapeLikeValue(ByVal value As String) As String
+        If value Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In value
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
 #End Region 'Method(s)
 
