@@ -50,6 +50,7 @@ Public Class AddressAG
 			' Replaces the whole DataSet with the server's, so any unsaved local edits are
 			' dropped.
 			Tables = _Address.Tables
+			Return True
 		Catch ex As Exception
 			If Not service Is Nothing Then service.Close
 			Throw New TraceableException(ex, workQEnvironment, Me, "GetAddresss")
@@ -163,6 +164,7 @@ Public Class AddressAG
 			' with no pending row changes.
 			Tables.AcceptChanges
 			service.Close
+			Return True
 		Catch ex As Exception
 			' Close is skipped once the channel has already reached Closed.
 			If Not service Is Nothing AndAlso service.GetState <> System.ServiceModel.CommunicationState.Closed Then service.Close
