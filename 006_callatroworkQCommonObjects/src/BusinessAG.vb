@@ -86,6 +86,7 @@ Imports System.Runtime.Serialization
             ' This replaces the whole data set rather than merging into it, so any unsaved
             ' changes in the old Tables are dropped.
             Me.Tables = retValue.Tables
+            Return True
 
         Catch ex As Exception
             If objService IsNot Nothing Then objService.Close()
@@ -278,6 +279,7 @@ Imports System.Runtime.Serialization
             Me.Tables.AcceptChanges()
 
             objService.Close()
+            Return True
 
         Catch ex As Exception
             ' Close is skipped when the channel already reports Closed.
