@@ -234,6 +234,7 @@ End Class
 
             ' The whole data set is replaced, so unsaved changes in the old Tables are lost.
             Me.Tables = retValue.Tables
+            Return True
 
         Catch ex As Exception
             If objService IsNot Nothing Then objService.Close()
@@ -417,6 +418,7 @@ End Class
             Me.Tables.AcceptChanges()
 
             objService.Close()
+            Return True
 
         Catch ex As Exception
             If objService IsNot Nothing AndAlso objService.GetState <> System.ServiceModel.CommunicationState.Closed Then
