@@ -342,6 +342,7 @@ Public Class ContactAG : Inherits ObjectBase
             ' AcceptChanges has already run after the merges, so the restored lookup rows are
             ' marked Unchanged too.
             objService.Close()
+            Return True
         Catch ex As Exception
             If Not objService Is Nothing Then
                 ' The state check avoids closing a channel that is already closed.
