@@ -71,10 +71,13 @@ Public Class AddressAG
 				    'get rest of results and merge
 				    filter.ReturnAllResults = True
 				    ' ReturnAllResults is set on the caller's filter for this one call and cleared
-				    ' straight after, so later searches with the same filter keep the server
-				    ' limit.
-				    GetView.DataCache.Merge(service.GetAddresssView(filter, env).DataCache)
-				    filter.ReturnAllResults = False
+				    ' straight after, even if the call throws, so later searches with the same
+				    ' filter keep the server limit.
+				    Try
+				        GetView.DataCache.Merge(service.GetAddresssView(filter, env).DataCache)
+				    Finally
+				        filter.ReturnAllResults = False
+				    End Try
 				End If
 			End If
 			GetView.DataCache.Merge(GetView.DataCache)
