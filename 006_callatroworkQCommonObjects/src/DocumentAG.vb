@@ -223,7 +223,13 @@ Public Class DocumentAG : Inherits ObjectBase
 
             'Pass the current Document object to the Service and have the service return a dataset that is 
             'updated with the new or existing Document
-            Dim dsReturned As Document = objService.UpdateDocument(Me, Me.workQEnvironment)
+            Dim dsReturned As Document = Nothing
+            Try
+                dsReturned = objService.UpdateDocument(Me, Me.workQEnvironment)
+            Catch
+                Me.Tables.Group_Master.Merge(dtGroup_Master)
+                Throw
+            End Try
             'Replace the current Document object with the dataset returned by the service
             Me.Tables = dsReturned.Tables
 
