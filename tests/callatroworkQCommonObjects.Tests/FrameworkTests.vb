@@ -67,6 +67,57 @@ Public Class FrameworkTests
     End Sub
 
     <Fact>
+    Public Sub BusinessSaveAndLoadReportSuccessAndItsViewFiltersPlainSearches()
+        Dim env As workQEnvironment = TestEnvironment.SignedIn()
+        Dim strName As String = Unique("50% A*B ")
+        Dim biz As New Business(env)
+        Dim row As BusinessSTDS.Business_MasterRow = biz.Tables.Business_Master.NewBusiness_MasterRow()
+        row.BusinessName = strName
+        row.BusinessCode = Unique("B")
+        row.BusinessCat_ID = NewBusinessCategory(Unique("Cat"))
+        FillRequired(row)
+        biz.Tables.Business_Master.AddBusiness_MasterRow(row)
+        Assert.True(biz.Save())
+
+        Dim filter As New Filter With {.MasterTableName = "Business_Master"}
+        filter.Params.Add("Business_Master.BusinessName", KeyOpValuePair.Operators.Equals, strName, KeyOpValuePair.AvailableDataTypes.Text)
+        Assert.True(New Business(env).GetBusinesss(filter))
+
+        ' The name's wildcard characters match themselves.
+        Dim view As BusinessView = BusinessAG.GetView(filter, env)
+        view.SearchString = strName
+        Assert.Equal(1, view.View.Count)
+        ' A search that matches nothing shows no rows.
+        Dim none As New Filter With {.MasterTableName = "Business_Master"}
+        none.Params.Add("Business_Master.BusinessName", KeyOpValuePair.Operators.Equals, Unique("None"), KeyOpValuePair.AvailableDataTypes.Text)
+        view.Search(none, env)
+        Assert.Equal(0, view.View.Count)
+    End Sub
+
+    <Fact>
+    Public Sub BusinessKeepsItsCategoriesWhenTheUpdateFails()
+        Dim env As workQEnvironment = TestEnvironment.SignedIn()
+        env.FrameworkURL = "http://127.0.0.1:9"
+        Dim biz As New Business(env)
+        biz.Tables.Business_Category.AddBusiness_CategoryRow("CAT", "Category")
+        Assert.Throws(Of TraceableException)(Function() biz.Save())
+        Assert.Equal("CAT", biz.Tables.Business_Category.Single().CategoryCode)
+    End Sub
+
+    <Fact>
+    Public Sub DocumentSearchResultSearchesItsIntegerColumnAndShowsNoRowsForNoIDs()
+        Dim result As New DocumentSearchResult
+        result.DataCache.DocumentSearchResult.Rows.Add(12, "Report", "Ann", "pdf")
+        result.DataCache.DocumentSearchResult.Rows.Add(7, "Letter", "Bob", "doc")
+        result.DataCache.AcceptChanges()
+        result.SearchString = "12"
+        Assert.Equal(12, result.View(0)("ID"))
+        Assert.Equal(1, result.View.Count)
+        result.IDFilter = New List(Of Integer)
+        Assert.Equal(0, result.View.Count)
+    End Sub
+
+    <Fact>
     Public Sub TaskMasterIsSavedWithItsDetailUnderTheNewKey()
         Dim env As workQEnvironment = TestEnvironment.SignedIn()
         Dim strSubject As String = Unique("Task")
