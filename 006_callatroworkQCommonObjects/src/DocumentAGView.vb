@@ -132,22 +132,6 @@ Public Class DocumentAGView : Inherits ResultsView
         End Try
     End Sub
 
-    Private Shared Function EscapeLikeValue(ByVal value As String) As String
-        If value Is Nothing Then Return ""
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In value
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
-
 #End Region 'Method(s)
 
 End Class 'DocumentAGView

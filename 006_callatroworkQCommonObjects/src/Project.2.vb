@@ -178,4 +178,25 @@ End Class
         End Set
     End Property
 
+    ''' <summary>
+    ''' Each LIKE wildcard and each bracket is wrapped in brackets so it matches literally, for
+    ''' example "50%" becomes "50[%]". Quotes are doubled so the text stays inside the literal.
+    ''' Nothing gives an empty pattern, and '%%' matches every row of a searched column.
+    ''' </summary>
+    Protected Shared Function EscapeLikeValue(ByVal strValue As String) As String
+        If strValue Is Nothing Then Return ""
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In strValue
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
+
 End Class

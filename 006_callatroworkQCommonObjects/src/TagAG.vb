@@ -107,22 +107,6 @@ Public Class TagAGView
         End Set
     End Property
 #End Region
-
-    Private Shared Function EscapeLikeValue(ByVal value As String) As String
-        If value Is Nothing Then Return ""
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In value
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 End Class
 '------------------------------------------------------------
 <CLSCompliant(True)> _
