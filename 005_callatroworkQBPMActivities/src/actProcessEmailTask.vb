@@ -206,7 +206,7 @@ Public Class actProcessEmailTask
     Public Overrides Sub Execute(ByVal workQEnvironment As workQEnvironment)
 
         Dim objSendEmail As ISendEmail = Nothing
-        Dim dtActOutcomes As DataSet
+        Dim dsActOutcomes As DataSet
         Dim Parameters As Dictionary(Of String, String), lstDynamicSectionData As List(Of Dictionary(Of String, String))
         Try
 
@@ -267,8 +267,8 @@ Public Class actProcessEmailTask
             Dim ConnectWebEncryptionPassword As String = If(RoleEnvironment.IsAvailable, ConfigurationLoader.ConfigurationLoader.GetConfigurationSettingValue("ConnectWebEncryptionPassword"), "<encryption-password>")
             Dim ConnectWebEncryptionIV As String = If(RoleEnvironment.IsAvailable, ConfigurationLoader.ConfigurationLoader.GetConfigurationSettingValue("ConnectWebEncryptionIV"), "1234567812345678")
 
-            dtActOutcomes = ExecProcGetActivityOutcomes(CType(mTask, TaskAG).Tables.Task_Master.Rows(0).Item(CType(mTask, TaskAG).Tables.Task_Master.AM_IDColumn), workQEnvironment)
-            For Each dtRow As DataRow In dtActOutcomes.Tables(0).Rows
+            dsActOutcomes = ExecProcGetActivityOutcomes(CType(mTask, TaskAG).Tables.Task_Master.Rows(0).Item(CType(mTask, TaskAG).Tables.Task_Master.AM_IDColumn), workQEnvironment)
+            For Each dtRow As DataRow In dsActOutcomes.Tables(0).Rows
                 lstDynamicSectionData.Add(New Dictionary(Of String, String))
 
                 Dim ReqID = GenericFunctions.EncryptString("L." & workQEnvironment.Licence_ID & _

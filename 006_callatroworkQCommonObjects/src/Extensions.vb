@@ -125,15 +125,15 @@ Public Module Extensions
     ''' FromBase64.
     ''' </summary>
     Private Function ToBase64(ByVal strInput As String) As String
-        Dim ascii As New System.Text.UTF8Encoding()
-        Dim bytBuffer As Byte() = ascii.GetBytes(strInput)
+        Dim utf8 As New System.Text.UTF8Encoding()
+        Dim bytBuffer As Byte() = utf8.GetBytes(strInput)
         Dim base64 As String = Convert.ToBase64String(bytBuffer, 0, bytBuffer.Length)
         Return base64
     End Function
     Private Function FromBase64(ByVal strInput As String) As String
         Dim bytBuffer As Byte() = Convert.FromBase64String(strInput)
-        Dim ascii As New System.Text.UTF8Encoding()
-        Dim strDecoded As String = ascii.GetString(bytBuffer, 0, bytBuffer.Length)
+        Dim utf8 As New System.Text.UTF8Encoding()
+        Dim strDecoded As String = utf8.GetString(bytBuffer, 0, bytBuffer.Length)
         Return strDecoded
     End Function
     ''' <summary>

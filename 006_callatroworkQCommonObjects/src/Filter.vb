@@ -184,29 +184,29 @@ Public Class EmailBodyTemplateTypeEditor
         Try
             System.Windows.Input.Mouse.OverrideCursor = System.Windows.Input.Cursors.Wait
             Dim theEmailBodyTemplate As EmailBodyTemplate = CType(EditObject, EmailBodyTemplate)
-            Dim varible As Object = GetFormByName("frmSelectionList", Environment)
+            Dim frmSelectionList As Object = GetFormByName("frmSelectionList", Environment)
             Dim parameters(0) As System.Data.SqlClient.SqlParameter
             ' GBinding_ID is the only SQL parameter passed to the list, as @GBinding_ID typed
             ' Int.
             parameters(0) = New System.Data.SqlClient.SqlParameter("@GBinding_ID", SqlDbType.Int)
             parameters(0).Value = theEmailBodyTemplate.GBinding_ID
-            varible.mParamCollection = parameters
-            varible.mboolAllowMultiSelect = False
-            varible.WindowStartupLocation = WindowStartupLocation.CenterScreen
-            varible.Topmost = True
-            varible.mstrPropertyCode = "EMAILBODY"
-            varible.columnTobDisplayed = "Description"
+            frmSelectionList.mParamCollection = parameters
+            frmSelectionList.mboolAllowMultiSelect = False
+            frmSelectionList.WindowStartupLocation = WindowStartupLocation.CenterScreen
+            frmSelectionList.Topmost = True
+            frmSelectionList.mstrPropertyCode = "EMAILBODY"
+            frmSelectionList.columnTobDisplayed = "Description"
             ' The current TM_ID is passed in as the preselected ID.
-            varible.mstrIDs = theEmailBodyTemplate.TM_ID
-            varible.mstrDescriptions = ""
+            frmSelectionList.mstrIDs = theEmailBodyTemplate.TM_ID
+            frmSelectionList.mstrDescriptions = ""
             ' Stop the mouse from flickering between busy/not busy
             Mouse.OverrideCursor = Nothing
-            varible.ShowDialog()
-            If Not String.IsNullOrEmpty(varible.mstrIDs) Then
-                theEmailBodyTemplate.TM_ID = varible.mstrIDs
+            frmSelectionList.ShowDialog()
+            If Not String.IsNullOrEmpty(frmSelectionList.mstrIDs) Then
+                theEmailBodyTemplate.TM_ID = frmSelectionList.mstrIDs
                 ' mstrDescriptions was reset to an empty string above, so the name comes only
                 ' from what the dialog returns.
-                theEmailBodyTemplate.TemplateName = varible.mstrDescriptions
+                theEmailBodyTemplate.TemplateName = frmSelectionList.mstrDescriptions
             End If
         Catch ex As Exception
             Throw New TraceableException(ex, Environment, Me, "ShowEditor")
@@ -247,20 +247,20 @@ Public Class EmailBodyDocumentTypeEditor
             activitySelectDs.AcceptChanges()
             ' Create and default properties on the selection form
 
-            Dim varible As Object = GetFormByName("frmSelectionList", Environment)
-            varible.columnTobDisplayed = "Rec_ID"
-            varible.mboolAllowMultiSelect = False
-            varible.WindowStartupLocation = WindowStartupLocation.CenterScreen
-            varible.Topmost = True
-            varible.mstrDescriptions = ""
-            varible.InitDataSet = activitySelectDs
+            Dim frmSelectionList As Object = GetFormByName("frmSelectionList", Environment)
+            frmSelectionList.columnTobDisplayed = "Rec_ID"
+            frmSelectionList.mboolAllowMultiSelect = False
+            frmSelectionList.WindowStartupLocation = WindowStartupLocation.CenterScreen
+            frmSelectionList.Topmost = True
+            frmSelectionList.mstrDescriptions = ""
+            frmSelectionList.InitDataSet = activitySelectDs
             ' Stop the mouse from flickering between busy/not busy
             Mouse.OverrideCursor = Nothing
-            varible.ShowDialog()
-            If Not String.IsNullOrEmpty(varible.mstrIDs) Then
+            frmSelectionList.ShowDialog()
+            If Not String.IsNullOrEmpty(frmSelectionList.mstrIDs) Then
                 ' TemplateName receives the activity UniqueName here, and TM_ID is left
                 ' untouched.
-                theEmailBodyTemplate.TemplateName = varible.mstrIDs
+                theEmailBodyTemplate.TemplateName = frmSelectionList.mstrIDs
             End If
         Catch ex As Exception
             Throw New TraceableException(ex, Environment, Me, "ShowEditor")

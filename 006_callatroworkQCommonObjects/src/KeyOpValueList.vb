@@ -617,7 +617,7 @@ Public Class KeyOpValueList
         Try
             Dim NewCustomFields As KeyOpValueList
 
-            Dim intueles As List(Of String)
+            Dim lstDisabledConnectors As List(Of String)
 
             'Get custom fields from db (xml)
             Dim KeyOpValueListFromXml() As KeyOpValueList
@@ -655,7 +655,7 @@ Public Class KeyOpValueList
 
             'Get ignore list.
             BPMService = ServiceFactory.GetHTTPService(Of IBPM)(workQEnvironment.FrameworkURL & Constants.BPM_SERVICE)
-            intueles = BPMService.GetDisabledConnectors(workQEnvironment)
+            lstDisabledConnectors = BPMService.GetDisabledConnectors(workQEnvironment)
 
             If Not String.IsNullOrEmpty(strXML) Then
                 'Check for new params and old params
@@ -665,7 +665,7 @@ Public Class KeyOpValueList
                 ParamIndex = NewCustomFields.Count - 1
                 Do While ParamIndex >= 0
                     'Set items ignore list.
-                    NewCustomFields.Item(ParamIndex).IsConnectorEnabled = Not intueles.Contains(NewCustomFields.Item(ParamIndex).ConnectorCode)
+                    NewCustomFields.Item(ParamIndex).IsConnectorEnabled = Not lstDisabledConnectors.Contains(NewCustomFields.Item(ParamIndex).ConnectorCode)
 
                     If Contains(NewCustomFields(ParamIndex).Key) Then
                         'Update any properties of params that arent user editable
@@ -714,7 +714,7 @@ Public Class KeyOpValueList
                     ' item's changes.
                     NewCustomFields.Remove(TargetParam)
 
-                    TargetParam.IsConnectorEnabled = Not intueles.Contains(TargetParam.ConnectorCode)
+                    TargetParam.IsConnectorEnabled = Not lstDisabledConnectors.Contains(TargetParam.ConnectorCode)
 
                     Me.Add(TargetParam)
                 Next

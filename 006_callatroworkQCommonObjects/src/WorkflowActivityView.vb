@@ -52,10 +52,10 @@ Public Class WorkflowActivityView
 
             Dim strFilterString As String = ""
 
-            For Each OrgID As Integer In mlstIDFilter
+            For Each intID As Integer In mlstIDFilter
                 ' Filters on the first column of table 0. For example, if that column is Id, [3,
                 ' 7] gives "Id = 3 OR Id = 7" once the trailing " OR " is cut.
-                strFilterString &= Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & OrgID & " OR "
+                strFilterString &= Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & intID & " OR "
             Next
 
             ' Cuts the trailing " OR " (4 characters). An empty list gets a filter that matches

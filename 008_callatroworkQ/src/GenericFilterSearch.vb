@@ -969,11 +969,11 @@ Public Class GenericFilterSearch
     ''' <remarks>Sub applies a temporary fix to the DefaultValue issue</remarks>
     Public Shared Function GetDB_TableDefaults(ByVal Tables As DataSet, ByVal workQEnvironment As CommonObjects.workQEnvironment) As DataSet
 
-        Dim strTablesDefaults As DataSet = ExecProcGetTableDefaults(workQEnvironment)
+        Dim dsTableDefaults As DataSet = ExecProcGetTableDefaults(workQEnvironment)
 
         For Each dtbl As DataTable In Tables.Tables
             For Each dcol As DataColumn In dtbl.Columns
-                Dim dv As New DataView(strTablesDefaults.Tables(0), "TableName = '" & dtbl.TableName & "' AND ColumnName = '" & dcol.ColumnName & "' ", Nothing, DataViewRowState.CurrentRows)
+                Dim dv As New DataView(dsTableDefaults.Tables(0), "TableName = '" & dtbl.TableName & "' AND ColumnName = '" & dcol.ColumnName & "' ", Nothing, DataViewRowState.CurrentRows)
                 If dv.Count = 0 Then
                     'No default
                 Else

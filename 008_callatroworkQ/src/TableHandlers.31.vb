@@ -120,18 +120,18 @@ Partial Public Class TableHandlers
                                               , ByVal conTemp As SqlConnection _
                                               , ByVal TransTemp As SqlTransaction _
                                               , ByVal workQEnvironment As WorkQEnvironment) As DataSet
-        Dim conTestHarnass As New SqlConnection
+        Dim conThisNewConnection As New SqlConnection
 
         ' With no connection passed in, this method owns one built for the environment: it opens
         ' it and closes it after filling. A caller's connection is used as it stands, and
         ' TransTemp must then be the transaction pending on it, if any.
         If conTemp Is Nothing Then
-            conTestHarnass = New SqlConnection(GetConnectionString(workQEnvironment))
+            conThisNewConnection = New SqlConnection(GetConnectionString(workQEnvironment))
         Else
-            conTestHarnass = conTemp
+            conThisNewConnection = conTemp
         End If
 
-        Dim cmd As New SqlCommand("SelectUser_MasterByID", conTestHarnass, TransTemp)
+        Dim cmd As New SqlCommand("SelectUser_MasterByID", conThisNewConnection, TransTemp)
         Dim da As New SqlDataAdapter(cmd)
         Dim ds As New DataSet("SelectUser_Master")
         Dim prm As SqlParameter
@@ -142,7 +142,7 @@ Partial Public Class TableHandlers
         prm.Value = intUser_ID
 
         Try
-            If conTemp Is Nothing Then conTestHarnass.Open()
+            If conTemp Is Nothing Then conThisNewConnection.Open()
             ' FillSchema first brings in the primary key, column types and null and length rules.
             ' Fill then merges rows by key instead of appending duplicates, and later edits are
             ' checked against the schema.
@@ -151,7 +151,7 @@ Partial Public Class TableHandlers
         Catch ex As Exception
             Throw ex
         Finally
-            If conTemp Is Nothing Then conTestHarnass.Close()
+            If conTemp Is Nothing Then conThisNewConnection.Close()
         End Try
 
         ExecProcSelectUser_MasterByID = ds
@@ -280,15 +280,15 @@ Partial Public Class TableHandlers
                                               , ByVal conTemp As SqlConnection _
                                               , ByVal TransTemp As SqlTransaction _
                                               , ByVal workQEnvironment As WorkQEnvironment) As DataSet
-        Dim conTestHarnass As New SqlConnection
+        Dim conThisNewConnection As New SqlConnection
 
         If conTemp Is Nothing Then
-            conTestHarnass = New SqlConnection(GetConnectionString(workQEnvironment))
+            conThisNewConnection = New SqlConnection(GetConnectionString(workQEnvironment))
         Else
-            conTestHarnass = conTemp
+            conThisNewConnection = conTemp
         End If
 
-        Dim cmd As New SqlCommand("SelectUser_PreferencesByID", conTestHarnass, TransTemp)
+        Dim cmd As New SqlCommand("SelectUser_PreferencesByID", conThisNewConnection, TransTemp)
         Dim da As New SqlDataAdapter(cmd)
         Dim ds As New DataSet("SelectUser_Preferences")
         Dim prm As SqlParameter
@@ -299,14 +299,14 @@ Partial Public Class TableHandlers
         prm.Value = intUP_ID
 
         Try
-            If conTemp Is Nothing Then conTestHarnass.Open()
+            If conTemp Is Nothing Then conThisNewConnection.Open()
             ' Schema before data, for the same key-merge reason as in the User_Master load.
             da.FillSchema(ds, SchemaType.Source, "User_Preferences")
             da.Fill(ds, "User_Preferences")
         Catch ex As Exception
             Throw ex
         Finally
-            If conTemp Is Nothing Then conTestHarnass.Close()
+            If conTemp Is Nothing Then conThisNewConnection.Close()
         End Try
 
         ExecProcSelectUser_PreferencesByID = ds

@@ -342,19 +342,19 @@ Partial Public Class TableHandlers
     Public Shared Function ExecProcSelectConnector_MasterByID _
             (ByVal intConMast_ID As Integer, ByVal conTemp As SqlConnection, ByVal TransTemp As SqlTransaction, ByVal workQEnvironment As workQEnvironment) As DataSet
 
-        Dim conLicense As New SqlConnection
+        Dim conThisNewConnection As New SqlConnection
         ' When no connection is passed, this method opens and closes its own. Otherwise the
         ' caller's connection is used and its state is left to the caller.
         If conTemp Is Nothing Then
-            conLicense = New SqlConnection(GetConnectionString(workQEnvironment))
+            conThisNewConnection = New SqlConnection(GetConnectionString(workQEnvironment))
         Else
-            conLicense = conTemp
+            conThisNewConnection = conTemp
         End If
 
 
-        ' TransTemp must belong to conLicense. When conTemp is Nothing it must be Nothing too,
+        ' TransTemp must belong to conThisNewConnection. When conTemp is Nothing it must be Nothing too,
         ' because a new connection has no transaction.
-        Dim cmd As New SqlCommand("SelectConnector_MasterByID", conLicense, TransTemp)
+        Dim cmd As New SqlCommand("SelectConnector_MasterByID", conThisNewConnection, TransTemp)
         Dim adp As New SqlDataAdapter(cmd)
         Dim ds As New DataSet("SelectConnector_Master")
 
@@ -369,7 +369,7 @@ Partial Public Class TableHandlers
             ' A passed-in connection is not opened here. If it is closed, FillSchema and Fill each
             ' open it and close it again themselves.
             If conTemp Is Nothing Then
-                conLicense.Open()
+                conThisNewConnection.Open()
             End If
             ' FillSchema runs the procedure for metadata only. It builds Connector_Master with the
             ' columns, types and key the server reports. The table exists even when no row
@@ -380,13 +380,13 @@ Partial Public Class TableHandlers
             ' rows and raises no error.
             adp.Fill(ds, "Connector_Master")
             If conTemp Is Nothing Then
-                conLicense.Close()
+                conThisNewConnection.Close()
             End If
         Catch ex As Exception
             Throw ex
         Finally
             If conTemp Is Nothing Then
-                conLicense.Close()
+                conThisNewConnection.Close()
             End If
         End Try
 
@@ -667,18 +667,18 @@ Partial Public Class TableHandlers
     Public Shared Function ExecProcSelectContact_MasterByID _
             (ByVal intContact_ID As Integer, ByVal conTemp As SqlConnection, ByVal TransTemp As SqlTransaction, ByVal workQEnvironment As workQEnvironment) As DataSet
 
-        Dim conLicense As New SqlConnection
+        Dim conThisNewConnection As New SqlConnection
         ' When no connection is passed, this method opens and closes its own. Otherwise the
         ' caller's connection is used as it is.
         If conTemp Is Nothing Then
-            conLicense = New SqlConnection(GetConnectionString(workQEnvironment))
+            conThisNewConnection = New SqlConnection(GetConnectionString(workQEnvironment))
         Else
-            conLicense = conTemp
+            conThisNewConnection = conTemp
         End If
 
 
-        ' TransTemp must belong to conLicense, and must be Nothing when conTemp is Nothing.
-        Dim cmd As New SqlCommand("SelectContact_MasterByID", conLicense, TransTemp)
+        ' TransTemp must belong to conThisNewConnection, and must be Nothing when conTemp is Nothing.
+        Dim cmd As New SqlCommand("SelectContact_MasterByID", conThisNewConnection, TransTemp)
         Dim adp As New SqlDataAdapter(cmd)
         Dim ds As New DataSet("SelectContact_Master")
 
@@ -691,7 +691,7 @@ Partial Public Class TableHandlers
 
         Try
             If conTemp Is Nothing Then
-                conLicense.Open()
+                conThisNewConnection.Open()
             End If
             ' Builds Contact_Master with its columns, types and reported key before any rows
             ' arrive. The table is present even when no contact matches.
@@ -699,13 +699,13 @@ Partial Public Class TableHandlers
             ' An id with no match leaves zero rows and raises no error.
             adp.Fill(ds, "Contact_Master")
             If conTemp Is Nothing Then
-                conLicense.Close()
+                conThisNewConnection.Close()
             End If
         Catch ex As Exception
             Throw ex
         Finally
             If conTemp Is Nothing Then
-                conLicense.Close()
+                conThisNewConnection.Close()
             End If
         End Try
 
