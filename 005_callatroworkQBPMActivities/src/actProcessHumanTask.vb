@@ -475,13 +475,13 @@ Public Class actProcessHumanTask
             ' Only values 10 to 13 set an owner column, each from the first element of its list.
             ' Any other value leaves all four unset.
             Select Case GlobalBinding
-                Case 12
+                Case Enums.WorkflowGlobalBinding.Client
                     task_masterRow.Client_ID = Client_ID(0)
-                Case 11
+                Case Enums.WorkflowGlobalBinding.Contact
                     task_masterRow.Contact_ID = Contact_ID(0)
-                Case 13
+                Case Enums.WorkflowGlobalBinding.User
                     task_masterRow.Staff_User_ID = User_ID(0)
-                Case 10
+                Case Enums.WorkflowGlobalBinding.Business
                     task_masterRow.Business_ID = Business_ID(0)
             End Select
             

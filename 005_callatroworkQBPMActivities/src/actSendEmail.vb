@@ -215,11 +215,11 @@ Imports Mindscape.WpfDiagramming.Foundation
                 Dim intGBindingID As Integer
                 ' Only element 0 of the bound ID array is used, so that array must not be empty.
                 ' For any other binding the ID passed on stays 0.
-                If Me.GlobalBinding = 10 Then 'Client binding
+                If Me.GlobalBinding = Enums.WorkflowGlobalBinding.Business Then
                     intGBindingID = Me.Business_ID(0)
-                ElseIf Me.GlobalBinding = 11 Then 'Contact binding
+                ElseIf Me.GlobalBinding = Enums.WorkflowGlobalBinding.Contact Then
                     intGBindingID = Me.Contact_ID(0)
-                ElseIf Me.GlobalBinding = 13 Then 'User binding
+                ElseIf Me.GlobalBinding = Enums.WorkflowGlobalBinding.User Then
                     intGBindingID = Me.User_ID(0)
                 End If
                 Util.ResolveEmailFromBindingAndRole(objemlRecipients, Me.GlobalBinding, intGBindingID, workQEnvironment)
