@@ -92,7 +92,7 @@ Imports System.ComponentModel
     Public Sub Search(ByVal filter As Filter, ByVal env As workQEnvironment)
         Dim objNotes As INotesAG = Nothing
         Try
-            objNotes = ServiceFactory.GetHTTPService(Of INotes)(CType(env, workQEnvironment).FrameworkURL & Constants.NOTES_SERVICE)
+            objNotes = ServiceFactory.GetHTTPService(Of INotes)(env.FrameworkURL & Constants.NOTES_SERVICE)
             ' The server returns matching IDs only, so a row must already be in DataCache to
             ' appear.
             Me.IDFilter = objNotes.SearchNotes(filter, env)
@@ -165,7 +165,7 @@ End Class
     Public Shared Function GetView(ByVal filter As Filter, ByVal env As workQEnvironment) As NoteView
         Dim objNotes As INotesAG = Nothing
         Try
-            objNotes = ServiceFactory.GetHTTPService(Of INotes)(CType(env, workQEnvironment).FrameworkURL & Constants.NOTES_SERVICE)
+            objNotes = ServiceFactory.GetHTTPService(Of INotes)(env.FrameworkURL & Constants.NOTES_SERVICE)
 
             Dim objNoteView As NoteView = objNotes.GetNotesView(filter, env)
             If objNoteView.ResultsOverLimit Then

@@ -88,7 +88,7 @@ Imports System.ComponentModel
     Public Sub Search(ByVal filter As Filter, ByVal env As workQEnvironment)
         Dim objProjects As IProjectsAG = Nothing
         Try
-            objProjects = ServiceFactory.GetHTTPService(Of IProjects)(CType(env, workQEnvironment).FrameworkURL & Constants.PROJECTS_SERVICE)
+            objProjects = ServiceFactory.GetHTTPService(Of IProjects)(env.FrameworkURL & Constants.PROJECTS_SERVICE)
             ' Only IDs come back, so rows not already loaded in DataCache cannot appear.
             Me.IDFilter = objProjects.SearchProjects(filter, env)
             objProjects.Close()
@@ -167,7 +167,7 @@ End Class
     Public Shared Function GetView(ByVal filter As Filter, ByVal env As workQEnvironment) As ProjectView
         Dim objProjects As IProjectsAG = Nothing
         Try
-            objProjects = ServiceFactory.GetHTTPService(Of IProjects)(CType(env, workQEnvironment).FrameworkURL & Constants.PROJECTS_SERVICE)
+            objProjects = ServiceFactory.GetHTTPService(Of IProjects)(env.FrameworkURL & Constants.PROJECTS_SERVICE)
 
             Dim objProjectView As ProjectView = objProjects.GetProjectsView(filter, env)
             If objProjectView.ResultsOverLimit Then

@@ -88,7 +88,7 @@ Imports System.ComponentModel
     Public Sub Search(ByVal filter As Filter, ByVal env As workQEnvironment)
         Dim objRoles As IRolesAG = Nothing
         Try
-            objRoles = ServiceFactory.GetHTTPService(Of IRoles)(CType(env, workQEnvironment).FrameworkURL & Constants.ROLES_SERVICE)
+            objRoles = ServiceFactory.GetHTTPService(Of IRoles)(env.FrameworkURL & Constants.ROLES_SERVICE)
             ' The server returns IDs only, so matching rows must already be in DataCache.
             Me.IDFilter = objRoles.SearchRoles(filter, env)
             objRoles.Close()
