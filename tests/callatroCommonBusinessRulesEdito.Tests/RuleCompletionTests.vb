@@ -2,7 +2,7 @@ Imports System.Drawing
 Imports QWhale.Syntax
 Imports QWhale.Syntax.CodeCompletion
 
-''' <summary>R1: the rule parser's fixed wrapper around the rule text, and its named-range completion.</summary>
+''' <summary>The rule parser's fixed wrapper around the rule text, and its named-range completion.</summary>
 Public Class RuleCompletionTests
 
     Private Class MemberList

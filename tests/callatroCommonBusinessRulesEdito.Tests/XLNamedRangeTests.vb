@@ -1,4 +1,4 @@
-''' <summary>R2: a named range's value read through the getter that matches its declared type.</summary>
+''' <summary>A named range's value read through the getter that matches its declared type.</summary>
 Public Class XLNamedRangeTests
 
     Public Shared ReadOnly Property TypedValues As IEnumerable(Of Object())

@@ -1,6 +1,6 @@
 Imports System.IO
 
-' D1: the blob store, through the local development store (azurite).
+' The blob store, through the local development store (azurite).
 Public Class BlobStorageClientTests
     Private ReadOnly Container As String = "d1-" & Guid.NewGuid().ToString("N")
 
@@ -34,7 +34,7 @@ Public Class BlobStorageClientTests
     End Sub
 End Class
 
-' D2: the reliable queue, through the local development store (azurite).
+' The reliable queue, through the local development store (azurite).
 Public Class QueueStorageTests
     Public Class DocumentRequest
         Public Property WIID As Integer
@@ -75,7 +75,7 @@ Public Class QueueStorageTests
     End Sub
 End Class
 
-' D3: the S3 store, through moto_server.
+' The S3 store, through moto_server.
 Public Class S3Tests
     Private ReadOnly Bucket As String = "d3-" & Guid.NewGuid().ToString("N")
 
@@ -127,7 +127,7 @@ Public Class S3Tests
     End Sub
 End Class
 
-' D4: the file-system store, under a temporary folder (given in place of the drive letter).
+' The file-system store, under a temporary folder (given in place of the drive letter).
 Public Class FileSystemTests
     <Fact>
     Public Sub StoresReadsAndDeletesABlob()
@@ -148,7 +148,7 @@ Public Class FileSystemTests
     End Sub
 End Class
 
-' D5: Document.Upload reads its settings and routes by storage method; in Azure it stores in blob storage
+' Document.Upload reads its settings and routes by storage method; in Azure it stores in blob storage
 ' (credentials "/" give an empty account and key: the local development store, azurite).
 Public Class DocumentTests
     Private Shared Function Settings(ByVal credentials As String) As Dictionary(Of String, String)

@@ -1,6 +1,6 @@
 Imports callatro.workQ.CommonObjects
 
-' B1-B4: the table handlers, the Apply providers and the named-table provider against the workQ
+' The table handlers, the Apply providers and the named-table provider against the workQ
 ' database through the SQL Server stand-in.
 Public Class DataLayerTests
 

@@ -1,6 +1,6 @@
 Imports callatro.workQ.CommonObjects
 
-' B5: the generic filter search; B6: custom fields, saved filters and table defaults.
+' The generic filter search; custom fields, saved filters and table defaults.
 Public Class FilterSearchTests
 
     Private Shared Function Search(strMasterTable As String, ParamArray params() As KeyOpValuePair) As Integer()

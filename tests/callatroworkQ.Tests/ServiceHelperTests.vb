@@ -1,6 +1,6 @@
 Imports callatro.workQ.Helpers
 
-' B7: changes per column of a changed DataSet.
+' Changes per column of a changed DataSet.
 Public Class ServiceHelperTests
 
     Private Shared Function NewTable(ds As DataSet, strName As String, intRows As Integer) As DataTable

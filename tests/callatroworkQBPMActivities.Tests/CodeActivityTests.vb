@@ -1,6 +1,6 @@
 Imports callatro.Common.BusinessRulesEditor
 
-''' <summary>A4: code and decision activities compile their rule's VB code and run it against the diagram.</summary>
+''' <summary>Code and decision activities compile their rule's VB code and run it against the diagram.</summary>
 Public Class CodeActivityTests
 
     Private Shared Function NewTitle() As actTitle

@@ -1,6 +1,6 @@
 Imports System.Data.SqlClient
 
-''' <summary>A3: the custom-object activity and the process-payment activity.</summary>
+''' <summary>The custom-object activity and the process-payment activity.</summary>
 Public Class CustomObjectActivityTests
 
     ''' <summary>Custom fields as a custom-field set holds them (Custom_Fields.CustomFields).</summary>

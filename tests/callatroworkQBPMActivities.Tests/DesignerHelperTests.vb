@@ -1,4 +1,4 @@
-''' <summary>A8: the diagram-surface holder and the placeholder activity.</summary>
+''' <summary>The diagram-surface holder and the placeholder activity.</summary>
 Public Class DesignerHelperTests
 
     <Fact>

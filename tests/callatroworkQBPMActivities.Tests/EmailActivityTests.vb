@@ -3,7 +3,7 @@ Imports System.Text
 Imports netDumbster.smtp
 
 ''' <summary>
-''' A5 and A6: the e-mail activities. The framework stand-in sends mail to the SMTP server at
+''' The e-mail activities. The framework stand-in sends mail to the SMTP server at
 ''' WORKQ_SMTP_PORT (2525), which the test runs.
 ''' </summary>
 Public Class EmailActivityTests

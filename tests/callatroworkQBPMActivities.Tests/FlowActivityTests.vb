@@ -1,4 +1,4 @@
-''' <summary>A1: the start, title, comment, parallel and end activities run in a flow.</summary>
+''' <summary>The start, title, comment, parallel and end activities run in a flow.</summary>
 Public Class FlowActivityTests
 
     <Fact>

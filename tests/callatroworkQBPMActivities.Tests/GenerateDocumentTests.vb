@@ -1,6 +1,6 @@
 Imports ClosedXML.Excel
 
-''' <summary>A7: the generate-document activity, from its template to the document it records.</summary>
+''' <summary>The generate-document activity, from its template to the document it records.</summary>
 Public Class GenerateDocumentTests
 
     ''' <summary>A workbook whose named range Total is twice its named range Amount.</summary>

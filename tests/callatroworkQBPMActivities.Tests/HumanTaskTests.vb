@@ -1,4 +1,4 @@
-''' <summary>A2: the human task and its variants create their tasks.</summary>
+''' <summary>The human task and its variants create their tasks.</summary>
 Public Class HumanTaskTests
 
     <Fact>

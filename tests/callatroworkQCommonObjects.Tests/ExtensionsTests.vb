@@ -1,4 +1,4 @@
-' C6: the DataSet, list and date extensions.
+' The DataSet, list and date extensions.
 Public Class ExtensionsTests
 
     Private Shared Function CustomFieldsXml(strKey As String, strValue As String) As String

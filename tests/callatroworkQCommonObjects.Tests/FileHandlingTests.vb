@@ -1,6 +1,6 @@
 Imports System.IO
 
-' C4: FileHandling on the local file system.
+' FileHandling on the local file system.
 Public Class FileHandlingTests
     Implements IDisposable
 

@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Net.Sockets
 Imports System.ServiceModel
 
-' C2: Filter and KeyOpValueList in their XML, binary and DataSet forms, and the merge of stored
+' Filter and KeyOpValueList in their XML, binary and DataSet forms, and the merge of stored
 ' custom fields with the current custom-field schema.
 Public Class FilterAndKeyOpValueListTests
 

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.ServiceModel
 
-' C1 (with an object's related attachments and notes), C5 and C6 through the framework server stand-in (stubs/FrameworkServer, started by scripts/services.sh)
+' Business objects and their views (with an object's related attachments and notes), the logger and the extensions through the framework server stand-in (stubs/FrameworkServer, started by scripts/services.sh)
 ' and the workQ database behind the SQL Server stand-in, as a signed-in user.
 Public Class FrameworkTests
 

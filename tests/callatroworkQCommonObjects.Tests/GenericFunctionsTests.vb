@@ -1,4 +1,4 @@
-' C3: encryption, serialisation, compression and text helpers of GenericFunctions.
+' Encryption, serialisation, compression and text helpers of GenericFunctions.
 Public Class GenericFunctionsTests
 
     Private Const KEY As String = "a pass phrase"

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Runtime.Serialization
 
 ''' <summary>
-''' C7: a business object carries its typed DataSet over WCF as a DataContract member. What the
+''' A business object carries its typed DataSet over WCF as a DataContract member. What the
 ''' server saves (008's Apply*) rests on the rows coming back typed, related and with their
 ''' row states and original values.
 ''' </summary>

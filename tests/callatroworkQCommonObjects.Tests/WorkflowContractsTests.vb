@@ -1,7 +1,7 @@
 Imports System.IO
 Imports System.Runtime.Serialization
 
-' C9: the data a changed object hands to a workflow, and the task settings the designer stores.
+' The data a changed object hands to a workflow, and the task settings the designer stores.
 Public Class WorkflowContractsTests
 
     Private Shared Function ChangedCustomObject() As CustomObject

@@ -4,7 +4,7 @@ using Microsoft.VisualBasic.ApplicationServices;
 using Xunit;
 using Loader = callatro.workQ.ConfigurationLoader.ConfigurationLoader;
 
-// G1: settings and endpoint ports read from the .cscfg and .csdef next to the running program
+// Settings and endpoint ports read from the .cscfg and .csdef next to the running program
 // (outside an Azure role).
 public class ConfigurationLoaderTests : IDisposable
 {

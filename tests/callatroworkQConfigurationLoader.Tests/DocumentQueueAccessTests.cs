@@ -6,7 +6,7 @@ using callatro.workQ.CommonObjects;
 using callatro.workQ.ConfigurationLoader;
 using Xunit;
 
-// G2: the per-licence database lookup and the document-production queue, against the workQ
+// The per-licence database lookup and the document-production queue, against the workQ
 // database behind the SQL Server stand-in (stubs/SqlServer/service.sh start).
 public class DocumentQueueAccessTests
 {

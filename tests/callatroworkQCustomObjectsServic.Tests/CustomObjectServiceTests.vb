@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.ServiceModel
 Imports callatro.Common
 
-' O1: a custom object saved, read back, published and triggering its "Created" workflow, then deleted,
+' A custom object saved, read back, published and triggering its "Created" workflow, then deleted,
 ' triggering its "Deleted" one,
 ' through the framework stand-in's /CustomObjects endpoint (007's CustomObjectsDBProviders).
 Public Class CustomObjectServiceTests

@@ -1,6 +1,6 @@
 Imports callatro.workQ.CommonObjects
 
-' O2: the connector and derivation metadata that CustomObjectsDBProviders reads.
+' The connector and derivation metadata that CustomObjectsDBProviders reads.
 Public Class CustomObjectsMetadataTests
 
     <Fact>

@@ -198,7 +198,7 @@ Public Class SignedInTests
         Assert.Equal("42", result(1).NewValue)
     End Sub
 
-    ''' <summary>W9 data: the process monitor's workflows and activities, one call per environment, merged.</summary>
+    ''' <summary>The process monitor's workflows and activities, one call per environment, merged.</summary>
     <Fact>
     Public Sub ProcessMonitor_GivesTheWorkflowsAndActivitiesAskedFor()
         Dim intWM_ID As Integer = TestDatabase.Insert("Workflow_Master", "WorkflowName", "M" & u)
