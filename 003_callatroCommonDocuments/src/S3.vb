@@ -46,24 +46,24 @@ Public Class S3
         ' ListBuckets returns only buckets owned by these credentials. A bucket with the same
         ' name owned by another account is not found here, so creation is attempted.
         Try
-        If CreateBucketIfNotExist Then
+            If CreateBucketIfNotExist Then
 
-            'First, check if our bucket exists. (If it does, great, no need to create it)
-            Dim response As ListBucketsResponse = mClient.ListBuckets()
-            ' The name comparison is exact and case-sensitive.
-            If Not response.Buckets.Any(Function(bucket) bucket.BucketName = _BucketName) Then
-                ' Any failure to create the bucket is swallowed, so the constructor still
-                ' succeeds. Later calls are where a missing or foreign bucket shows up.
-                Try
-                    Dim request As New PutBucketRequest()
-                    request.WithBucketName(_BucketName).WithBucketRegion(CType(5, S3Region))
-                    mClient.PutBucket(request)
-                Catch
-                    'If it exists but we just dont own it, then the correct exception should be thrown in standard S3 domain based requests (not our case)
-                End Try
+                'First, check if our bucket exists. (If it does, great, no need to create it)
+                Dim response As ListBucketsResponse = mClient.ListBuckets()
+                ' The name comparison is exact and case-sensitive.
+                If Not response.Buckets.Any(Function(bucket) bucket.BucketName = _BucketName) Then
+                    ' Any failure to create the bucket is swallowed, so the constructor still
+                    ' succeeds. Later calls are where a missing or foreign bucket shows up.
+                    Try
+                        Dim request As New PutBucketRequest()
+                        request.WithBucketName(_BucketName).WithBucketRegion(CType(5, S3Region))
+                        mClient.PutBucket(request)
+                    Catch
+                        'If it exists but we just dont own it, then the correct exception should be thrown in standard S3 domain based requests (not our case)
+                    End Try
+                End If
+
             End If
-
-        End If
         Catch
             mClient.Dispose()
             Throw
@@ -101,7 +101,7 @@ Public Class S3
         Try
 
             ' The folder and key are joined with a "/" separator, so "reports" plus "q1.pdf"
-            ' becomes "reports/q1.pdf". A key that starts with "/" counts as rooted, so the
+            ' becomes "reports/q1.pdf". A key that starts with "/", "\" or a drive such as "C:" counts as rooted, so the
             ' key alone is used and the folder is dropped.
             If Not String.IsNullOrEmpty(folderPath) Then key = JoinKey(folderPath, key)
 
@@ -260,15 +260,15 @@ Public Class S3
             ' no longer truncated.
             Dim _objectsDetailsToSpeciallyHandledByUser = New List(Of String)
             Do
-            Using rs As ListObjectsResponse = mClient.ListObjects(request)
+                Using rs As ListObjectsResponse = mClient.ListObjects(request)
 
-                For Each o As S3Object In rs.S3Objects
-                    _objectsDetailsToSpeciallyHandledByUser.Add(o.Key)
-                Next
+                    For Each o As S3Object In rs.S3Objects
+                        _objectsDetailsToSpeciallyHandledByUser.Add(o.Key)
+                    Next
 
-                If Not rs.IsTruncated OrElse rs.S3Objects.Count = 0 Then Return _objectsDetailsToSpeciallyHandledByUser
-                request.Marker = rs.S3Objects(rs.S3Objects.Count - 1).Key
-            End Using
+                    If Not rs.IsTruncated OrElse rs.S3Objects.Count = 0 Then Return _objectsDetailsToSpeciallyHandledByUser
+                    request.Marker = rs.S3Objects(rs.S3Objects.Count - 1).Key
+                End Using
             Loop
 
         Catch nre As NullReferenceException
