@@ -1,5 +1,5 @@
 ' Part of the stand-in for the workQ framework server (see Program.vb): runs one of the workQ
-' database's procedures (008_callatroworkQ/db) with its parameters by name.
+' database's procedures (callatro.workQ/db) with its parameters by name.
 Imports System.Data.SqlClient
 
 Friend Module Procedures

@@ -1,6 +1,6 @@
 ' Stands in for SQL Server. Parts 008, 007, 002 and 005 reach their database through
 ' System.Data.SqlClient; this program listens for TDS on 127.0.0.1 and hands each request to
-' PostgreSQL through Npgsql, where the workQ database (008_callatroworkQ/db) lives: stored
+' PostgreSQL through Npgsql, where the workQ database (callatro.workQ/db) lives: stored
 ' procedures are PostgreSQL functions of the same name.
 '   mono SqlServer.exe [--port 14330] [--postgres "Host=127.0.0.1;Port=55433;Username=postgres"]
 ' The login's Initial Catalog names the PostgreSQL database; user and password are not checked.

@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Starts and stops what stands in for SQL Server: a PostgreSQL cluster of its own (Debian's
 # postgresql, run as user postgres on 127.0.0.1), loaded with the workQ database
-# (008_callatroworkQ/db), and the TDS stand-in (SqlServer.exe under mono) in front of it.
+# (callatro.workQ/db), and the TDS stand-in (SqlServer.exe under mono) in front of it.
 #   bash service.sh start | stop
 # Ports: PostgreSQL $WORKQ_PG_PORT (55433), stand-in $WORKQ_SQL_PORT (14330). Tests connect with
 #   Data Source=127.0.0.1,14330;Initial Catalog=workQ;User ID=workq;Password=workq
@@ -36,7 +36,7 @@ start)
     fi
     # A stand-in already running keeps what it read of the database it had: start a new one.
     stop_standin
-    bash "$root/008_callatroworkQ/db/load.sh" -h 127.0.0.1 -p "$pgport" -U postgres
+    bash "$root/callatro.workQ/db/load.sh" -h 127.0.0.1 -p "$pgport" -U postgres
     exe="$(ls -t "$here"/bin/*/net48/SqlServer.exe 2>/dev/null | head -1 || true)"
     if [ -z "$exe" ]; then
         dotnet build "$here/SqlServer.vbproj" -nologo -v q >/dev/null

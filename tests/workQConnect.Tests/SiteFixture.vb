@@ -3,7 +3,7 @@ Imports System.Net.Http
 
 ''' <summary>
 ''' The running portal. When nothing answers on 127.0.0.1:$WORKQ_CONNECT_PORT (8009), the
-''' fixture starts it with 009_workQConnect/run/site.sh (the test build has already built it)
+''' fixture starts it with workQ_Connect/run/site.sh (the test build has already built it)
 ''' and stops it again at the end.
 ''' </summary>
 Public Class SiteFixture
@@ -31,10 +31,10 @@ Public Class SiteFixture
 
     Private Shared Sub RunSiteScript(ByVal strArgs As String)
         Dim dir As New IO.DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-        While Not IO.Directory.Exists(IO.Path.Combine(dir.FullName, "009_workQConnect"))
+        While Not IO.Directory.Exists(IO.Path.Combine(dir.FullName, "workQ_Connect"))
             dir = dir.Parent
         End While
-        Dim psi As New ProcessStartInfo("sh", IO.Path.Combine(dir.FullName, "009_workQConnect", "run", "site.sh") & " " & strArgs) With {.UseShellExecute = False}
+        Dim psi As New ProcessStartInfo("sh", IO.Path.Combine(dir.FullName, "workQ_Connect", "run", "site.sh") & " " & strArgs) With {.UseShellExecute = False}
         Using p As Process = Process.Start(psi)
             p.WaitForExit()
             If p.ExitCode <> 0 Then Throw New InvalidOperationException("site.sh " & strArgs & " failed with " & p.ExitCode)
