@@ -109,13 +109,13 @@ Imports System.Runtime.Serialization
 
             objService = Common.ServiceFactory.GetHTTPService(Of IBusinesss)(env.FrameworkURL & Constants.BUSINESSS_SERVICE)
 
-            Dim cvtnOriginal As BusinessView = objService.GetBusinesssView(filter, env)
+            Dim dvReturnedView As BusinessView = objService.GetBusinesssView(filter, env)
 
-            If cvtnOriginal.ResultsOverLimit = True Then
+            If dvReturnedView.ResultsOverLimit = True Then
                 ' For example, 1200 yielded and 500 returned asks about the remaining 700.
-                Dim ans As Int32 = MsgBox("Current Business search has yielded " & cvtnOriginal.QtyResultsYielded & " results." & Environment.NewLine & _
-                                          cvtnOriginal.QtyResultsReturned & " were returned." & Environment.NewLine & _
-                                          "Do you want to get the remaining " & cvtnOriginal.QtyResultsYielded - cvtnOriginal.QtyResultsReturned & " from the server?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Search limit exceeded threshold")
+                Dim ans As Int32 = MsgBox("Current Business search has yielded " & dvReturnedView.QtyResultsYielded & " results." & Environment.NewLine & _
+                                          dvReturnedView.QtyResultsReturned & " were returned." & Environment.NewLine & _
+                                          "Do you want to get the remaining " & dvReturnedView.QtyResultsYielded - dvReturnedView.QtyResultsReturned & " from the server?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Search limit exceeded threshold")
 
                 If ans = MsgBoxResult.Yes Then
                     ' The caller's filter returns everything only for the second request and
@@ -125,7 +125,7 @@ Imports System.Runtime.Serialization
                     Try
                         ' Merge matches rows by primary key where the cached tables define one, so
                         ' rows already returned are updated rather than added twice.
-                        cvtnOriginal.DataCache.Merge(objService.GetBusinesssView(filter, env).DataCache)
+                        dvReturnedView.DataCache.Merge(objService.GetBusinesssView(filter, env).DataCache)
                     Finally
                         filter.ReturnAllResults = False
                     End Try
@@ -133,11 +133,11 @@ Imports System.Runtime.Serialization
 
             End If
 
-            cvtnOriginal.DataCache.Merge(CType(cvtnOriginal.DataCache, System.Data.DataSet))
+            dvReturnedView.DataCache.Merge(dvReturnedView.DataCache)
 
             objService.Close()
 
-            Return cvtnOriginal
+            Return dvReturnedView
 
         Catch ex As Exception
             If objService IsNot Nothing Then objService.Close()

@@ -240,13 +240,13 @@ End Class
 
             objService = Common.ServiceFactory.GetHTTPService(Of IClients)(env.FrameworkURL & Constants.CLIENTS_SERVICE)
 
-            Dim cvtnOriginal As ClientView = objService.GetClientsView(filter, env)
+            Dim dvReturnedView As ClientView = objService.GetClientsView(filter, env)
 
-            If cvtnOriginal.ResultsOverLimit = True Then
+            If dvReturnedView.ResultsOverLimit = True Then
                 ' For example, 300 yielded and 100 returned asks about the remaining 200.
-                Dim ans As Int32 = MsgBox("Current Client search has yielded " & cvtnOriginal.QtyResultsYielded & " results." & Environment.NewLine & _
-                                          cvtnOriginal.QtyResultsReturned & " were returned." & Environment.NewLine & _
-                                          "Do you want to get the remaining " & cvtnOriginal.QtyResultsYielded - cvtnOriginal.QtyResultsReturned & " from the server?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Search limit exceeded threshold")
+                Dim ans As Int32 = MsgBox("Current Client search has yielded " & dvReturnedView.QtyResultsYielded & " results." & Environment.NewLine & _
+                                          dvReturnedView.QtyResultsReturned & " were returned." & Environment.NewLine & _
+                                          "Do you want to get the remaining " & dvReturnedView.QtyResultsYielded - dvReturnedView.QtyResultsReturned & " from the server?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Search limit exceeded threshold")
 
                 If ans = MsgBoxResult.Yes Then
                     ' The caller's filter is uncapped only for the second request, even if that
@@ -255,7 +255,7 @@ End Class
                     Try
                         ' Merge matches rows by primary key where the tables define one, instead
                         ' of adding them twice.
-                        cvtnOriginal.DataCache.Merge(objService.GetClientsView(filter, env).DataCache)
+                        dvReturnedView.DataCache.Merge(objService.GetClientsView(filter, env).DataCache)
                     Finally
                         filter.ReturnAllResults = False
                     End Try
@@ -263,11 +263,11 @@ End Class
 
             End If
 
-            cvtnOriginal.DataCache.Merge(CType(cvtnOriginal.DataCache, System.Data.DataSet))
+            dvReturnedView.DataCache.Merge(dvReturnedView.DataCache)
 
             objService.Close()
 
-            Return cvtnOriginal
+            Return dvReturnedView
 
         Catch ex As Exception
             If objService IsNot Nothing Then objService.Close()

@@ -127,14 +127,12 @@ Public Module Extensions
     Private Function ToBase64(ByVal strInput As String) As String
         Dim utf8 As New System.Text.UTF8Encoding()
         Dim bytBuffer As Byte() = utf8.GetBytes(strInput)
-        Dim base64 As String = Convert.ToBase64String(bytBuffer, 0, bytBuffer.Length)
-        Return base64
+        Return Convert.ToBase64String(bytBuffer, 0, bytBuffer.Length)
     End Function
     Private Function FromBase64(ByVal strInput As String) As String
         Dim bytBuffer As Byte() = Convert.FromBase64String(strInput)
         Dim utf8 As New System.Text.UTF8Encoding()
-        Dim strDecoded As String = utf8.GetString(bytBuffer, 0, bytBuffer.Length)
-        Return strDecoded
+        Return utf8.GetString(bytBuffer, 0, bytBuffer.Length)
     End Function
     ''' <summary>
     ''' Works on a copy, so the caller's data set is untouched. String values are Base64 encoded
@@ -354,7 +352,7 @@ Public Module Extensions
 
         Dim builder As New Text.StringBuilder()
 
-        oldValueLength = CInt(strOldValue.Length)
+        oldValueLength = strOldValue.Length
 
         index = -1
         startIndex = 0
