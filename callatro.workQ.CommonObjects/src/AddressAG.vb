@@ -150,19 +150,16 @@ Public Class AddressAG
 			Dim dtTempCountry As DataTable = Tables.Country.Copy
 			Tables.Country.Clear
 
-			Dim _address As Address = Nothing
 			Try
-				_address = service.UpdateAddress(Me, Me.workQEnvironment)
-			Catch
+				Dim _address As Address = service.UpdateAddress(Me, Me.workQEnvironment)
+				Tables = _address.Tables
+			Finally
+				' The returned DataSet has replaced the local one, so the saved lookup copies are
+				' merged into it only after the assignment.
+				' Runs when the update throws too, and then puts the rows back into the cleared tables.
 				Tables.Address_Type.Merge(dtTempAddress_Type)
 				Tables.Country.Merge(dtTempCountry)
-				Throw
 			End Try
-			Tables = _address.Tables
-			' The returned DataSet has replaced the local one, so the saved lookup copies are
-			' merged into it only after the assignment.
-			Tables.Address_Type.Merge(dtTempAddress_Type)
-			Tables.Country.Merge(dtTempCountry)
 			' Marks every row, including the merged lookups, as unchanged so the next Save starts
 			' with no pending row changes.
 			Tables.AcceptChanges

@@ -260,20 +260,16 @@ Imports System.Runtime.Serialization
             Tables.Business_Category.Clear()
             Dim oTableCacheG As System.Data.DataTable = Tables.Group_Master.Copy
             Tables.Group_Master.Clear()
-            Dim retValue As Business = Nothing
             Try
-                retValue = objService.UpdateBusiness(Me, workQEnvironment)
-            Catch
-                Tables.Business_Category.Merge(oTableCache)
-                Tables.Group_Master.Merge(oTableCacheG)
-                Throw
+                Dim retValue As Business = objService.UpdateBusiness(Me, workQEnvironment)
+                ' The returned data set replaces Tables, so the two held-back tables are merged
+                ' into the new one afterwards, never before.
+                Me.Tables = retValue.Tables
+            Finally
+                ' Runs when the update throws too, and then puts the rows back into the cleared tables.
+                Me.Tables.Business_Category.Merge(oTableCache)
+                Me.Tables.Group_Master.Merge(oTableCacheG)
             End Try
-
-            ' The returned data set replaces Tables, so the two held-back tables are merged
-            ' into the new one afterwards, never before.
-            Me.Tables = retValue.Tables
-            Me.Tables.Business_Category.Merge(oTableCache)
-            Me.Tables.Group_Master.Merge(oTableCacheG)
             ' Every row is marked unchanged, so the next Save sends only later edits. If
             ' UpdateBusiness throws, the two tables are refilled from the copies.
             Me.Tables.AcceptChanges()

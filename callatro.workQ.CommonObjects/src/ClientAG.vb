@@ -383,20 +383,16 @@ End Class
             Tables.Client_Category.Clear()
             Dim oTableCacheG As System.Data.DataTable = Tables.Group_Master.Copy
             Tables.Group_Master.Clear()
-            Dim retValue As Client = Nothing
             Try
-                retValue = objService.UpdateClient(Me, workQEnvironment)
-            Catch
-                Tables.Client_Category.Merge(oTableCache)
-                Tables.Group_Master.Merge(oTableCacheG)
-                Throw
+                Dim retValue As Client = objService.UpdateClient(Me, workQEnvironment)
+                ' Merging the held-back tables has to follow this replacement, or they would be
+                ' discarded with the old Tables.
+                Me.Tables = retValue.Tables
+            Finally
+                ' Runs when the update throws too, and then puts the rows back into the cleared tables.
+                Me.Tables.Client_Category.Merge(oTableCache)
+                Me.Tables.Group_Master.Merge(oTableCacheG)
             End Try
-
-            ' Merging the held-back tables has to follow this replacement, or they would be
-            ' discarded with the old Tables.
-            Me.Tables = retValue.Tables
-            Me.Tables.Client_Category.Merge(oTableCache)
-            Me.Tables.Group_Master.Merge(oTableCacheG)
             ' The next Save then sends only later edits. If UpdateClient throws, both tables
             ' are restored.
             Me.Tables.AcceptChanges()

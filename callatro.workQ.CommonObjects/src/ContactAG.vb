@@ -301,12 +301,16 @@ Public Class ContactAG : Inherits ObjectBase
 
             'Pass the current Contact object to the Service and have the service return a dataset that is 
             'updated with the new or existing Contact
-            Dim dsReturned As Contact = Nothing
             Try
-                dsReturned = objService.UpdateContact(Me, Me.workQEnvironment)
-            Catch
-                'Put the Ancillary tables back so the object keeps its lookup data
+                Dim dsReturned As Contact = objService.UpdateContact(Me, Me.workQEnvironment)
+                'Replace the current Contact object with the dataset returned by the service
+                Me.Tables = dsReturned.Tables
+            Finally
+                'Repopulate the Ancillary tables with all available values
+                ' Runs when the update throws too, and then puts the rows back into the cleared tables.
                 Me.Tables.Business_Category.Merge(dtBusiness_Cat)
+                ' These merges must run after Tables is replaced above. Merged into the old
+                ' dataset, the restored rows would be discarded with it.
                 Me.Tables.Client_Category.Merge(dtClient_Cat)
                 Me.Tables.User_Master.Merge(dtUser_Master)
                 Me.Tables.Contact_Methods.Merge(dtContact_Methods)
@@ -316,25 +320,7 @@ Public Class ContactAG : Inherits ObjectBase
                 Me.Tables.Business_Master.Merge(dtBusiness)
                 Me.Tables.Group_Master.Merge(dtGroup_Master)
                 Me.Tables.Role_Master.Merge(dtRole_Master)
-                Throw
             End Try
-            'Replace the current Contact object with the dataset returned by the service
-            Me.Tables = dsReturned.Tables
-
-
-            'Repopulate the Ancillary tables with all available values
-            Me.Tables.Business_Category.Merge(dtBusiness_Cat)
-            ' These merges must run after Tables is replaced above. Merged into the old
-            ' dataset, the restored rows would be discarded with it.
-            Me.Tables.Client_Category.Merge(dtClient_Cat)
-            Me.Tables.User_Master.Merge(dtUser_Master)
-            Me.Tables.Contact_Methods.Merge(dtContact_Methods)
-            Me.Tables.Gender.Merge(dtGender)
-            Me.Tables.Title.Merge(dtTitle)
-            Me.Tables.Source.Merge(dtSource)
-            Me.Tables.Business_Master.Merge(dtBusiness)
-            Me.Tables.Group_Master.Merge(dtGroup_Master)
-            Me.Tables.Role_Master.Merge(dtRole_Master)
 
             'Accept any changes the server has made to the dataset
             Me.Tables.AcceptChanges()

@@ -223,19 +223,15 @@ Public Class DocumentAG : Inherits ObjectBase
 
             'Pass the current Document object to the Service and have the service return a dataset that is 
             'updated with the new or existing Document
-            Dim dsReturned As Document = Nothing
             Try
-                dsReturned = objService.UpdateDocument(Me, Me.workQEnvironment)
-            Catch
+                Dim dsReturned As Document = objService.UpdateDocument(Me, Me.workQEnvironment)
+                'Replace the current Document object with the dataset returned by the service
+                Me.Tables = dsReturned.Tables
+            Finally
+                'Repopulate the Ancillary tables with all available values
+                ' Runs when the update throws too, and then puts the rows back into the cleared tables.
                 Me.Tables.Group_Master.Merge(dtGroup_Master)
-                Throw
             End Try
-            'Replace the current Document object with the dataset returned by the service
-            Me.Tables = dsReturned.Tables
-
-
-            'Repopulate the Ancillary tables with all available values
-            Me.Tables.Group_Master.Merge(dtGroup_Master)
 
 
             'Accept any changes the server has made to the dataset

@@ -260,20 +260,15 @@ End Class
             Dim objTempPC As DataTable = Me.Tables.Project_Category.Copy
             Me.Tables.Project_Category.Clear()
 
-            Dim objActiveProject As Project = Nothing
             Try
-                objActiveProject = objProjects.UpdateProject(Me, Me.workQEnvironment)
-            Catch
-                ' Puts the set-aside category rows back when the update does not complete.
+                Dim objActiveProject As Project = objProjects.UpdateProject(Me, Me.workQEnvironment)
+                Me.Tables = objActiveProject.Tables
+            Finally
+                ' The saved category rows are merged back into the returned tables. This must
+                ' follow the Tables assignment, or the rows would be lost with the old set.
+                ' Runs when the update throws too, and then puts the rows back into the cleared tables.
                 Me.Tables.Project_Category.Merge(objTempPC)
-                Throw
             End Try
-
-            Me.Tables = objActiveProject.Tables
-
-            ' The saved category rows are merged back into the returned tables. This must
-            ' follow the Tables assignment, or the rows would be lost with the old set.
-            Me.Tables.Project_Category.Merge(objTempPC)
             ' AcceptChanges marks every row as unchanged, including the restored categories,
             ' so none counts as a pending edit on the next Save.
             Me.Tables.AcceptChanges()

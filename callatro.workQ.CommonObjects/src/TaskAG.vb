@@ -289,10 +289,14 @@ Public Class TaskAG
             Me.Tables.Contact_Master.Clear()
             ' Only the task rows go to the service. If UpdateTask throws, the copies are merged
             ' back into the cleared tables before the exception propagates.
-            Dim oTask As Task = Nothing
             Try
-                oTask = obj.UpdateTask(Me, Me.workQEnvironment)
-            Catch
+                Dim oTask As Task = obj.UpdateTask(Me, Me.workQEnvironment)
+                ' The merges below go into the tables of the returned object, not the ones cleared
+                ' above.
+                Me.Tables = oTask.Tables
+            Finally
+                ' Now merge in the return objects and preserve all the new data set above
+                ' Runs when the update throws too, and then puts the rows back into the cleared tables.
                 Me.Tables.Client_Master.Merge(dtClient)
                 Me.Tables.Outcome_Master.Merge(dtOutcome)
                 Me.Tables.Task_Reasons.Merge(dtReasons)
@@ -302,21 +306,7 @@ Public Class TaskAG
                 Me.Tables.User_Master.Merge(dtUsers)
                 Me.Tables.Activity_Master.Merge(dtStatus)
                 Me.Tables.Contact_Master.Merge(dtContact)
-                Throw
             End Try
-            ' The merges below go into the tables of the returned object, not the ones cleared
-            ' above.
-            Me.Tables = oTask.Tables
-            ' Now merge in the return objects and preserve all the new data set above
-            Me.Tables.Client_Master.Merge(dtClient)
-            Me.Tables.Outcome_Master.Merge(dtOutcome)
-            Me.Tables.Task_Reasons.Merge(dtReasons)
-            Me.Tables.Global_Bindings.Merge(dtGlobalBindings)
-            Me.Tables.Priority.Merge(dtPriority)
-            Me.Tables.Business_Master.Merge(dtBusiness)
-            Me.Tables.User_Master.Merge(dtUsers)
-            Me.Tables.Activity_Master.Merge(dtStatus)
-            Me.Tables.Contact_Master.Merge(dtContact)
             ' AcceptChanges runs after the merges so the restored rows are marked unchanged too. A
             ' table added to this sequence needs all three steps (copy, clear, merge), or its rows
             ' are either sent or lost.

@@ -210,19 +210,14 @@ Public Class UserAG
 
             Me.Tables.User_Location.Clear()
 
-            Dim objNewUser As User = Nothing
             Try
-                objNewUser = svcUser.UpdateUser(Me, Me.workQEnvironment)
-            Catch
-                ' Puts the set-aside location rows back when the update does not complete.
+                Dim objNewUser As User = svcUser.UpdateUser(Me, Me.workQEnvironment)
+                Me.Tables = objNewUser.Tables
+            Finally
+                ' Puts the set-aside location rows back into the tables the service returned.
+                ' Runs when the update throws too, and then puts the rows back into the cleared tables.
                 Me.Tables.User_Location.Merge(dtUser_Location)
-                Throw
             End Try
-
-            Me.Tables = objNewUser.Tables
-
-            ' Puts the set-aside location rows back into the tables the service returned.
-            Me.Tables.User_Location.Merge(dtUser_Location)
 
             ' Marks every row unchanged, including the restored location rows, so none of them
             ' count as pending changes afterwards.
