@@ -56,7 +56,7 @@ Public Class AttachmentAGView
 			For Each i As Integer In mlstIDFilter
 				strFilter &= DataCache.Tables(0).Columns(0).ColumnName & " = " & i & " OR "
 			Next
-			If strFilter.Length > 0 Then strFilter = strFilter.Remove(strFilter.Length - 4) Else strFilter = "1 = 0"
+			If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
 			' This replaces any text filter set through SearchString, so the two filters never
 			' combine.
 			mdvDataView.RowFilter = strFilter

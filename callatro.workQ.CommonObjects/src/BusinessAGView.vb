@@ -51,11 +51,7 @@ Public Class BusinessAGView
 			For Each i As Integer In mlstIDFilter
 				strFilter &= DataCache.Tables(0).Columns(0).ColumnName & " = " & i & " OR "
 			Next
-			If strFilter.Length = 0 Then
-				strFilter = "1 = 0"
-			Else
-				strFilter = strFilter.Remove(strFilter.Length - 4)
-			End If
+			If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
 			mdvDataView.RowFilter = strFilter
 		End Set
 	End Property

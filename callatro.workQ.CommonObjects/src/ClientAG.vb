@@ -98,7 +98,7 @@ Imports System.Runtime.Serialization
 
             ' This strips the trailing " OR " (4 characters). An empty list gives a filter
             ' that matches no rows.
-            strRowFilter = If(strRowFilter.Length = 0, "1 = 0", strRowFilter.Remove(strRowFilter.Length - 4))
+            If strRowFilter.Length = 0 Then strRowFilter = "1 = 0" Else strRowFilter = strRowFilter.Remove(strRowFilter.Length - 4)
             mdvDataView.RowFilter = strRowFilter
         End Set
     End Property

@@ -56,7 +56,7 @@ Public Class DocumentSearchResult
             Next
             ' This removes the trailing " OR ". An empty list gives a filter that matches no
             ' rows. A Nothing list fails in the loop above.
-            If strFilter.Length > 0 Then strFilter = strFilter.Remove(strFilter.Length - 4) Else strFilter = "1 = 0"
+            If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = (strFilter)
         End Set
     End Property

@@ -69,11 +69,7 @@ Public Class GroupAGView : Inherits ResultsView
                 strBuildView = strBuildView & Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & recID & " OR "
             Next
             ' Strips the trailing " OR " left by the loop.
-            If strBuildView.Length > 0 Then
-                strBuildView = strBuildView.Remove(strBuildView.Length - 4)
-            Else
-                strBuildView = "1 = 0"
-            End If
+            If strBuildView.Length = 0 Then strBuildView = "1 = 0" Else strBuildView = strBuildView.Remove(strBuildView.Length - 4)
             Me.mdvDataView.RowFilter = strBuildView
         End Set
     End Property

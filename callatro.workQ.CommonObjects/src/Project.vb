@@ -60,7 +60,7 @@ Imports System.ComponentModel
             Next
             ' This removes the trailing " OR ". An empty ID list leaves nothing to remove, so
             ' a filter that matches no rows is used instead.
-            If strFilter.Length > 0 Then strFilter = strFilter.Remove(strFilter.Length - 4) Else strFilter = "1 = 0"
+            If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = strFilter
         End Set
     End Property

@@ -57,11 +57,7 @@ Imports System.ComponentModel
                 strFilter = strFilter & DataCache.Tables(0).Columns(0).ColumnName & " = " & intID & " OR "
             Next
             ' An empty ID list leaves the string empty, so a filter that matches no rows is used.
-            If strFilter.Length = 0 Then
-                strFilter = "1 = 0"
-            Else
-                strFilter = strFilter.Remove(strFilter.Length - 4)
-            End If
+            If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = strFilter
         End Set
     End Property

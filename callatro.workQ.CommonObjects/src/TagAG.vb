@@ -78,7 +78,7 @@ Public Class TagAGView
             ' Removes the trailing " OR " (4 characters). An empty list leaves strFilter empty, so
             ' a filter that matches no row is used instead; a Nothing list throws
             ' earlier, in the loop.
-            If strFilter.Length > 0 Then strFilter = strFilter.Remove(strFilter.Length - 4) Else strFilter = "1 = 0"
+            If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = strFilter
         End Set
     End Property

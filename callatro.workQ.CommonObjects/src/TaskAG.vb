@@ -75,11 +75,7 @@ Public Class TaskAGView
                 strFilter &= Me.DataCache.Tables(0).Columns(0).ColumnName & " = " & intVal & " OR "
             Next
             ' With no IDs the filter matches no rows.
-            If strFilter.Length = 0 Then
-                strFilter = "1 = 0"
-            Else
-                strFilter = strFilter.Remove(strFilter.Length - 4)
-            End If
+            If strFilter.Length = 0 Then strFilter = "1 = 0" Else strFilter = strFilter.Remove(strFilter.Length - 4)
             mdvDataView.RowFilter = strFilter
         End Set
     End Property

@@ -60,7 +60,7 @@ Public Class WorkflowActivityView
 
             ' Cuts the trailing " OR " (4 characters). An empty list gets a filter that matches
             ' no row, so the view shows nothing.
-            If strFilterString.Length > 0 Then strFilterString = strFilterString.Remove(strFilterString.Length - 4) Else strFilterString = "1 = 0"
+            If strFilterString.Length = 0 Then strFilterString = "1 = 0" Else strFilterString = strFilterString.Remove(strFilterString.Length - 4)
             Me.mdvDataView.RowFilter = strFilterString
         End Set
     End Property
