@@ -111,46 +111,23 @@ Friend Class Util
     ''' </summary>
     Public Shared Sub ResolveEmailFromBindingAndRole(emailRecipient As EmailRecipients, ByVal GBinding As Integer, ByVal intOwnerID As Integer, workQEnvironment As workQEnvironment)
 
-        Dim strEmail As String = Nothing
         Dim _SendEmail As ISendEmail = Nothing
 
         Try
             _SendEmail = GetHTTPService(Of ISendEmail)(workQEnvironment.FrameworkURL + Constants.SENDEMAIL_SERVICE)
 
+            ' Each field is split once, each entry is resolved on its own, and the field is
+            ' rebuilt from the entries.
             If Not String.IsNullOrEmpty(emailRecipient.To) Then
-                ' Split runs once before the loop; each entry is resolved on its own and the
-                ' field is rebuilt from the entries afterwards.
-                Dim _Entries() As String = emailRecipient.To.Split(";"c)
-                For i As Integer = 0 To _Entries.Length - 1
-                    Dim _Email As String = _Entries(i)
-                    If Not String.IsNullOrEmpty(_Email.Replace(" ", "")) Then
-                        ' The entry is sent with any surrounding spaces still attached. The
-                        ' returned value then takes the place of that entry alone.
-                        strEmail = _SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _Email, workQEnvironment)
-                        _Entries(i) = strEmail
-                    End If
-                Next
-                emailRecipient.To = String.Join(";", _Entries)
+                emailRecipient.To = ResolveEntries(emailRecipient.To, _SendEmail, GBinding, intOwnerID, workQEnvironment)
             End If
 
             If Not String.IsNullOrEmpty(emailRecipient.CC) Then
-                Dim _CCEntries() As String = emailRecipient.CC.Split(";"c)
-                For i As Integer = 0 To _CCEntries.Length - 1
-                    If Not String.IsNullOrEmpty(_CCEntries(i).Replace(" ", "")) Then
-                        _CCEntries(i) = _SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _CCEntries(i), workQEnvironment)
-                    End If
-                Next
-                emailRecipient.CC = String.Join(";", _CCEntries)
+                emailRecipient.CC = ResolveEntries(emailRecipient.CC, _SendEmail, GBinding, intOwnerID, workQEnvironment)
             End If
 
             If Not String.IsNullOrEmpty(emailRecipient.BCC) Then
-                Dim _BCCEntries() As String = emailRecipient.BCC.Split(";"c)
-                For i As Integer = 0 To _BCCEntries.Length - 1
-                    If Not String.IsNullOrEmpty(_BCCEntries(i).Replace(" ", "")) Then
-                        _BCCEntries(i) = _SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _BCCEntries(i), workQEnvironment)
-                    End If
-                Next
-                emailRecipient.BCC = String.Join(";", _BCCEntries)
+                emailRecipient.BCC = ResolveEntries(emailRecipient.BCC, _SendEmail, GBinding, intOwnerID, workQEnvironment)
             End If
 
         Catch ex As Exception
@@ -161,6 +138,20 @@ Friend Class Util
 
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Each non-blank entry of a ";"-separated field goes to the binding-and-role lookup, with any
+    ''' surrounding spaces still attached, and the returned value takes the place of that entry alone.
+    ''' </summary>
+    Private Shared Function ResolveEntries(ByVal strField As String, ByVal SendEmail As ISendEmail, ByVal GBinding As Integer, ByVal intOwnerID As Integer, workQEnvironment As workQEnvironment) As String
+        Dim _Entries() As String = strField.Split(";"c)
+        For i As Integer = 0 To _Entries.Length - 1
+            If Not String.IsNullOrEmpty(_Entries(i).Replace(" ", "")) Then
+                _Entries(i) = SendEmail.ExecProcGetEmailFromBindingAndRole(GBinding, intOwnerID, _Entries(i), workQEnvironment)
+            End If
+        Next
+        Return String.Join(";", _Entries)
+    End Function
 
     ''' <summary>
     ''' Returns the external contact's e-mail. It uses the supplied DataSet when there is one, or
