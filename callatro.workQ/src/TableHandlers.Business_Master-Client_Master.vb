@@ -254,9 +254,6 @@ Partial Public Class TableHandlers
             da.FillSchema(ds, SchemaType.Source, "Client_Category")
 
             da.Fill(ds, "Client_Category")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
 
         Catch exp As Exception
             Throw exp
@@ -448,9 +445,6 @@ Partial Public Class TableHandlers
             da.FillSchema(ds, SchemaType.Source, "Client_Fee")
 
             da.Fill(ds, "Client_Fee")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
 
         Catch exp As Exception
             Throw exp
@@ -638,9 +632,6 @@ Partial Public Class TableHandlers
             da.FillSchema(ds, SchemaType.Source, "Client_Master")
 
             da.Fill(ds, "Client_Master")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
 
         Catch exp As Exception
             Throw exp

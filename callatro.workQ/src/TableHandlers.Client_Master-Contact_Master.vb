@@ -379,9 +379,6 @@ Partial Public Class TableHandlers
             ' Fill runs the procedure a second time, for the rows. An id with no match leaves zero
             ' rows and raises no error.
             adp.Fill(ds, "Connector_Master")
-            If conTemp Is Nothing Then
-                conThisNewConnection.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -698,9 +695,6 @@ Partial Public Class TableHandlers
             adp.FillSchema(ds, SchemaType.Source, "Contact_Master")
             ' An id with no match leaves zero rows and raises no error.
             adp.Fill(ds, "Contact_Master")
-            If conTemp Is Nothing Then
-                conThisNewConnection.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally

@@ -50,7 +50,6 @@ Partial Public Class TableHandlers
 			' with zero rows.
 			SDA.FillSchema(dsThis, SchemaType.Source, "Control_Master")
 			SDA.Fill(dsThis, "Control_Master")
-			If conTemp Is Nothing Then conThisNewConnection.Close()
 
 
 		Catch ex As Exception
@@ -341,7 +340,6 @@ Partial Public Class TableHandlers
 			If conTemp Is Nothing Then conThisNewConnection.Open()
 			SDA.FillSchema(dsThis, SchemaType.Source, "Country")
 			SDA.Fill(dsThis, "Country")
-			If conTemp Is Nothing Then conThisNewConnection.Close()
 
 
 		Catch ex As Exception
@@ -945,7 +943,6 @@ Partial Public Class TableHandlers
 			' when no row matches.
 			SDA.FillSchema(dsThis, SchemaType.Source, "Cultures")
 			SDA.Fill(dsThis, "Cultures")
-			If conTemp Is Nothing Then conThisNewConnection.Close()
 
 
 		Catch ex As Exception

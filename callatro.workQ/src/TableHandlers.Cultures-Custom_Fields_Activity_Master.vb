@@ -194,10 +194,6 @@ Partial Public Class TableHandlers
             adapter.FillSchema(DS, SchemaType.Source, "Custom_Fields")
             adapter.Fill(DS, "Custom_Fields")
 
-            If conTemp Is Nothing Then
-                conTemp2.Close()
-            End If
-
         Catch e As Exception
              Throw e
         Finally
@@ -516,9 +512,6 @@ Partial Public Class TableHandlers
             ' constraints before data is filled.
             adapter.FillSchema(DS, SchemaType.Source,  "Custom_Fields_Activity_Master")
             adapter.Fill(DS, "Custom_Fields_Activity_Master")
-            If conTemp Is Nothing Then
-                conTemp2.Close()
-            End If
         Catch e As Exception
              Throw e
         Finally

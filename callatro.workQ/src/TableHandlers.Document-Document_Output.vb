@@ -37,9 +37,6 @@ Partial Public Class TableHandlers
             ' to ApplyDsToDocument.
             da.FillSchema(ds, SchemaType.Source, "Document")
             da.Fill(ds, "Document")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch e As Exception
             Throw e
         Finally
@@ -200,9 +197,6 @@ Partial Public Class TableHandlers
             ' can go back through ApplyDsToDocument_Editors.
             da.FillSchema(ds, SchemaType.Source, "Document_Editors")
             da.Fill(ds, "Document_Editors")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch e As Exception
             Throw e
         Finally
@@ -316,9 +310,6 @@ Partial Public Class TableHandlers
             ' come back.
             da.FillSchema(ds, SchemaType.Source, "Document_Groups")
             da.Fill(ds, "Document_Groups")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch e As Exception
             Throw e
         Finally
@@ -430,9 +421,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "Document_Output")
             da.Fill(ds, "Document_Output")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch e As Exception
             Throw e
         Finally

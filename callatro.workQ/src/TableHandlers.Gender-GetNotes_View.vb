@@ -262,9 +262,6 @@ Partial Public Class TableHandlers
             ' so rows repeating a key merge into one.
             da.FillSchema(ds, SchemaType.Source, "GetAddresss_View")
             da.Fill(ds, "GetAddresss_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -319,9 +316,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetAddresss_View")
             da.Fill(ds, "GetAddresss_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -374,9 +368,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetAttachments_View")
             da.Fill(ds, "GetAttachments_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -431,9 +422,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetAttachments_View")
             da.Fill(ds, "GetAttachments_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -486,9 +474,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetBusinesss_View")
             da.Fill(ds, "GetBusinesss_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -543,9 +528,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetBusinesss_View")
             da.Fill(ds, "GetBusinesss_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -598,9 +580,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetClients_View")
             da.Fill(ds, "GetClients_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -655,9 +634,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetClients_View")
             da.Fill(ds, "GetClients_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -710,9 +686,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetContacts_View")
             da.Fill(ds, "GetContacts_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -767,9 +740,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetContacts_View")
             da.Fill(ds, "GetContacts_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -822,9 +792,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetDocuments_View")
             da.Fill(ds, "GetDocuments_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -879,9 +846,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetDocuments_View")
             da.Fill(ds, "GetDocuments_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -934,9 +898,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetGroups_View")
             da.Fill(ds, "GetGroups_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -991,9 +952,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetGroups_View")
             da.Fill(ds, "GetGroups_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -1046,9 +1004,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetNotes_View")
             da.Fill(ds, "GetNotes_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally
@@ -1103,9 +1058,6 @@ Partial Public Class TableHandlers
             End If
             da.FillSchema(ds, SchemaType.Source, "GetNotes_View")
             da.Fill(ds, "GetNotes_View")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
         Catch ex As Exception
             Throw ex
         Finally

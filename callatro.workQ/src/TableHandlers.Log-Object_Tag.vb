@@ -174,9 +174,6 @@ Partial Public Class TableHandlers
             ' instead of duplicating them.
             da.FillSchema(ds, SchemaType.Source, "Note_Master")
             da.Fill(ds, "Note_Master")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
 
         Catch ex As Exception
             Throw ex
@@ -344,9 +341,6 @@ Partial Public Class TableHandlers
             ' arrive.
             da.FillSchema(ds, SchemaType.Source, "Object_Tag")
             da.Fill(ds, "Object_Tag")
-            If conTemp Is Nothing Then
-                con.Close()
-            End If
 
         Catch ex As Exception
             Throw ex

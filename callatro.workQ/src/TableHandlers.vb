@@ -52,10 +52,6 @@ Partial Public Class TableHandlers
             ' This table name must match the one ApplyDsToAccount_Type reads, so a data set read
             ' here can be saved back there. An unknown key gives an empty table, not an error.
             drvTemp.Fill(ds, "Account_Type")
-
-            If conTemp Is Nothing Then
-                conTempProc.Close()
-            End If
         Catch Ex As Exception
             Throw Ex
         Finally
@@ -198,10 +194,6 @@ Partial Public Class TableHandlers
             ' Schema before rows, so the key is known and rows with matching keys merge.
             drvTemp.FillSchema(ds, SchemaType.Source, "Activity_Binding")
             drvTemp.Fill(ds, "Activity_Binding")
-
-            If conTemp Is Nothing Then
-                conTempProc.Close()
-            End If
         Catch Ex As Exception
             Throw Ex
         Finally
@@ -328,10 +320,6 @@ Partial Public Class TableHandlers
             ' Schema before rows, so the key is known and rows with matching keys merge.
             drvTemp.FillSchema(ds, SchemaType.Source, "Activity_Category")
             drvTemp.Fill(ds, "Activity_Category")
-
-            If conTemp Is Nothing Then
-                conTempProc.Close()
-            End If
         Catch Ex As Exception
             Throw Ex
         Finally
@@ -465,10 +453,6 @@ Partial Public Class TableHandlers
             ' unknown key gives an empty table.
             drvTemp.FillSchema(ds, SchemaType.Source, "Activity_Master")
             drvTemp.Fill(ds, "Activity_Master")
-
-            If conTemp Is Nothing Then
-                conTempProc.Close()
-            End If
         Catch Ex As Exception
             Throw Ex
         Finally
