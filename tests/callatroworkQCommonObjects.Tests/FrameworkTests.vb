@@ -95,16 +95,6 @@ Public Class FrameworkTests
     End Sub
 
     <Fact>
-    Public Sub BusinessKeepsItsCategoriesWhenTheUpdateFails()
-        Dim env As workQEnvironment = TestEnvironment.SignedIn()
-        env.FrameworkURL = "http://127.0.0.1:9"
-        Dim biz As New Business(env)
-        biz.Tables.Business_Category.AddBusiness_CategoryRow("CAT", "Category")
-        Assert.Throws(Of TraceableException)(Function() biz.Save())
-        Assert.Equal("CAT", biz.Tables.Business_Category.Single().CategoryCode)
-    End Sub
-
-    <Fact>
     Public Sub DocumentSearchResultSearchesItsIntegerColumnAndShowsNoRowsForNoIDs()
         Dim result As New DocumentSearchResult
         result.DataCache.DocumentSearchResult.Rows.Add(12, "Report", "Ann", "pdf")
@@ -171,6 +161,11 @@ Public Class FrameworkTests
         AddLookupRow(oProject.Tables.Project_Category)
         Assert.ThrowsAny(Of Exception)(Function() oProject.Save())
         Assert.Equal(1, oProject.Tables.Project_Category.Count)
+
+        Dim biz As New Business(env)
+        biz.Tables.Business_Category.AddBusiness_CategoryRow("CAT", "Category")
+        Assert.Throws(Of TraceableException)(Function() biz.Save())
+        Assert.Equal("CAT", biz.Tables.Business_Category.Single().CategoryCode)
     End Sub
 
     <Fact>
