@@ -278,6 +278,7 @@ Public Class GenericFunctions
             Dim binFormatter As BinaryFormatter
             Dim memStream As MemoryStream = New MemoryStream(bytes)
             binFormatter = New BinaryFormatter()
+            binFormatter.Binder = New ProgramTypesBinder()
             [object] = binFormatter.Deserialize(memStream)
             'Need to do a bizarre Assembly thing here to get the object to deserialise correctly
             'in the finder class
@@ -292,6 +293,30 @@ Public Class GenericFunctions
         End Try
         Return [object]
     End Function
+
+    ''' <summary>
+    ''' Lets the binary formatter make only this program's own types and the plain framework types
+    ''' that they hold, so a stream that names any other type is refused before it is made.
+    ''' </summary>
+    Friend Class ProgramTypesBinder
+        Inherits System.Runtime.Serialization.SerializationBinder
+        Private Shared ReadOnly FrameworkTypes As String() = {"System.String", "System.Decimal", "System.DateTime", "System.TimeSpan", "System.Guid", "System.DBNull", "System.Nullable`1", "System.Version", "System.Type", "System.UnitySerializationHolder",
+            "System.Collections.Generic.List`1", "System.Collections.Generic.Dictionary`2", "System.Collections.Generic.KeyValuePair`2",
+            "System.Collections.Generic.GenericEqualityComparer`1", "System.Collections.Generic.ObjectEqualityComparer`1", "System.Collections.Generic.EnumEqualityComparer`1",
+            "System.Data.DataSet", "System.Data.DataTable"}
+
+        Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+            Dim objType As Type = Type.GetType(typeName & ", " & assemblyName, True)
+            If Not IsProgramType(objType) Then Throw New System.Runtime.Serialization.SerializationException("The stored data holds a type that this program does not store: " & typeName)
+            Return objType
+        End Function
+
+        Private Shared Function IsProgramType(ByVal objType As Type) As Boolean
+            If objType.IsArray Then Return IsProgramType(objType.GetElementType)
+            If objType.IsGenericType Then Return FrameworkTypes.Contains(objType.GetGenericTypeDefinition.FullName) AndAlso objType.GetGenericArguments.All(AddressOf IsProgramType)
+            Return objType.IsPrimitive OrElse objType.IsEnum OrElse objType.Assembly.GetName.Name.StartsWith("callatro.") OrElse FrameworkTypes.Contains(objType.FullName)
+        End Function
+    End Class
 #End Region
 
 #Region "Generic Type Casting"

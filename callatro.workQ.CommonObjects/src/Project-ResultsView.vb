@@ -120,6 +120,7 @@ End Class
 
     Try
       Dim formatter As System.Runtime.Serialization.Formatters.Binary.BinaryFormatter = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
+      formatter.Binder = New GenericFunctions.ProgramTypesBinder()
       objRetVal = CType(formatter.Deserialize(New IO.MemoryStream(msg)), QueueDocumentMessage)
     Catch ex As Exception
       Throw New TraceableException(ex, "QueueDocumentMessage", "DeserialiseMessage")

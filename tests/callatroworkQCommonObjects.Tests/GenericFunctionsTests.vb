@@ -42,6 +42,24 @@ Public Class GenericFunctionsTests
         Assert.True(fieldBack.NewValidity)
 
         Assert.Throws(Of TraceableException)(Function() GenericFunctions.DeSerialiseObjectFromBinary(New Byte() {1, 2, 3}))
+
+        ' A queued document request, with everything it carries, reads back both ways; a stream
+        ' that names a type this program does not store is refused.
+        Dim lst As New KeyOpValueList
+        lst.Add("Region", KeyOpValuePair.Operators.Equals, "North", KeyOpValuePair.AvailableDataTypes.Text)
+        Dim tables As New DataSet
+        tables.Tables.Add("Lines").Columns.Add("Qty", GetType(Integer))
+        tables.Tables(0).Rows.Add(3)
+        Dim bytMessage As Byte() = QueueDocumentMessage.GetSerialisedMessage(5, "A1", 7, New WorkflowInfo With {.Business_ID = {4}, .ApplicationSettings = New Dictionary(Of String, String)}, Enums.DocumentType.Workbook, Enums.DocumentType.Document, lst,
+            New Dictionary(Of String, String) From {{"Name", "Ann"}}, tables, New Dictionary(Of String, Byte()) From {{"Chart", {1}}}, New Dictionary(Of String, Boolean) From {{"Intro", True}}, TestEnvironment.Create("http://127.0.0.1"))
+        For Each msg As QueueDocumentMessage In {QueueDocumentMessage.DeserialiseMessage(bytMessage), GenericFunctions.DeSerialiseObjectFromBinary(bytMessage)}
+            Assert.Equal("North", msg.ManualParams.GetParamByName("Region").ParamValue)
+            Assert.Equal({"Ann", "3"}, {msg.NamedRanges("Name"), msg.NamedTables.Tables(0).Rows(0)(0).ToString()})
+            Assert.True(msg.NamedSections("Intro") AndAlso msg.WIO.Business_ID(0) = 4)
+        Next
+        Dim bytForeign As Byte() = GenericFunctions.SerialiseObjectToBinary(New Text.StringBuilder("x"))
+        Assert.Throws(Of TraceableException)(Function() GenericFunctions.DeSerialiseObjectFromBinary(bytForeign))
+        Assert.Throws(Of TraceableException)(Function() QueueDocumentMessage.DeserialiseMessage(bytForeign))
     End Sub
 
     <Fact>

@@ -237,6 +237,13 @@ Public Class SignedInTests
         Dim received As HTMLDocContainer = HttpContext.Current.Session("reqdashboard")
         Assert.Equal({doc.Name, "<p>" & u & "</p>"}, {received.Name, Encoding.UTF8.GetString(received.HTML)})
         Assert.True(HttpContext.Current.Session("LastDashCallbackReceived"))
+
+        ' A caller without the session's security token writes nothing into it.
+        HttpContext.Current.Session("reqdashboard") = Nothing
+        Dim other As workQEnvironment = TestEnvironment.SignedIn()
+        other.SecurityToken = Guid.NewGuid()
+        svc.WorkflowCallback(ExternalAppEventType.ActivityCompleted, params, other)
+        Assert.Null(HttpContext.Current.Session("reqdashboard"))
     End Sub
 
 End Class

@@ -92,7 +92,8 @@ Public Class DataService
                                     sess = Global_asax.lstSessions.Item(workQEnvironment.Licence_ID & "_" & workQEnvironment.User_ID)
                                 End If
                             End SyncLock
-                            If Not sess Is Nothing Then
+                            ' Only a caller that holds the session's own security token writes into it.
+                            If Not sess Is Nothing AndAlso DirectCast(sess("wqenv"), workQEnvironment).SecurityToken = workQEnvironment.SecurityToken Then
                                 doccontainer = GenericFunctions.DeSerialiseObjectFromBinary(Convert.FromBase64String(params.Params.GetParamByName("HTMLDocContainer").ParamValue))
                                 sess("reqdashboard") = doccontainer
                                 sess("LastDashCallbackReceived") = True
