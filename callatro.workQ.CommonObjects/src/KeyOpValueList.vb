@@ -245,6 +245,7 @@ Public Class KeyOpValueList
             dtData.Columns(dtData.Columns.Count - 1).ExtendedProperties.Add("IsVisible", KeyOpValuePair.IsVisible)
             dtData.Columns(dtData.Columns.Count - 1).ExtendedProperties.Add("ConnectorCode", KeyOpValuePair.ConnectorCode)
             dtData.Columns(dtData.Columns.Count - 1).ExtendedProperties.Add("InternalType", KeyOpValuePair.Type)
+            dtData.Columns(dtData.Columns.Count - 1).ExtendedProperties.Add("IsGridVisible", KeyOpValuePair.IsGridVisible)
             dtData.Columns(dtData.Columns.Count - 1).ExtendedProperties.Add("Row", KeyOpValuePair.Row)
             dtData.Columns(dtData.Columns.Count - 1).ExtendedProperties.Add("Column", KeyOpValuePair.Column)
             dtData.Columns(dtData.Columns.Count - 1).ExtendedProperties.Add("IsUserEditableSchema", KeyOpValuePair.IsUserEditableSchema)
@@ -446,7 +447,7 @@ Public Class KeyOpValueList
             For Each ClnCustomField As DataColumn In dtCustomFields.Columns
                 ' Add gives DefaultValue an empty string, which the next lines overwrite with the
                 ' stored column default.
-                KeyOpValueLists(KeyOpValueLists.Count - 1).Add(ClnCustomField.ColumnName, KeyOpValuePair.Operators.Unset, CStr(dtCustomFields.Rows(0)(ClnCustomField)), CType(IIf(String.IsNullOrEmpty(ClnCustomField.ExtendedProperties("InternalType")), KeyOpValuePair.AvailableDataTypes.Text, [Enum].Parse(GetType(KeyOpValuePair.AvailableDataTypes), ClnCustomField.ExtendedProperties("InternalType"))), KeyOpValuePair.AvailableDataTypes))
+                KeyOpValueLists(KeyOpValueLists.Count - 1).Add(ClnCustomField.ColumnName, KeyOpValuePair.Operators.Unset, CStr(dtCustomFields.Rows(0)(ClnCustomField)), CType(If(String.IsNullOrEmpty(ClnCustomField.ExtendedProperties("InternalType")), KeyOpValuePair.AvailableDataTypes.Text, [Enum].Parse(GetType(KeyOpValuePair.AvailableDataTypes), ClnCustomField.ExtendedProperties("InternalType"))), KeyOpValuePair.AvailableDataTypes))
                 KeyOpValueLists(KeyOpValueLists.Count - 1)(KeyOpValueLists(KeyOpValueLists.Count - 1).Count - 1).IsRequired = Not ClnCustomField.AllowDBNull
                 KeyOpValueLists(KeyOpValueLists.Count - 1)(KeyOpValueLists(KeyOpValueLists.Count - 1).Count - 1).DefaultValue = IIf(ClnCustomField.DefaultValue Is DBNull.Value, "", ClnCustomField.DefaultValue)
                 KeyOpValueLists(KeyOpValueLists.Count - 1)(KeyOpValueLists(KeyOpValueLists.Count - 1).Count - 1).IsVisible = ClnCustomField.ExtendedProperties("IsVisible")
@@ -505,7 +506,7 @@ Public Class KeyOpValueList
             If dtCustomFields.TableName.StartsWith("_Lookup_") Then Continue For
 
             For Each ClnCustomField As DataColumn In dtCustomFields.Columns
-                Me.Add(ClnCustomField.ColumnName, KeyOpValuePair.Operators.Unset, CStr(dtCustomFields.Rows(0)(ClnCustomField)), CType(IIf(String.IsNullOrEmpty(ClnCustomField.ExtendedProperties("InternalType")), KeyOpValuePair.AvailableDataTypes.Text, [Enum].Parse(GetType(KeyOpValuePair.AvailableDataTypes), ClnCustomField.ExtendedProperties("InternalType"))), KeyOpValuePair.AvailableDataTypes))
+                Me.Add(ClnCustomField.ColumnName, KeyOpValuePair.Operators.Unset, CStr(dtCustomFields.Rows(0)(ClnCustomField)), CType(If(String.IsNullOrEmpty(ClnCustomField.ExtendedProperties("InternalType")), KeyOpValuePair.AvailableDataTypes.Text, [Enum].Parse(GetType(KeyOpValuePair.AvailableDataTypes), ClnCustomField.ExtendedProperties("InternalType"))), KeyOpValuePair.AvailableDataTypes))
                 Me(Me.Count - 1).IsRequired = Not ClnCustomField.AllowDBNull
                 Me(Me.Count - 1).DefaultValue = IIf(ClnCustomField.DefaultValue Is DBNull.Value, "", ClnCustomField.DefaultValue)
                 Me(Me.Count - 1).IsVisible = ClnCustomField.ExtendedProperties("IsVisible")
@@ -535,7 +536,7 @@ Public Class KeyOpValueList
         'Each custom field
         For Each dtCustomFields As DataTable In dsDataSet.Tables
             For Each ClnCustomField As DataColumn In dtCustomFields.Columns
-                Me.Add(ClnCustomField.ColumnName, KeyOpValuePair.Operators.Unset, "", CType(IIf(String.IsNullOrEmpty(ClnCustomField.ExtendedProperties("InternalType")), KeyOpValuePair.AvailableDataTypes.Text, [Enum].Parse(GetType(KeyOpValuePair.AvailableDataTypes), ClnCustomField.ExtendedProperties("InternalType"))), KeyOpValuePair.AvailableDataTypes))
+                Me.Add(ClnCustomField.ColumnName, KeyOpValuePair.Operators.Unset, "", CType(If(String.IsNullOrEmpty(ClnCustomField.ExtendedProperties("InternalType")), KeyOpValuePair.AvailableDataTypes.Text, [Enum].Parse(GetType(KeyOpValuePair.AvailableDataTypes), ClnCustomField.ExtendedProperties("InternalType"))), KeyOpValuePair.AvailableDataTypes))
                 Me(Me.Count - 1).IsRequired = Not ClnCustomField.AllowDBNull
                 Me(Me.Count - 1).DefaultValue = IIf(ClnCustomField.DefaultValue Is DBNull.Value, "", ClnCustomField.DefaultValue)
                 Me(Me.Count - 1).IsVisible = ClnCustomField.ExtendedProperties("IsVisible")
@@ -563,7 +564,7 @@ Public Class KeyOpValueList
         Sort(New KeyOpValuePairConnectorComparer())
 
         'Set the current working connector name
-        Dim CurrentlyWorkingConnectorName As String = ""
+        Dim CurrentlyWorkingConnectorName As String = "_SoMeRaNdOmWoRdThAtWiLlNeVeRbEaCoNnEcToRnAmE_"
 
         'For each param in the list
         For Each KeyOpValuePair As KeyOpValuePair In Me

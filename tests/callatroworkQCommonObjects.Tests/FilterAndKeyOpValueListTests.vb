@@ -81,6 +81,29 @@ Public Class FilterAndKeyOpValueListTests
         Assert.Equal(3, fromDataSet.Count)
         Assert.Equal("Sales", fromDataSet.GetParamByName("Region").ConnectorName)
         Assert.True(fromDataSet.GetParamByName("Owner").IsRequired)
+
+        ' One connector's group rewritten into the stored XML keeps its grid visibility.
+        Dim sales As KeyOpValueList = groups(1)
+        sales(0).IsGridVisible = True
+        Dim reloaded As New KeyOpValueList
+        reloaded.LoadFromXml(sales.ToXml(lst.ToXmlWithMultipleConnectors()))
+        Assert.True(reloaded.GetParamByName("Region").IsGridVisible)
+
+        ' Fields without a connector name keep their table and values row.
+        Dim unnamed As New KeyOpValueList
+        unnamed.Add("Note", KeyOpValuePair.Operators.Unset, "hello", KeyOpValuePair.AvailableDataTypes.Text)
+        Assert.Equal("hello", unnamed.SaveToDataSet().Tables.Cast(Of DataTable).Single().Rows(0)("Note"))
+
+        ' A column that carries no internal type is read as text.
+        Dim plain As New DataSet
+        plain.Tables.Add("Extra").Columns.Add("Note")
+        plain.Tables(0).Rows.Add("hi")
+        Dim fromPlain As New KeyOpValueList
+        fromPlain.LoadFromDataSet(plain)
+        Dim sbPlain As New Text.StringBuilder
+        plain.WriteXml(New IO.StringWriter(sbPlain), XmlWriteMode.WriteSchema)
+        Assert.Equal(KeyOpValuePair.AvailableDataTypes.Text, fromPlain(0).Type)
+        Assert.Equal("hi", KeyOpValueList.LoadFromXmlForMultipleGroups(sbPlain.ToString()).Single()(0).ParamValue)
     End Sub
 
     <Fact>
