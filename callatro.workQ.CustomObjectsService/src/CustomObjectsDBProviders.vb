@@ -14,10 +14,12 @@ Public Class CustomObjectsDBProviders
     Implements ICustomObjects
 
     ''' <summary>
-    ''' Holds the rows left over from the last over-limit search in GetCustomObjectView. It is
-    ''' instance state, so paging only continues across calls on the same provider object.
+    ''' Holds the rows left over from the last over-limit search in GetCustomObjectView, and the
+    ''' object name and params of the filter that found them. It is instance state, so paging only continues across calls
+    ''' on the same provider object.
     ''' </summary>
     Dim mCustomObjectView As callatro.workQ.CommonObjects.CustomObjectView
+    Dim mstrCustomObjectViewFilter As String
     ''' <summary>
     ''' Maximum number of rows GetCustomObjectView returns per call unless the filter asks for
     ''' all results.
@@ -206,9 +208,11 @@ Public Class CustomObjectsDBProviders
                 dstCustomObjectView.DataCache.CustomObject.Merge(Me.ActionCustomObjectWithReflection(CStr(draConnectionParams(0).Item("ConnectorAssembly")), filter.ObjectName, ConnectorAction.Get, {filter, workQEnvironment}).Tables.CustomObject)
             End If
         Else
-            ' Once mCustomObjectView holds a remainder, later calls on this instance reuse it
-            ' and skip the query. The next over-limit pass pages it again; otherwise the
-            ' remainder itself is returned.
+            ' Once mCustomObjectView holds a remainder, later calls on this instance with the
+            ' same filter reuse it and skip the query. The next over-limit pass pages it again;
+            ' otherwise the remainder itself is returned, once. Another filter drops it.
+            Dim strFilterKey As String = filter.ObjectName & ":" & filter.SerialisableParams
+            If mCustomObjectView IsNot Nothing AndAlso mstrCustomObjectViewFilter <> strFilterKey Then mCustomObjectView = Nothing
             If mCustomObjectView Is Nothing Then
                 dstCustomObjectView.DataCache.CustomObject.Merge(GetCustomObjects(filter, workQEnvironment).Tables.CustomObject)
             Else
@@ -234,11 +238,13 @@ Public Class CustomObjectsDBProviders
                 dstCustomObjectViewPartial.DataCache.AcceptChanges()
                 dstCustomObjectView.DataCache.AcceptChanges()
                 mCustomObjectView = dstCustomObjectView
+                mstrCustomObjectViewFilter = strFilterKey
                 dstCustomObjectView = dstCustomObjectViewPartial
                 Return dstCustomObjectView
             Else
                 If mCustomObjectView IsNot Nothing Then
                     dstCustomObjectView = mCustomObjectView
+                    mCustomObjectView = Nothing
                 End If
             End If
         End If
