@@ -228,8 +228,7 @@ Public Class BlobStorageClient
                           ByVal BlobEndpoint As System.Uri, _
                           ByVal Account As String, _
                           ByVal SharedKey As String)
-        ' Every failure, including a missing container or blob, is swallowed. The caller
-        ' cannot tell whether anything was deleted.
+        ' Every failure, including a missing container or blob, reaches the caller.
         Try
             Dim account_cloud As CloudStorageAccount = Nothing
             Dim BlobStore As CloudBlobClient = Nothing
@@ -246,7 +245,7 @@ Public Class BlobStorageClient
             objBlob.Delete()
             account_cloud = Nothing
         Catch ex As Exception
-
+            Throw New Exception(ex.ToString)
         End Try
     End Sub
 

@@ -28,7 +28,7 @@ Public Class BlobStorageClientTests
         BlobStorageClient.CreateContainer(Container, False, Nothing, "", "")
         Dim ex = Assert.Throws(Of Exception)(Function() BlobStorageClient.GetBlob(Container, "a.txt", Nothing, "", ""))
         Assert.Contains("does not exist", ex.Message)
-        BlobStorageClient.DeleteBlob(Container, "a.txt", Nothing, "", "")
+        Assert.Throws(Of Exception)(Sub() BlobStorageClient.DeleteBlob(Container, "a.txt", Nothing, "", ""))
         BlobStorageClient.DeleteContainer(Container, Nothing, "", "")
         Assert.ThrowsAny(Of Exception)(Sub() BlobStorageClient.DeleteContainer(Container, Nothing, "", ""))
     End Sub
