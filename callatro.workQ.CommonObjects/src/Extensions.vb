@@ -90,14 +90,13 @@ Public Module Extensions
     End Function
 
     ''' <summary>
-    ''' Joins year, month and day without padding, so month 3 and day 5 add "35", not "0305",
-    ''' and the length varies.
+    ''' Joins year, two-digit month and two-digit day, so month 3 and day 5 add "0305".
     ''' </summary>
     <Extension()> _
     Public Function ToJulian(ByVal dteDate As Date) As String
         Dim strAnswer As String = ""
         Try
-            strAnswer = dteDate.Year & dteDate.Month & dteDate.Day
+            strAnswer = dteDate.Year & dteDate.Month.ToString("00") & dteDate.Day.ToString("00")
         Catch ex As Exception
             Throw ex
         End Try
@@ -105,13 +104,13 @@ Public Module Extensions
     End Function
 
     ''' <summary>
-    ''' Appends "_" and then the 24-hour hour, minute and second, also unpadded.
+    ''' Appends "_" and then the 24-hour hour, minute and second, each in two digits.
     ''' </summary>
     <Extension()> _
     Public Function ToJulianWithTime(ByVal dteDate As Date) As String
         Dim strAnswer As String = ""
         Try
-            strAnswer = dteDate.ToJulian & "_" & dteDate.Hour & dteDate.Minute & dteDate.Second
+            strAnswer = dteDate.ToJulian & "_" & dteDate.Hour.ToString("00") & dteDate.Minute.ToString("00") & dteDate.Second.ToString("00")
         Catch ex As Exception
             Throw ex
         End Try

@@ -64,8 +64,10 @@ Public Class ExtensionsTests
     <Fact>
     Public Sub DatesFormatAsJulianAndUtcText()
         Dim dte As New Date(2024, 3, 5, 9, 7, 2)
-        Assert.Equal("202435", dte.ToJulian())
-        Assert.Equal("202435_972", dte.ToJulianWithTime())
+        Assert.Equal("20240305", dte.ToJulian())
+        Assert.Equal("20240305_090702", dte.ToJulianWithTime())
+        ' January 11 and November 1 of one year are told apart.
+        Assert.NotEqual(New Date(2024, 1, 11).ToJulian(), New Date(2024, 11, 1).ToJulian())
         Assert.Equal("2024-03-05T09:07:02", dte.FormatAsUTCString())
         Assert.Equal("2024-03-05T09:07:02", New Date(2024, 3, 5, 9, 7, 2, DateTimeKind.Utc).ToUTCString())
         Assert.Equal(dte, Date.MinValue.LoadFromUTC("2024-03-05T09:07:02"))
