@@ -15,8 +15,8 @@ Public Class CustomObjectsDBProviders
 
     ''' <summary>
     ''' Holds the rows left over from the last over-limit search in GetCustomObjectView, and the
-    ''' object name and params of the filter that found them. It is instance state, so paging only continues across calls
-    ''' on the same provider object.
+    ''' object name and params of the filter that found them. It is instance state, so paging only
+    ''' continues across calls on the same provider object.
     ''' </summary>
     Dim mCustomObjectView As callatro.workQ.CommonObjects.CustomObjectView
     Dim mstrCustomObjectViewFilter As String
